@@ -122,7 +122,7 @@ Public Class TempInput
         Try
 
 
-            Dim cp_tree As Xml.XmlNode = gNode("io_parameters")("param_sections")
+            Dim cp_tree As Xml.XmlElement = gNode("io_parameters")("param_sections")
 
             'Make nodelist of each configurable parameter section
             Dim sectionNodeList As Xml.XmlNodeList = cp_tree.GetElementsByTagName("group")

@@ -9,9 +9,9 @@ Partial Public Class frmMain
 #End Region
 
     ''' <summary>
-    ''' Handles both Load and FormClosing, saving the IP and COM port choice each time.
+    ''' Handles FormClosing, saving the IP and COM port choice.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.Load, Me.FormClosing
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.ip = ip_addr_box.Text
         My.Settings.comport = Me.ComPortsBox.SelectedItem
     End Sub
@@ -54,6 +54,9 @@ Partial Public Class frmMain
 
     Private Sub program_onunload(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim index As Integer = 0
+        ' Application.Exit raises Closing again on this form under Mono; the second time is skipped.
+        If unloading_flag Then Return
+        unloading_flag = True
         Try
             COMPort.Dispose()
 

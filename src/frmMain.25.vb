@@ -278,11 +278,11 @@ Partial Public Class frmMain
             .Dock = DockStyle.Fill
             .Items.Clear()
             Select Case InType
-                Case RemoteIOTableDropdowns.Action
+                Case RemoteIOTableDropdowns.ActionTypes
                     .Items.Add("None")
                     .Items.Add("Reads From")
                     .Items.Add("Writes To")
-                Case RemoteIOTableDropdowns.Type
+                Case RemoteIOTableDropdowns.RemoteRegisterTypes
                     .Items.Add("None")
                     .Items.Add("Coil (output)")
                     .Items.Add("Discrete Input")

@@ -172,8 +172,8 @@ Partial Public Class frmMain
 
     'The instanstiation of Ports.SerialPort Class Ports.SerialPort
 
-    Private WithEvents COMPort As SerialPort
     Private initialization_flag As Boolean
+    Private unloading_flag As Boolean
     Private manual_coms_config As Boolean
 
     'Configuration flags

@@ -1,0 +1,3 @@
+Public Class frmStatus
+    Inherits System.Windows.Forms.Form
+End Class
