@@ -188,6 +188,7 @@ Partial Public Class frmMain
                 Else
 
                     grouparray = gTreeViewList(gCtr)(1)
+                    j = grouparray
                     ' Assumes entry 0's DeviceAddressList and NextHopList are parallel: the same
                     ' index gives a device and its next hop.
                     For i = 0 To NetworkTable(0).DeviceAddressList.Count - 1

@@ -599,6 +599,9 @@ Partial Public Class frmMain
             write_system_params = False
             'set the text on the list
             TreeListView1.SelectedItems(0).SubItems(0).Text = f.TextBox1.Text
+            For Each dev As MHDevice In NetworkTable
+                If dev.ExtendedAddress = TreeListView1.SelectedItems(0).SubItems(3).Text Then dev.Name = f.TextBox1.Text
+            Next
 
             set_success()
 
