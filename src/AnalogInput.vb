@@ -668,7 +668,7 @@ Public Class AnalogInput
             Return gIsBig
         End Get
         Set(ByVal Value As Boolean)
-            If (gIsBig = True) Then
+            If (Value = False) Then
                 Me.PictureBox2.Image = My.Resources.small_black_plus_sign
                 Me.Size = New Point(790, 30)
                 gIsBig = False

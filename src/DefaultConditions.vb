@@ -120,8 +120,8 @@ Public Class DefaultConditions
 
         conn.set_sending()
 
-        ' Controls are disabled before any write so Send cannot start a second write while one is
-        ' in progress.
+        ' Controls are disabled while the writes run, so Send cannot start a second write, and are
+        ' enabled again whether the writes succeed or fail.
         disable_form()
 
         ' WRITE SYSTEM PARAMS
@@ -131,6 +131,7 @@ Public Class DefaultConditions
         ' is sent.
         If command = "" Then
             conn.set_error("")
+            enable_form()
             Exit Sub
         End If
 
@@ -139,6 +140,7 @@ Public Class DefaultConditions
         ' the fields in build_sys_param_payload_string changes which register gets each value.
         If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 2951, 4, command, 1, 0) Then
             write_system_params = False
+            enable_form()
             Exit Sub
         End If
         write_system_params = False
@@ -155,6 +157,7 @@ Public Class DefaultConditions
         ' only after the four-register write succeeds.
         If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 6367, 1, temp_string, 1, 0) Then
             write_system_params = False
+            enable_form()
             Exit Sub
         End If
         write_system_params = False

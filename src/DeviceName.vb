@@ -107,12 +107,14 @@ Public Class DeviceName
         modbus_payload = build_sys_param_payload_string(9)
         If modbus_payload = "" Then
             conn.set_error("")
+            enable_form()
             Exit Sub
         End If
         write_system_params = True
         ' Writes 9 holding registers starting at 4201 to the slave chosen on the main form.
         If Not conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, 4201, 9, modbus_payload, 1, 0) Then
             write_system_params = False
+            enable_form()
             Exit Sub
         End If
         write_system_params = False

@@ -328,7 +328,8 @@ Partial Public Class FlashPattern
         i = 0
         action = ""
 
-        If (Buffer.Substring(0, 2) = "F8") Then
+        ' F8 and FA (Device Address mode) replies both carry a two-byte address before the function.
+        If (Buffer.Substring(0, 2) = "F8" Or Buffer.Substring(0, 2) = "FA") Then
             i = 6
             temp2 = CType(Int("&H" & Buffer.Substring(2, 4)), UInt16)
         Else

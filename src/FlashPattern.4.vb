@@ -402,6 +402,8 @@ Partial Public Class FlashPattern
 
         'read LED ON/OFF from gStartAddr
         If conn.read_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value()), gStartAddr, 8, 1, 0) = False Then
+            ' The selector is enabled again so the read can be retried.
+            flash_pattern_box.Enabled = True
         Else
             'parse returned data from device and assign values to  controls
             parse_LED(conn.rxBuffer)

@@ -111,7 +111,7 @@ Partial Public Class FlashPattern
     ''' </summary>
     Dim g_frame As Double = 0
     Dim write_device_params As Boolean = False
-    Dim gStartAddr As Integer = 0
+    Dim gStartAddr As Integer = -1
     Dim get_led_vals As Boolean = False
     Dim num_bytes As Integer = 0
     Dim modbus_command_length As Integer = 0

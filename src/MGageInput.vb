@@ -475,15 +475,14 @@ Public Class MGageInput
 
     End Sub
     ''' <summary>
-    ''' The assigned value is never read. Every assignment flips the panel between collapsed and
-    ''' expanded.
+    ''' True expands the panel and False collapses it.
     ''' </summary>
     Public Property IsBig() As Boolean
         Get
             Return gIsBig
         End Get
         Set(ByVal value As Boolean)
-            If gIsBig Then
+            If Not value Then
                 'transform into small panel
                 PictureBox2.Image = My.Resources.small_black_plus_sign
                 Me.Size = New System.Drawing.Point(790, 30)

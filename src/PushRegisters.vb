@@ -277,7 +277,7 @@ Public Class PushRegisters
         end_addr = 0
 
         conn.set_sending()
-        ' The Send button is re-enabled only after every section succeeds.
+        ' The Send button is enabled again when the sections are written or a write fails.
         disable_form()
 
         Try
@@ -302,6 +302,7 @@ Public Class PushRegisters
                     ' written on the device.
                     If global_payload_string = "" Then
                         conn.set_error("")
+                        enable_form()
                         Exit Sub
                     Else
                         ' write_device_params is True only while a write is in progress.
@@ -310,6 +311,7 @@ Public Class PushRegisters
                         If Not conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, start_addr, quant_regs, global_payload_string, 1, 0) Then
                             write_device_params = False
                             conn.set_error("")
+                            enable_form()
                             Exit Sub
                         End If
 

@@ -296,12 +296,6 @@ Public Class SDIInput
                     quantReg = Int(node.Item("end_addr").InnerText) - startAddress + 1
                     ' The type comes from the first attribute of the group's parent element.
                     control_type = node.ParentNode.Attributes.Item(0).InnerText
-                    If control_type = "Input" Then
-                        ' For "Input" groups the register count is one less than the address span.
-                        ' build_payload_string must produce exactly this many registers or the
-                        ' write is skipped.
-                        quantReg -= 1
-                    End If
                     If control_type = "SDI-12 Input" Then
                         payload_string = build_payload_string(quantReg, control_type, Int(node.Item("read_index").InnerText))
                     Else
@@ -380,6 +374,7 @@ Public Class SDIInput
 
                     sp_pack = calc_voltage(Convert.ToDouble(sp_voltage.Value))
                     ret_val += Hex(sp_pack).PadLeft(4, "0")
+                    ret_val += Hex(s_ext_input).PadLeft(4, "0")
                 Else
                     ret_val += "0000000000000000"
                 End If
@@ -416,8 +411,8 @@ Public Class SDIInput
 
             ' Each register is four hex digits, so the payload must be exactly quant_reg*4
             ' characters. Any other length returns "" and parse_node writes nothing. For this
-            ' panel's "Input" group that is 7 registers: mode, two for the interval, switch-power
-            ' mask, warm-up, voltage code and out-of-synch.
+            ' panel's "Input" group that is 8 registers: mode, two for the interval, switch-power
+            ' mask, warm-up, voltage code, extended input and out-of-synch.
             If (Not quant_reg = ret_val.Length / 4) Then
                 Return ""
             End If

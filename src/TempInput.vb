@@ -524,7 +524,7 @@ Public Class TempInput
 
         Set(ByVal value As Boolean)
 
-            If (gIsBig = True) Then
+            If (value = False) Then
 
                 PictureBox2.Image = My.Resources.small_black_plus_sign
                 Me.Size = New Point(790, 30)

@@ -482,7 +482,7 @@ Public Class ThermocoupleInput
             Return gIsBig
         End Get
         Set(ByVal value As Boolean)
-            If gIsBig = True Then
+            If value = False Then
                 PictureBox2.Image = My.Resources.small_black_plus_sign
                 Me.Size = New Size(790, 30)
                 gIsBig = False

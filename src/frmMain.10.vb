@@ -31,7 +31,7 @@ Partial Public Class frmMain
         '---------------------------------------------------
         ' Variable Declarations
         '---------------------------------------------------
-        Dim directory As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\ContosoMCT"
+        Dim directory As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\EvvoVio"
         Dim dirPath As New System.IO.DirectoryInfo(directory)
         Dim ComPort As String
         Dim xmlPath As String

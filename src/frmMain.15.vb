@@ -257,7 +257,8 @@ Partial Public Class frmMain
                 devicePanelList.Item(3).sp_voltage.Value = local_ubyte / 10
 
                 local_ubyte = Int("&H" & param_array_list.Item(3))
-                If local_ubyte > 0 Then
+                ' 0000 means 3.0 V hardware, as BatteryRead sends it.
+                If local_ubyte = 0 Then
                     devicePanelList.Item(3).hardware_volts_30.Checked = True
                 Else
                     devicePanelList.Item(3).hardware_volts_33.Checked = True
