@@ -319,27 +319,27 @@ Partial Public Class frmMain
             val = 1000
         ElseIf nud.Value >= 750 And nud.Value < 1000 Then
             val = 500
-        ElseIf nud.Value >= 1000 And nud.Value < 1049 Then
+        ElseIf nud.Value > 1000 And nud.Value < 1049 Then
             val = 2000
         ElseIf nud.Value >= 1500 And nud.Value < 2000 Then
             val = 1000
-        ElseIf nud.Value >= 2000 And nud.Value < 2999 Then
+        ElseIf nud.Value > 2000 And nud.Value < 2999 Then
             val = 4000
         ElseIf nud.Value >= 3000 And nud.Value < 4000 Then
             val = 2000
-        ElseIf nud.Value >= 4000 And nud.Value < 5999 Then
+        ElseIf nud.Value > 4000 And nud.Value < 5999 Then
             val = 8000
         ElseIf nud.Value >= 6000 And nud.Value < 8000 Then
             val = 4000
-        ElseIf nud.Value >= 8000 And nud.Value < 11999 Then
+        ElseIf nud.Value > 8000 And nud.Value < 11999 Then
             val = 16000
         ElseIf nud.Value >= 12000 And nud.Value < 16000 Then
             val = 8000
-        ElseIf nud.Value >= 16000 And nud.Value < 23999 Then
+        ElseIf nud.Value > 16000 And nud.Value < 23999 Then
             val = 32000
         ElseIf nud.Value >= 24000 And nud.Value < 32000 Then
             val = 16000
-        ElseIf nud.Value >= 32000 And nud.Value < 47999 Then
+        ElseIf nud.Value > 32000 And nud.Value < 47999 Then
             val = 64000
         ElseIf nud.Value >= 48000 And nud.Value < 64000 Then
             val = 32000
@@ -522,6 +522,7 @@ Partial Public Class frmMain
         Finally
             ' The communication flags are cleared even if the status update throws.
             ClearFlagsCommunication(True)
+            get_master_table_flag = False
         End Try
     End Sub
 

@@ -257,7 +257,7 @@ Partial Public Class frmMain
             .Margin = GetPadding()
             .Dock = DockStyle.Fill
         End With
-        AddHandler GetTblNumUpDown.ValueChanged, AddressOf nud_handler
+        If sName = "Poll" Then AddHandler GetTblNumUpDown.ValueChanged, AddressOf nud_handler
     End Function
     Private Function GetTblTextbox(ByVal iIndex As Integer, ByVal sName As String) As TextBox
         GetTblTextbox = New TextBox
