@@ -385,12 +385,6 @@ Partial Public Class frmMain
             If reset_flag = True Then
                 Return True
             End If
-            ' The reply color is set in every mode, before the mode checks.
-            If Buffer.Contains("ERROR") Then
-                at_recv.ForeColor = Color.Red
-            Else
-                at_recv.ForeColor = Color.LimeGreen
-            End If
             ' The flags are checked in this order, and only the first one set applies.
             ' Initialization and manual config accept nothing but "ENTER CMD MODE".
             If (initialization_flag = True) Or (manual_coms_config = True) Then
@@ -449,6 +443,13 @@ Partial Public Class frmMain
                 Return (True)
 
             Else
+                ' The reply color is set with the reply it belongs to, so the ATCN that follows
+                ' does not turn an ERROR green again.
+                If Buffer.Contains("ERROR") Then
+                    at_recv.ForeColor = Color.Red
+                Else
+                    at_recv.ForeColor = Color.LimeGreen
+                End If
                 at_recv.Text = Buffer
             End If
             Return True

@@ -188,8 +188,8 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' The body matches try_other_addressing_hex line for line, with the same offsets and the same
-    ''' output box, so change both together.
+    ''' The EEPROM counterpart of try_other_addressing_hex, with the same offsets: it reads
+    ''' VER_EE_BUF and writes read_ee_file_box.
     ''' </summary>
     Private Function try_other_addressing_ee(ByVal isReadVer As Boolean) As String
 
@@ -198,25 +198,25 @@ Partial Public Class frmMain
 
         If isReadVer Then
 
-            read_firm_file_box.Text = ""
+            read_ee_file_box.Text = ""
 
             index = &H410
             While index <= &H41A
 
-                If (Int("&H" & VER_HEX_BUF.ToString(index, 2)) < 48 Or _
-                   Int("&H" & VER_HEX_BUF.ToString(index, 2)) > 57) Then
+                If (Int("&H" & VER_EE_BUF.ToString(index, 2)) < 48 Or _
+                   Int("&H" & VER_EE_BUF.ToString(index, 2)) > 57) Then
                     Return ""
                 End If
 
-                read_firm_file_box.AppendText(Chr(Int("&H" & VER_HEX_BUF.ToString(index, 2))))
+                read_ee_file_box.AppendText(Chr(Int("&H" & VER_EE_BUF.ToString(index, 2))))
                 index += 2
 
             End While
 
-            read_firm_file_box.AppendText(" ")
+            read_ee_file_box.AppendText(" ")
             index = &H400
             While index <= &H40A
-                read_firm_file_box.AppendText(Chr(Int("&H" & VER_HEX_BUF.ToString(index, 2))))
+                read_ee_file_box.AppendText(Chr(Int("&H" & VER_EE_BUF.ToString(index, 2))))
                 index += 2
             End While
 

@@ -1,0 +1,114 @@
+Imports System.IO
+
+''' <summary>
+''' Device Config > Reprogram Device: versions from a file and from the radio's bootloader, firmware and
+''' EEPROM written to the radio and read back into a file, through the program's own buttons and dialogs.
+''' </summary>
+<Collection("Program")>
+Public Class ReprogramTests
+    Private ReadOnly program As ProgramFixture
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "reprogram-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New(ByVal program As ProgramFixture)
+        Me.program = program
+        Directory.CreateDirectory(folder)
+        ' Buttons act only when they can be seen: Device Config > Reprogram Device.
+        program.OnUI(Sub()
+                         program.Main.TabControl1.SelectedTab = program.Main.TabPage5
+                         program.Main.TabControl2.SelectedTab = program.Main.TabPage11
+                     End Sub)
+    End Sub
+
+    ''' <summary>An image of size bytes with ASCII text placed at the given addresses.</summary>
+    Private Shared Function Image(ByVal size As Integer, ByVal ParamArray texts() As KeyValuePair(Of Integer, String)) As Byte()
+        Dim data() As Byte = Enumerable.Range(0, size).Select(Function(i) CByte((i * 7 + 3) Mod 256)).ToArray()
+        For Each t In texts
+            Text.Encoding.ASCII.GetBytes(t.Value).CopyTo(data, t.Key)
+        Next
+        Return data
+    End Function
+
+    Private Shared Function At(ByVal address As Integer, ByVal text As String) As KeyValuePair(Of Integer, String)
+        Return New KeyValuePair(Of Integer, String)(address, text)
+    End Function
+
+    ''' <summary>Intel HEX text laid out as the program writes it: a segment record, 16-byte records, the end record.</summary>
+    Private Shared Function IntelHex(ByVal data() As Byte) As String
+        Dim lines As New List(Of String) From {":020000020000FC"}
+        For address As Integer = 0 To data.Length - 1 Step 16
+            Dim record As Byte() = New Byte() {16, CByte(address >> 8), CByte(address And &HFF), 0}.Concat(data.Skip(address).Take(16)).ToArray()
+            Dim check As Byte = CByte((256 - record.Sum(Function(b) CInt(b)) Mod 256) Mod 256)
+            lines.Add(":" & BitConverter.ToString(record).Replace("-", "") & check.ToString("X2"))
+        Next
+        Return String.Join(Environment.NewLine, lines) & Environment.NewLine & ":00000001FF"
+    End Function
+
+    Private Function WriteFile(ByVal name As String, ByVal text As String) As String
+        Dim file As String = Path.Combine(folder, name)
+        IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
+    ''' <summary>Fills in the open or save dialog that the running action shows, and accepts it.</summary>
+    Private Sub AnswerFileDialog(ByVal file As String)
+        Dim dialog As Form = program.WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
+        program.OnUI(Sub()
+                         Dim all As New List(Of Control)
+                         Dim add As Action(Of Control) = Nothing
+                         add = Sub(c)
+                                   all.Add(c)
+                                   For Each child As Control In c.Controls
+                                       add(child)
+                                   Next
+                               End Sub
+                         add(dialog)
+                         all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                         all.OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                     End Sub)
+    End Sub
+
+    ''' <summary>Clicks a button whose handler opens a file dialog, and chooses file there.</summary>
+    Private Sub Choose(ByVal button As Button, ByVal file As String)
+        Dim r As IAsyncResult = program.Begin(Sub() button.PerformClick())
+        AnswerFileDialog(file)
+        program.Finish(r)
+    End Sub
+
+    ''' <summary>Clicks a button whose handler asks in the warning dialog first, and answers OK there.</summary>
+    Private Function Confirm(ByVal button As Button) As IAsyncResult
+        Dim r As IAsyncResult = program.Begin(Sub() button.PerformClick())
+        Dim ask As warning = program.WaitForm(Of warning)()
+        program.OnUI(Sub() ask.OK_Button.PerformClick())
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub MalformedFileGivesTheParseMessage()
+        Dim good As String = IntelHex(Image(&H200))
+        Dim bad As String = WriteFile("bad.hex", good.Replace(":00000001FF", ":0000000100"))
+        Dim r As IAsyncResult = program.Begin(Sub() program.Main.read_firm_file.PerformClick())
+        AnswerFileDialog(bad)
+        Assert.Contains("problem attempting to open", program.WaitMessage())
+        program.Finish(r)
+    End Sub
+
+    <Fact>
+    Public Sub EepromVersionFromFileFallsBackToTheOtherLayoutInItsOwnBox()
+        ' No digits at 0x2E2; the other layout's digits at 0x208 and its text at 0x200.
+        Dim file As String = WriteFile("other.eep", IntelHex(Image(&H400, At(&H2E2, "EEPROM"), At(&H200, "EEVER1"), At(&H208, "777777"))))
+        program.OnUI(Sub() program.Main.read_firm_file_box.Text = "")
+        Choose(program.Main.read_ee_file, file)
+        Assert.Equal("777777 EEVER1", program.OnUI(Function() program.Main.read_ee_file_box.Text))
+        Assert.Equal("", program.OnUI(Function() program.Main.read_firm_file_box.Text))
+    End Sub
+
+    <Fact>
+    Public Sub VersionsFromFilesShowInTheirBoxes()
+        Dim hex As String = WriteFile("v.hex", IntelHex(Image(&H1000, At(&H100, "V1.02 "), At(&H108, "123456"))))
+        Dim eep As String = WriteFile("v.eep", IntelHex(Image(&H400, At(&H2E2, "654321102"))))
+        Choose(program.Main.read_firm_file, hex)
+        Choose(program.Main.read_ee_file, eep)
+        Assert.Equal("123456 V1.02 ", program.OnUI(Function() program.Main.read_firm_file_box.Text))
+        Assert.Equal("654321 V1.02", program.OnUI(Function() program.Main.read_ee_file_box.Text))
+    End Sub
+End Class
