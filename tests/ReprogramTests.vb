@@ -71,6 +71,12 @@ Public Class ReprogramTests
     Private Sub Choose(ByVal button As Button, ByVal file As String)
         Dim r As IAsyncResult = program.Begin(Sub() button.PerformClick())
         AnswerFileDialog(file)
+        Done(r)
+    End Sub
+
+    ''' <summary>Waits for the action to end, failing rather than hanging if it waits on a dialog.</summary>
+    Private Sub Done(ByVal r As IAsyncResult, Optional ByVal seconds As Integer = 60)
+        ProgramFixture.WaitUntil(Function() r.IsCompleted, seconds)
         program.Finish(r)
     End Sub
 
