@@ -12,12 +12,16 @@ Public Class ReprogramTests
     Public Sub New(ByVal program As ProgramFixture)
         Me.program = program
         Directory.CreateDirectory(folder)
-        ' Buttons act only when they can be seen: Device Config > Reprogram Device.
-        program.OnUI(Sub()
-                         program.Main.TabControl1.SelectedTab = program.Main.TabPage5
-                         program.Main.TabControl2.SelectedTab = program.Main.TabPage11
-                     End Sub)
     End Sub
+
+    ''' <summary>Clicks a button of Device Config > Reprogram Device, shown first as buttons act only when seen.</summary>
+    Private Function Click(ByVal button As Button) As IAsyncResult
+        Return program.Begin(Sub()
+                                 program.Main.TabControl1.SelectedTab = program.Main.TabPage5
+                                 program.Main.TabControl2.SelectedTab = program.Main.TabPage11
+                                 button.PerformClick()
+                             End Sub)
+    End Function
 
     ''' <summary>An image of size bytes with ASCII text placed at the given addresses.</summary>
     Private Shared Function Image(ByVal size As Integer, ByVal ParamArray texts() As KeyValuePair(Of Integer, String)) As Byte()
@@ -69,7 +73,7 @@ Public Class ReprogramTests
 
     ''' <summary>Clicks a button whose handler opens a file dialog, and chooses file there.</summary>
     Private Sub Choose(ByVal button As Button, ByVal file As String)
-        Dim r As IAsyncResult = program.Begin(Sub() button.PerformClick())
+        Dim r As IAsyncResult = Click(button)
         AnswerFileDialog(file)
         Done(r)
     End Sub
@@ -82,7 +86,7 @@ Public Class ReprogramTests
 
     ''' <summary>Clicks a button whose handler asks in the warning dialog first, and answers OK there.</summary>
     Private Function Confirm(ByVal button As Button) As IAsyncResult
-        Dim r As IAsyncResult = program.Begin(Sub() button.PerformClick())
+        Dim r As IAsyncResult = Click(button)
         Dim ask As warning = program.WaitForm(Of warning)()
         program.OnUI(Sub() ask.OK_Button.PerformClick())
         Return r
@@ -92,10 +96,10 @@ Public Class ReprogramTests
     Public Sub MalformedFileGivesTheParseMessage()
         Dim good As String = IntelHex(Image(&H200))
         Dim bad As String = WriteFile("bad.hex", good.Replace(":00000001FF", ":0000000100"))
-        Dim r As IAsyncResult = program.Begin(Sub() program.Main.read_firm_file.PerformClick())
+        Dim r As IAsyncResult = Click(program.Main.read_firm_file)
         AnswerFileDialog(bad)
         Assert.Contains("problem attempting to open", program.WaitMessage())
-        program.Finish(r)
+        Done(r)
     End Sub
 
     <Fact>
