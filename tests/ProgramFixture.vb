@@ -1,19 +1,39 @@
+Imports System.Diagnostics
+Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' Starts the program once for the whole test run, the way its start does (My.Application, whose
-''' main form is frmMain), on a UI thread of its own, and lets tests act on its forms there.
+''' Starts the radio stand-in (stubs/Radio) in this process, then the program once for the whole test
+''' run, the way its start does (My.Application, whose main form is frmMain), on a UI thread of its own,
+''' and lets tests act on its forms there. The stand-in serves the TCP gateway on 127.0.0.1:8844 and a
+''' serial line: a socat pseudo-terminal pair linked as PortName (/dev/ttyUSB&lt;pid&gt;), which this process
+''' opens through stubs/ptyshim.so, preloaded by the README's test command. UseSerial() and UseTcp()
+''' switch the program between the two as a user does on the Setup tab; Radio gives the simulated
+''' network (Radio.Network.Find(mode, address).Registers) for setting or checking device registers.
 ''' </summary>
 Public Class ProgramFixture
     Implements IDisposable
 
     Private ReadOnly uiThread As Thread
+    Private ReadOnly socat As Process
+    Private ReadOnly radioEnd As String = Path.Combine(Path.GetTempPath(), "radio-" & Process.GetCurrentProcess().Id)
+
+    Public ReadOnly Radio As New RadioStandIn.Radio()
+    Public ReadOnly PortName As String = "/dev/ttyUSB" & Process.GetCurrentProcess().Id
 
     Public ReadOnly Property Main As frmMain
     ''' <summary>The comms dialog that the start opened, before the fixture answered it.</summary>
     Public ReadOnly Property FirstDialog As SelectComms
+    ''' <summary>Whether the main window was on TCP once the start applied the dialog's answer.</summary>
+    Public ReadOnly Property StartedOnTcp As Boolean
 
     Public Sub New()
+        ' Without the shim the serial port won't open, and the program's message box about it would wait.
+        If Not ("" & Environment.GetEnvironmentVariable("LD_PRELOAD")).Contains("ptyshim") Then Throw New InvalidOperationException("run the tests with stubs/ptyshim.so preloaded (README)")
+        socat = Process.Start(New ProcessStartInfo("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", PortName, radioEnd)) With {.UseShellExecute = False})
+        WaitUntil(Function() File.Exists(PortName) AndAlso File.Exists(radioEnd))
+        Dim line As New RadioStandIn.SerialLine(radioEnd, Radio)
+        Dim gateway As New RadioStandIn.Gateway(Radio)
         uiThread = New Thread(Sub() MultiHop_Configuration_Tool.My.MyProject.Application.Run(New String() {}))
         uiThread.IsBackground = True
         uiThread.SetApartmentState(ApartmentState.STA)
@@ -26,6 +46,27 @@ Public Class ProgramFixture
                  FirstDialog.OK_Button.PerformClick()
              End Sub)
         WaitUntil(Function() Not FirstDialog.Visible)
+        StartedOnTcp = CBool(OnUI(Function() Main.modB_tcp_cb.Checked))
+    End Sub
+
+    ''' <summary>Serial on PortName at 19200 baud, no parity: chosen and connected on the Setup tab.</summary>
+    Public Sub UseSerial()
+        OnUI(Sub()
+                 Main.TabControl1.SelectedTab = Main.TabPage3
+                 Main.ComPortsBox.SelectedItem = PortName
+                 Main.BaudRateBox.SelectedItem = "19200"
+                 Main.parity_box.SelectedIndex = 2
+                 Main.modB_serial_cb.Checked = True
+                 Main.connect.PerformClick()
+             End Sub)
+    End Sub
+
+    ''' <summary>The TCP gateway on 127.0.0.1.</summary>
+    Public Sub UseTcp()
+        OnUI(Sub()
+                 Main.modB_tcp_cb.Checked = True
+                 Main.ip_addr_box.Text = "127.0.0.1"
+             End Sub)
     End Sub
 
     ''' <summary>Runs f on the UI thread and returns its result.</summary>
@@ -73,6 +114,9 @@ Public Class ProgramFixture
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        socat.Kill()
+        File.Delete(PortName)
+        File.Delete(radioEnd)
     End Sub
 
 End Class

@@ -10,7 +10,7 @@ Public Class StartTests
     Public Sub StartShowsMainWindowAndAppliesTheCommsChoice()
         Assert.NotNull(program.FirstDialog)
         Assert.Equal("127.0.0.1", program.OnUI(Function() program.Main.ip_addr_box.Text))
-        Assert.True(CBool(program.OnUI(Function() program.Main.modB_tcp_cb.Checked)))
+        Assert.True(program.StartedOnTcp)
         ' Load filled the baud rates, 1200 to 115200.
         Assert.Equal(7, program.OnUI(Function() program.Main.BaudRateBox.Items.Count))
     End Sub
