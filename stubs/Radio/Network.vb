@@ -12,6 +12,7 @@ Public Class Network
         Devices.Add(Make(2, 1002, 150102, "Repeater 2", False, True))
         Devices.Add(Make(3, 1003, 150103, "Slave 3", False, False)) ' behind the repeater
         Devices.Add(Make(4, 1004, 150101, "Slave 4", False, False)) ' directly under the master
+        AddNetworkTable()                                            ' NetworkTable.vb: what Network View reads
     End Sub
 
     Private Shared Function Make(ByVal radioId As Integer, ByVal address As Integer, ByVal partNumber As Integer, ByVal name As String, ByVal master As Boolean, ByVal repeater As Boolean) As Device
