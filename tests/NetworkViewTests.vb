@@ -107,6 +107,8 @@ Public Class NetworkViewTests
 
     ''' <summary>Get Network for radio ID 1 in MultiHop Radio ID mode, with or without the extra reads.</summary>
     Private Sub GetNetwork(ByVal signal As Boolean, ByVal factory As Boolean)
+        ' The start's update check locks the controls while it runs.
+        ProgramFixture.WaitUntil(Function() CBool(program.OnUI(Function() main.query_network_button.Enabled)))
         program.OnUI(Sub()
                          main.TabControl1.SelectedTab = main.TabPage8
                          main.modbus_addressing_mode.Checked = True
