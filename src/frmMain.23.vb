@@ -281,6 +281,7 @@ Partial Public Class frmMain
                 reg_view_read_flag = True
                 If (read_registers(gAddressingMode, Convert.ToInt32(reg_view_addr.Value), Convert.ToInt32(rr_start_reg.Value), Convert.ToInt32(rr_num_box.Value), 5, 0) = False) Then
                     reg_view_read_flag = False
+                    reg_read_flag = False
                     set_error(return_error(5, 0))
                     rr_start_button.Text = "Start"
                     GroupBox20.Enabled = True

@@ -294,14 +294,14 @@ Partial Public Class frmMain
         Dim curVal As UInt16 = 0
         set_sending(0)
 
-        For TempCount = 0 To regMappValueList.Count - 1
+        For TempCount = 0 To regMapppingList.Count - 1
             ' Unlike the map at 601, these values are written as they are, with no offset.
             ' Example: 255 becomes "00FF".
-            curVal = Convert.ToUInt16(regMappValueList(TempCount).Value)
+            curVal = Convert.ToUInt16(regMapppingList(TempCount).Value)
             regString += Hex(curVal).PadLeft(4, "0")
         Next
 
-        If Not write_registers(gAddressingMode, Convert.ToInt32(nudRegMapping.Value), 101, regMappValueList.Count, regString, 8, 0) Then
+        If Not write_registers(gAddressingMode, Convert.ToInt32(nudRegMapping.Value), 101, regMapppingList.Count, regString, 8, 0) Then
             Exit Sub
         End If
 

@@ -1,0 +1,102 @@
+''' <summary>
+''' Register View: write registers, read them once or by polling, in the data types the code
+''' handles, against the radio stand-in.
+''' </summary>
+<Collection("Program")>
+Public Class RegisterViewTests
+    Private ReadOnly program As ProgramFixture
+    Private ReadOnly main As frmMain
+
+    Public Sub New(ByVal program As ProgramFixture)
+        Me.program = program
+        main = program.Main
+    End Sub
+
+    Private Sub Prepare(ByVal serial As Boolean)
+        RadioJobs.Prepare(program, serial, main.TabPage7)
+        program.OnUI(Sub()
+                         main.reg_view_addr.Value = 2
+                         main.int_dt_cb.Checked = True
+                         main.poll_one_time.Checked = True
+                         main.rr_start_reg.Value = 40
+                         main.rr_num_box.Value = 2
+                         main.wr_start_reg.Value = 40
+                         main.wr_num_box.Value = 2
+                     End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    Public Sub WriteThenReadOnceShowsTheValues(ByVal serial As Boolean)
+        Prepare(serial)
+        program.OnUI(Sub()
+                         main.wr_box_1.Value = 1234
+                         main.wr_box_2.Value = 65535
+                         main.wr_submit_button.PerformClick()
+                         main.reg_box_1.Text = ""
+                         main.rr_submit_button.PerformClick()
+                     End Sub)
+        Assert.Equal("1234", program.OnUI(Function() main.reg_box_1.Text))
+        Assert.Equal("65535", program.OnUI(Function() main.reg_box_2.Text))
+        Assert.Equal("", RadioJobs.ErrorShown(program))
+    End Sub
+
+    <Fact>
+    Public Sub HexAndFloatRowsAreWrittenAsWords()
+        Prepare(False)
+        program.OnUI(Sub()
+                         main.float_dt_cb.Checked = True
+                         main.wr_box_1.Value = -2.4D
+                         main.wr_box_2.Value = 12.6D
+                         main.wr_submit_button.PerformClick()
+                         main.hex_dt_cb.Checked = True
+                         main.rr_submit_button.PerformClick()
+                     End Sub)
+        Assert.Equal("FFFE", program.OnUI(Function() main.reg_box_1.Text))
+        Assert.Equal("000D", program.OnUI(Function() main.reg_box_2.Text))
+        program.OnUI(Sub()
+                         main.wr_box_1.Value = &HBEEF
+                         main.wr_submit_button.PerformClick()
+                         main.rr_submit_button.PerformClick()
+                     End Sub)
+        Assert.Equal("BEEF", program.OnUI(Function() main.reg_box_1.Text))
+    End Sub
+
+    <Fact>
+    Public Sub PollingReadsUntilStopped()
+        Prepare(False)
+        program.OnUI(Sub()
+                         main.wr_box_1.Value = 77
+                         main.wr_submit_button.PerformClick()
+                         main.reg_box_1.Text = ""
+                         main.poll_all.Checked = True
+                         main.poll_interval.Value = 1
+                     End Sub)
+        Dim polling As IAsyncResult = program.Begin(Sub() main.rr_start_button.PerformClick())
+        ProgramFixture.WaitUntil(Function() CStr(program.OnUI(Function() main.reg_box_1.Text)) = "77")
+        program.OnUI(Sub() main.reg_box_1.Text = "")
+        ProgramFixture.WaitUntil(Function() CStr(program.OnUI(Function() main.reg_box_1.Text)) = "77")
+        Assert.Equal("Stop", program.OnUI(Function() main.rr_start_button.Text))
+        program.OnUI(Sub() main.rr_start_button.PerformClick())
+        program.Finish(polling)
+        Assert.Equal("Start", program.OnUI(Function() main.rr_start_button.Text))
+    End Sub
+
+    <Fact>
+    Public Sub WrongAddressStopsPollingWithTheDevicesErrorAndStartPollsAgain()
+        Prepare(False)
+        program.OnUI(Sub()
+                         main.mTimeout_box.Value = 200
+                         main.reg_view_addr.Value = 99
+                         main.poll_all.Checked = True
+                         main.rr_start_button.PerformClick()
+                     End Sub)
+        Assert.Equal("ERROR: Modbus Device 99 is not responding.", RadioJobs.ErrorShown(program))
+        Assert.Equal("Start", program.OnUI(Function() main.rr_start_button.Text))
+        program.OnUI(Sub() main.reg_view_addr.Value = 2)
+        Dim polling As IAsyncResult = program.Begin(Sub() main.rr_start_button.PerformClick())
+        ProgramFixture.WaitUntil(Function() CStr(program.OnUI(Function() main.rr_start_button.Text)) = "Stop")
+        program.OnUI(Sub() main.rr_start_button.PerformClick())
+        program.Finish(polling)
+    End Sub
+End Class
