@@ -40,12 +40,16 @@ Public Class ProgramFixture
         uiThread.Start()
         FirstDialog = WaitForm(Of SelectComms)()
         Main = CType(OnUI(Function() Application.OpenForms.OfType(Of frmMain)().Single(), FirstDialog), frmMain)
+        ' The start's update check (Timer3, after the dialog) locks the controls while it runs; this
+        ' handler runs after the program's own.
+        Dim checkedForUpdates As Boolean = False
         OnUI(Sub()
+                 AddHandler Main.Timer3.Tick, Sub() checkedForUpdates = True
                  FirstDialog.modB_tcp_cb.Checked = True
                  FirstDialog.ip_addr_box.Text = "127.0.0.1"
                  FirstDialog.OK_Button.PerformClick()
              End Sub)
-        WaitUntil(Function() Not FirstDialog.Visible)
+        WaitUntil(Function() checkedForUpdates)
         StartedOnTcp = CBool(OnUI(Function() Main.modB_tcp_cb.Checked))
     End Sub
 

@@ -6,12 +6,17 @@ Imports System.IO
 ''' </summary>
 <Collection("Program")>
 Public Class ReprogramTests
+    Implements IDisposable
     Private ReadOnly program As ProgramFixture
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "reprogram-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New(ByVal program As ProgramFixture)
         Me.program = program
         Directory.CreateDirectory(folder)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(folder, True)
     End Sub
 
     ''' <summary>Clicks a button of Device Config > Reprogram Device, shown first as buttons act only when seen.</summary>
@@ -92,6 +97,76 @@ Public Class ReprogramTests
         Return r
     End Function
 
+    ''' <summary>Writes file to the radio with Write to Device, answering the warning; returns the message it shows, if any.</summary>
+    Private Function WriteToDevice(ByVal browse As Button, ByVal write As Button, ByVal file As String, ByVal checkVersion As Boolean) As String
+        program.OnUI(Sub() program.Main.check_version.Checked = checkVersion)
+        Choose(browse, file)
+        Dim r As IAsyncResult = Confirm(write)
+        Dim message As String = Nothing
+        ProgramFixture.WaitUntil(Function()
+                                     If Application.OpenForms.OfType(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm") Then message = program.WaitMessage()
+                                     Return r.IsCompleted OrElse message IsNot Nothing
+                                 End Function, 120)
+        Done(r)
+        Return message
+    End Function
+
+    ''' <summary>Reads the radio's memory into a new file with Read from Device, and returns the file's bytes.</summary>
+    Private Function ReadFromDevice(ByVal browse As Button, ByVal read As Button, ByVal name As String) As Byte()
+        Dim file As String = Path.Combine(folder, name)
+        Choose(browse, file)
+        Done(Confirm(read), 120)
+        Assert.True(CBool(program.OnUI(Function() program.Main.status_success_1.Visible)))
+        Return IO.File.ReadAllBytes(file)
+    End Function
+
+    Private Function Shown(ByVal box As TextBox) As String
+        Return CStr(program.OnUI(Function() box.Text))
+    End Function
+
+    <Fact>
+    Public Sub FirmwareWrittenToTheRadioReadsBackByteForByteAndShowsItsVersion()
+        program.UseTcp()
+        program.OnUI(Sub() program.Main.auto_boot_button.Checked = True)
+        Dim m As frmMain = program.Main
+        Dim file As String = WriteFile("firmware.hex", IntelHex(Image(&H1000, At(&H100, "V1.02 "), At(&H108, "123456"))))
+        Assert.Null(WriteToDevice(m.write_hex_browse, m.hex_write, file, False))
+        Assert.True(CBool(program.OnUI(Function() m.status_success_1.Visible)))
+        Assert.Equal(IO.File.ReadAllBytes(file), ReadFromDevice(m.read_hex_browse, m.hex_read, "firmware-read.hex"))
+        Done(Click(m.read_firm_dev))
+        Assert.Equal("123456 V1.02", Shown(m.read_firm_dev_box))
+    End Sub
+
+    <Fact>
+    Public Sub EepromWrittenToTheRadioOverSerialReadsBackByteForByteAndShowsItsVersion()
+        program.UseSerial()
+        program.OnUI(Sub() program.Main.manual_boot_button.Checked = True)
+        Dim m As frmMain = program.Main
+        Dim file As String = WriteFile("eeprom.eep", IntelHex(Image(&H400, At(&H2E2, "654321102"))))
+        Assert.Null(WriteToDevice(m.write_ee_browse, m.ee_write, file, False))
+        Assert.Equal(IO.File.ReadAllBytes(file), ReadFromDevice(m.read_ee_browse, m.ee_read, "eeprom-read.eep"))
+        Done(Click(m.read_ee_dev))
+        Assert.Equal("654321 V1.02", Shown(m.read_ee_dev_box))
+    End Sub
+
+    <Fact>
+    Public Sub CheckVersionRefusesAFileForAnotherPart()
+        program.UseTcp()
+        Dim m As frmMain = program.Main
+        Dim onRadio() As Byte = Image(&H1000, At(&H100, "V1.00 "), At(&H108, "123456"))
+        onRadio.CopyTo(program.Radio.Boot.Flash, 0)
+        Image(&H400, At(&H2E2, "654321100")).CopyTo(program.Radio.Boot.Eeprom, 0)
+        Dim other As String = WriteFile("other.hex", IntelHex(Image(&H1000, At(&H100, "V2.00 "), At(&H108, "999999"))))
+        Assert.Contains("do not match", WriteToDevice(m.write_hex_browse, m.hex_write, other, True))
+        Assert.Equal(onRadio, program.Radio.Boot.Flash.Take(&H1000).ToArray())
+        Dim otherEeprom As String = WriteFile("other.eep", IntelHex(Image(&H400, At(&H2E2, "999999200"))))
+        Assert.Contains("do not match", WriteToDevice(m.write_ee_browse, m.ee_write, otherEeprom, True))
+        ' The same part number in a newer version is written.
+        Dim newer() As Byte = Image(&H1000, At(&H100, "V1.01 "), At(&H108, "123456"))
+        Assert.Null(WriteToDevice(m.write_hex_browse, m.hex_write, WriteFile("newer.hex", IntelHex(newer)), True))
+        Assert.Equal(newer, program.Radio.Boot.Flash.Take(&H1000).ToArray())
+    End Sub
+
     <Fact>
     Public Sub MalformedFileGivesTheParseMessage()
         Dim good As String = IntelHex(Image(&H200))
@@ -100,6 +175,9 @@ Public Class ReprogramTests
         AnswerFileDialog(bad)
         Assert.Contains("problem attempting to open", program.WaitMessage())
         Done(r)
+        ' Write to Device parses the file after the radio's signature, and stops there.
+        program.UseTcp()
+        Assert.Contains("problem attempting to open", WriteToDevice(program.Main.write_hex_browse, program.Main.hex_write, bad, False))
     End Sub
 
     <Fact>
