@@ -584,10 +584,10 @@ Public Class Connection
                 Return False
             End If
 
-            ' A reply starting with F8 carries a four-character length after it, so its function
-            ' code starts at character 6. Otherwise a one-byte address puts the function code at
-            ' character 2.
-            If Buffer.Substring(0, 2) = "F8" Then
+            ' A reply starting with F8 carries a four-character length after it, and one starting
+            ' with FA (Device Address mode) a four-character address, so its function code starts at
+            ' character 6. Otherwise a one-byte address puts the function code at character 2.
+            If Buffer.Substring(0, 2) = "F8" Or Buffer.Substring(0, 2) = "FA" Then
                 start_ptr = 6
                 length = CUShort(Int("&H" & Buffer.Substring(2, 4)))
             Else

@@ -763,9 +763,9 @@ Public Class Dialog1
         set_success()
         ' The designer gives this button DialogResult Cancel. Setting OK here is what tells the
         ' caller the bits were confirmed.
-        DialogResult = Windows.Forms.DialogResult.OK
-        ' close_flag must be set before Close, or fClosing cancels the close.
+        ' close_flag must be set before DialogResult and Close, or fClosing cancels the close.
         close_flag = True
+        DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
