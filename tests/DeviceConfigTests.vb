@@ -71,11 +71,10 @@ Public Class DeviceConfigTests
     <Fact>
     Public Sub GetBuildsTheModelsPanelsAndFillsThemFromTheDevice()
         Radio(4).Write(1218, {321US})          ' Analog IN 1's threshold (Analog Input group 1211, offset 7)
-        Radio(4).SetText(4201, 9, "Slave Four")
         GetDevice(4)
         Assert.Equal("DigitalInput,AnalogInput,TempInput,CounterInput,DiscreteOutput,SwitchPowerOutput", program.OnUI(Function() String.Join(",", program.Main.ioTbl.Controls.Cast(Of Control).Select(Function(c) c.GetType().Name))))
         Assert.Equal("DefaultConditions,FlashPattern,DeviceName,BatteryRead,PushRegisters", program.OnUI(Function() String.Join(",", program.Main.devTbl.Controls.Cast(Of Control).Select(Function(c) c.GetType().Name))))
-        Assert.Equal("321,Slave Four", Values(Function() {Panel(Of AnalogInput)().threshold.Value, program.Main.DeviceName.Text.Trim()}))
+        Assert.Equal("321,Slave 4", Values(Function() {Panel(Of AnalogInput)().threshold.Value, program.Main.DeviceName.Text.Trim()}))
 
         GetDevice(3)
         Assert.Equal("MGageInput", program.OnUI(Function() String.Join(",", program.Main.ioTbl.Controls.Cast(Of Control).Select(Function(c) c.GetType().Name))))
@@ -236,11 +235,16 @@ Public Class DeviceConfigTests
                                                                              End Sub)
         Assert.Equal("True,2.5,True,False,True", Values(Function() {c.df_comms_to.Checked, c.df_to_count.Value, c.df_start_up.Checked, c.power_save.Checked, c.submit.Enabled}))
 
-        Dim n As DeviceName = SendAndGetAgain(Of DeviceName)(1, Sub(d)
-                                                                   d.dev_name_box.Text = "Config Test"
-                                                                   d.submit.PerformClick()
-                                                               End Sub)
-        Assert.Equal("Config Test,Config Test", Values(Function() {n.dev_name_box.Text.Trim(), program.Main.DeviceName.Text.Trim()}))
+        Dim name As UShort() = Radio(1).Read(4201, 9)
+        Try
+            Dim n As DeviceName = SendAndGetAgain(Of DeviceName)(1, Sub(d)
+                                                                       d.dev_name_box.Text = "Config Test"
+                                                                       d.submit.PerformClick()
+                                                                   End Sub)
+            Assert.Equal("Config Test,Config Test", Values(Function() {n.dev_name_box.Text.Trim(), program.Main.DeviceName.Text.Trim()}))
+        Finally
+            Radio(1).Write(4201, name)
+        End Try
 
         ' The 3.0 V hardware flag is sent as 0000 and read back as 3.0 V.
         Dim b As BatteryRead = SendAndGetAgain(Of BatteryRead)(1, Sub(d)
