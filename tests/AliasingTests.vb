@@ -4,6 +4,7 @@
 ''' </summary>
 <Collection("Program")>
 Public Class AliasingTests
+    Implements IDisposable
     Private ReadOnly program As ProgramFixture
     Private ReadOnly main As frmMain
 
@@ -12,6 +13,10 @@ Public Class AliasingTests
         main = program.Main
         RadioJobs.Prepare(program, False, main.TabPage1)
         program.OnUI(Sub() main.nudRegMapping.Value = 3)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RadioJobs.Restore(program)
     End Sub
 
     ''' <summary>Sets the 16 boxes named prefix1..prefix16 to first, first+1..., runs send, sets them to 1 and runs get; returns what get shows.</summary>
@@ -31,6 +36,7 @@ Public Class AliasingTests
     <Fact>
     Public Sub AliasMapSendThenGetReadsBack()
         Assert.Equal(Expected(1001), SendAndGet("nudRegMapVals_", 1001, main.btnSendRegMap, main.btnGetRegMap))
+        Assert.Equal(1000US, program.Radio.Network.Find(0, 3).Registers(601)) ' stored one less than shown
     End Sub
 
     <Fact>

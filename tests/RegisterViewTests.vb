@@ -4,12 +4,17 @@
 ''' </summary>
 <Collection("Program")>
 Public Class RegisterViewTests
+    Implements IDisposable
     Private ReadOnly program As ProgramFixture
     Private ReadOnly main As frmMain
 
     Public Sub New(ByVal program As ProgramFixture)
         Me.program = program
         main = program.Main
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RadioJobs.Restore(program)
     End Sub
 
     Private Sub Prepare(ByVal serial As Boolean)
@@ -27,6 +32,7 @@ Public Class RegisterViewTests
 
     <Theory>
     <InlineData(False)>
+    <InlineData(True)>
     Public Sub WriteThenReadOnceShowsTheValues(ByVal serial As Boolean)
         Prepare(serial)
         program.OnUI(Sub()

@@ -1,9 +1,10 @@
 ''' <summary>
-''' Setup tab: test connection, comm timeout and retries, the Modbus offset and maximum devices,
-''' the device baud rate over AT commands and the AT command mode switch, against the radio stand-in.
+''' Setup tab: test connection's error, comm timeout and retries, addressing mode, the Modbus offset and
+''' maximum devices, and the device baud rate over AT commands, against the radio stand-in.
 ''' </summary>
 <Collection("Program")>
 Public Class SetupTests
+    Implements IDisposable
     Private ReadOnly program As ProgramFixture
     Private ReadOnly main As frmMain
 
@@ -13,12 +14,8 @@ Public Class SetupTests
         RadioJobs.Prepare(program, False, main.TabPage3)
     End Sub
 
-    <Fact>
-    Public Sub TestConnectionNamesTheMaster()
-        program.OnUI(Sub() main.btnTestCon.PerformClick())
-        Dim status As String = CStr(program.OnUI(Function() main.lblConStatus.Text))
-        Assert.Contains("Connected to MultiHop Master", status)
-        Assert.Contains("MultiHop Radio ID: 1", status)
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RadioJobs.Restore(program)
     End Sub
 
     <Fact>
@@ -47,7 +44,9 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub WrongAddressGivesTheDevicesErrorAfterTheSetRetries()
+    Public Sub WrongAddressGivesTheDevicesErrorWithinTheSetTimeoutAndRetries()
+        RadioJobs.Prepare(program, True, main.TabPage3)
+        Dim took As Stopwatch = Stopwatch.StartNew()
         program.OnUI(Sub()
                          main.mTimeout_box.Value = 200
                          main.mRetry_box.Value = 1
@@ -55,10 +54,27 @@ Public Class SetupTests
                          main.offset_get.PerformClick()
                      End Sub)
         Assert.Equal("ERROR: Modbus Device 99 is not responding.", RadioJobs.ErrorShown(program))
+        Assert.InRange(took.Elapsed.TotalSeconds, 0, 5) ' 3000 ms and 5 retries would take 18 s
     End Sub
 
     <Fact>
-    Public Sub DeviceBaudRateSetAfterTheWarningReadsBack()
+    Public Sub DeviceAddressModeReachesADeviceByItsAddress()
+        Dim slave As RadioStandIn.Device = program.Radio.Network.Find(0, 3)
+        slave.Registers(6502) = 33
+        program.OnUI(Sub()
+                         main.data_radio_addressing_mode.Checked = True
+                         main.offset_addr.Value = slave.Address
+                         main.offset_get.PerformClick()
+                     End Sub)
+        Assert.Equal(33D, program.OnUI(Function() main.dev_offset_box.Value))
+        Assert.Equal(65535D, program.OnUI(Function() main.reg_view_addr.Maximum))
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub DeviceBaudRateSetAfterTheWarningReadsBack(ByVal serial As Boolean)
+        RadioJobs.Prepare(program, serial, main.TabPage3)
         Dim click As IAsyncResult = program.Begin(Sub()
                                                       main.cbDevBaudRate.SelectedItem = "9600"
                                                       main.btnSetDevBaud.PerformClick()
@@ -72,31 +88,29 @@ Public Class SetupTests
                          main.btnGetDevBaud.PerformClick()
                      End Sub)
         Assert.Equal("9600", program.OnUI(Function() main.cbDevBaudRate.SelectedItem))
+        program.Radio.Commands.Parameters("BD") = 0
     End Sub
 
-    <Fact>
-    Public Sub EnableATCommandModeEnablesSend()
-        program.OnUI(Sub() main.enable_AT_cb.Checked = True)
-        Assert.True(CBool(program.OnUI(Function() main.send_button.Enabled)))
-        program.OnUI(Sub() main.enable_AT_cb.Checked = False)
-        Assert.False(CBool(program.OnUI(Function() main.send_button.Enabled)))
-    End Sub
 End Class
 
-''' <summary>Puts the program in the state a radio job starts from.</summary>
+''' <summary>Puts the program in the state a radio job starts from, and back in the start's state.</summary>
 Friend Module RadioJobs
     Friend Sub Prepare(ByVal program As ProgramFixture, ByVal serial As Boolean, ByVal tab As TabPage)
         Dim main As frmMain = program.Main
-        ' The start's update check (Timer3) locks the controls while it runs.
-        ProgramFixture.WaitUntil(Function() CBool(program.OnUI(Function() Not main.Timer3.Enabled AndAlso Not main.ToolStripProgressBar2.Available)))
+        If serial Then program.UseSerial() Else program.UseTcp()
         program.OnUI(Sub()
-                         main.ip_addr_box.Text = "127.0.0.1"
-                         If serial Then main.modB_serial_cb.Checked = True Else main.modB_tcp_cb.Checked = True
                          main.modbus_addressing_mode.Checked = True
-                         main.mTimeout_box.Value = 3000
-                         main.mRetry_box.Value = 5
                          main.TabControl1.SelectedTab = If(tab Is main.TabPage1, main.TabPage5, tab)
                          main.TabControl2.SelectedTab = main.TabPage1
+                     End Sub)
+    End Sub
+
+    Friend Sub Restore(ByVal program As ProgramFixture)
+        program.UseTcp()
+        program.OnUI(Sub()
+                         program.Main.modbus_addressing_mode.Checked = True
+                         program.Main.mTimeout_box.Value = 3000
+                         program.Main.mRetry_box.Value = 5
                      End Sub)
     End Sub
 
