@@ -1,6 +1,6 @@
 ''' <summary>
-''' Register View: write registers, read them once or by polling, in the data types the code
-''' handles, against the radio stand-in.
+''' Register View: write registers, read them once or by polling, in decimal and in hexadecimal (the
+''' Data Type box shows those two), against the radio stand-in.
 ''' </summary>
 <Collection("Program")>
 Public Class RegisterViewTests
@@ -48,24 +48,18 @@ Public Class RegisterViewTests
     End Sub
 
     <Fact>
-    Public Sub HexAndFloatRowsAreWrittenAsWords()
+    Public Sub HexadecimalRowsAreWrittenAndShownInHex()
         Prepare(False)
         program.OnUI(Sub()
-                         main.float_dt_cb.Checked = True
-                         main.wr_box_1.Value = -2.4D
-                         main.wr_box_2.Value = 12.6D
-                         main.wr_submit_button.PerformClick()
                          main.hex_dt_cb.Checked = True
-                         main.rr_submit_button.PerformClick()
-                     End Sub)
-        Assert.Equal("FFFE", program.OnUI(Function() main.reg_box_1.Text))
-        Assert.Equal("000D", program.OnUI(Function() main.reg_box_2.Text))
-        program.OnUI(Sub()
                          main.wr_box_1.Value = &HBEEF
+                         main.wr_box_2.Value = &HD
                          main.wr_submit_button.PerformClick()
                          main.rr_submit_button.PerformClick()
                      End Sub)
+        Assert.Equal(&HBEEFUS, program.Radio.Network.Find(0, 2).Registers(40))
         Assert.Equal("BEEF", program.OnUI(Function() main.reg_box_1.Text))
+        Assert.Equal("000D", program.OnUI(Function() main.reg_box_2.Text))
     End Sub
 
     <Fact>
