@@ -31,6 +31,9 @@ Public Class Device
         Select Case pdu(0)
             Case &H3 : Return ReadHoldingRegisters(pdu)
             Case &H10 : Return WriteMultipleRegisters(pdu)
+            Case &H66 : Return WriteMasterMap(pdu)
+            Case &H67 : Return ReadMasterMap(pdu)
+            Case &H68 : Return MasterModeTimeDelay(pdu)
         End Select
         Return Nothing
     End Function
@@ -57,6 +60,37 @@ Public Class Device
         If count < 1 OrElse pdu(5) <> count * 2 OrElse pdu.Length <> 6 + count * 2 OrElse start + count - 1 > 65536 Then Return Nothing
         Write(start, Enumerable.Range(0, count).Select(Function(i) CUShort(pdu(6 + 2 * i) * 256 + pdu(7 + 2 * i))))
         Return pdu.Take(5).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The remote-I/O master map (the Master Mode tab) by map number: the seven words of a 66 write, map
+    ''' number, local register, remote register, slave ID, poll code, threshold and hysteresis.
+    ''' </summary>
+    Public ReadOnly MasterMap As New Dictionary(Of Integer, UShort())
+
+    ''' <summary>The master timeout of the last 68 command: 0 is Modbus slave mode, any other master mode.</summary>
+    Public MasterTimeout As Integer
+
+    ' 66 seven words -> 66 map
+    Private Function WriteMasterMap(ByVal pdu() As Byte) As Byte()
+        If pdu.Length <> 15 Then Return Nothing
+        MasterMap(pdu(1) * 256 + pdu(2)) = Enumerable.Range(0, 7).Select(Function(i) CUShort(pdu(1 + 2 * i) * 256 + pdu(2 + 2 * i))).ToArray()
+        Return pdu.Take(3).ToArray()
+    End Function
+
+    ' 67 map -> 67 seven words (a map never written reads as its number and zeros)
+    Private Function ReadMasterMap(ByVal pdu() As Byte) As Byte()
+        If pdu.Length <> 3 Then Return Nothing
+        Dim words() As UShort = Nothing
+        If Not MasterMap.TryGetValue(pdu(1) * 256 + pdu(2), words) Then words = {CUShort(pdu(1) * 256 + pdu(2)), 0US, 0US, 0US, 0US, 0US, 0US}
+        Return {pdu(0)}.Concat(words.SelectMany(Function(w) {CByte(w >> 8), CByte(w And &HFF)})).ToArray()
+    End Function
+
+    ' 68 timeout(2) -> 68
+    Private Function MasterModeTimeDelay(ByVal pdu() As Byte) As Byte()
+        If pdu.Length <> 3 Then Return Nothing
+        MasterTimeout = pdu(1) * 256 + pdu(2)
+        Return {pdu(0)}
     End Function
 
     Public Function Read(ByVal register As Integer, ByVal count As Integer) As UShort()
