@@ -455,7 +455,7 @@ Partial Public Class frmMain
                 MsgBox("You must first enter a filename.")
             End If
         Catch ex As Exception
-            Return True
+            Return False
         End Try
         Return True
     End Function
@@ -468,6 +468,70 @@ Partial Public Class frmMain
             lConfigFilename = file_dialog.FileName
             lConfigFilename_box.Text = lConfigFilename
         End If
+    End Sub
+
+    Private Sub ConfigLoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigLoadButton.Click
+        Dim xmlDocument As New Xml.XmlDocument
+        Dim lVal As Double = 0
+        Dim lGroups() As CheckBox = {io_param_cb, device_param_cb, radio_param_cb, network_param_cb, app_param_cb}
+        Dim lGroupNames() As String = {"io_parameters", "device_parameters", "radio_parameters", "network_parameters", "application_parameters"}
+
+        If lConfigFilename = "" Then
+            MsgBox("You must provide a filename before loading.")
+            Exit Sub
+        End If
+
+        ToolStripProgressBar2.Value = ToolStripProgressBar2.Minimum
+        lVal = ToolStripProgressBar2.Maximum / lGroups.Length
+
+        Call set_sending(0)
+
+        Try
+            xmlDocument.Load(lConfigFilename)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Call set_error("")
+            Exit Sub
+        End Try
+
+        'write each checked group to every shown device address
+        For iGroup = 0 To lGroups.Length - 1
+            If lGroups(iGroup).Checked = True Then
+                If send_config_params(xmlDocument("device"), lGroupNames(iGroup)) = False Then
+                    ' A device that does not answer has already been named by write_registers.
+                    If status_error_1.Visible = False Then
+                        Call set_error("")
+                    End If
+                    Exit Sub
+                End If
+            End If
+            step_tBar(lVal)
+        Next
+
+        Call set_success()
+    End Sub
+
+    '********************************************************************************************************************************
+    '* subroutine description: show the next hidden device address box, or hide the last shown one (box 1 stays)
+    '********************************************************************************************************************************
+
+    Private Sub add_dev_label_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles add_dev_label.LinkClicked
+        ' gDevAddrListIndex counts the address boxes shown, so it is also the index of the next one.
+        If gDevAddrListIndex < config_dev_addr_list.Count Then
+            config_dev_addr_list(gDevAddrListIndex).Visible = True
+            gDevAddrListIndex = gDevAddrListIndex + 1
+        End If
+        dev_addr_panel_2.Visible = gDevAddrListIndex > 8
+        dev_addr_panel_3.Visible = gDevAddrListIndex > 16
+    End Sub
+
+    Private Sub rem_dev_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles rem_dev.LinkClicked
+        If gDevAddrListIndex > 1 Then
+            gDevAddrListIndex = gDevAddrListIndex - 1
+            config_dev_addr_list(gDevAddrListIndex).Visible = False
+        End If
+        dev_addr_panel_2.Visible = gDevAddrListIndex > 8
+        dev_addr_panel_3.Visible = gDevAddrListIndex > 16
     End Sub
 
     '********************************************************************************************************************************
@@ -540,9 +604,9 @@ Partial Public Class frmMain
                     ' Only address controls that are currently shown are write targets. Hidden
                     ' entries in the list are skipped.
                     If config_dev_addr_list(idevAddr).Visible = True Then
-                        ' The device address is passed twice: once as the target and again as
-                        ' the last argument.
-                        If write_registers(gAddressingMode, config_dev_addr_list(idevAddr).Value, tempArray(ibyte)(0), tempArray(ibyte)(1), tempArray(ibyte)(2), 2, config_dev_addr_list(idevAddr).Value) = False Then
+                        ' The last argument is the box's index, which return_error uses to name
+                        ' the device that did not answer.
+                        If write_registers(gAddressingMode, config_dev_addr_list(idevAddr).Value, tempArray(ibyte)(0), tempArray(ibyte)(1), tempArray(ibyte)(2), 2, idevAddr) = False Then
                             Return False
                         End If
                     End If

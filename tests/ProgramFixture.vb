@@ -59,7 +59,8 @@ Public Class ProgramFixture
     ''' <summary>Waits for a message box and returns its text.</summary>
     Public Function WaitMessage(Optional ByVal seconds As Integer = 30) As String
         Dim box As Form = WaitForm(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm", seconds)
-        Dim text As String = String.Join(" ", box.Controls.OfType(Of Control)().Select(Function(c) c.Text))
+        ' Mono's message box draws its text itself; it holds it in msgbox_text.
+        Dim text As String = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
         OnUI(Sub() box.Close())
         Return text
     End Function
