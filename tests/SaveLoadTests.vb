@@ -48,47 +48,51 @@ Public Class SaveLoadTests
     <Fact>
     Public Sub LoadOntoTwoDevicesMakesBothReadBackTheSavedConfiguration()
         Dim source As String = Save(1, "source.xml")
-        Dim first = Registers(source, "device_parameters").First()
-        ' Both targets start out different from the saved radio.
-        For Each target In {3, 4}
-            MarkRegister(target, first.Key, first.Value)
-        Next
+        Dim name = Registers(source, "device_parameters").First()
+        Dim before() As String = {Save(3, "before3.xml"), Save(4, "before4.xml")}
+        Try
+            ' Both targets start out different from the saved radio.
+            MarkRegister(3, name.Key, name.Value)
+            MarkRegister(4, name.Key, name.Value)
+            Load(source, 3, 4)
+            Assert.True(CBool(program.OnUI(Function() main.status_success_1.Visible)))
 
-        ChooseFile(main.lConfigBrowse, source)
-        program.OnUI(Sub()
-                         ClickLink(main.add_dev_label)
-                         main.lConfig_dev_addr_1.Value = 3
-                         main.lConfig_dev_addr_2.Value = 4
-                         main.ConfigLoadButton.PerformClick()
-                     End Sub)
-        Assert.True(CBool(program.OnUI(Function() main.status_success_1.Visible)))
-
-        For Each target In {3, 4}
-            Dim readBack As String = Save(target, "target" & target & ".xml")
-            For Each group In GroupNames
-                Assert.Equal(Registers(source, group), Registers(readBack, group))
+            For Each target In {3, 4}
+                Dim readBack As String = Save(target, "target" & target & ".xml")
+                For Each group In GroupNames
+                    Dim saved = Registers(source, group)
+                    Dim back = Registers(readBack, group)
+                    ' Radio 3 is another model: its I/O groups overlap radio 1's only in part.
+                    Dim common = back.Keys.Where(AddressOf saved.ContainsKey).ToList()
+                    Assert.NotEmpty(common)
+                    Assert.Equal(common.Select(Function(k) saved(k)), common.Select(Function(k) back(k)))
+                Next
             Next
-        Next
+        Finally
+            Load(before(0), 3)
+            Load(before(1), 4)
+        End Try
     End Sub
 
     <Fact>
     Public Sub LoadWritesOnlyTheCheckedGroups()
         Dim source As String = Save(1, "groups.xml")
+        Dim before As String = Save(4, "before.xml")
         Dim io = Registers(source, "io_parameters").First()
         Dim dev = Registers(source, "device_parameters").First()
-        Dim ioMark As String = MarkRegister(4, io.Key, io.Value)
-        MarkRegister(4, dev.Key, dev.Value)
+        Try
+            Dim ioMark As String = MarkRegister(4, io.Key, io.Value)
+            MarkRegister(4, dev.Key, dev.Value)
+            program.OnUI(Sub() main.io_param_cb.Checked = False)
+            Load(source, 4)
 
-        ChooseFile(main.lConfigBrowse, source)
-        program.OnUI(Sub()
-                         main.io_param_cb.Checked = False
-                         main.lConfig_dev_addr_1.Value = 4
-                         main.ConfigLoadButton.PerformClick()
-                     End Sub)
-
-        Dim readBack As String = Save(4, "groups4.xml")
-        Assert.Equal(ioMark, Registers(readBack, "io_parameters")(io.Key))
-        Assert.Equal(dev.Value, Registers(readBack, "device_parameters")(dev.Key))
+            Dim readBack As String = Save(4, "groups4.xml")
+            Assert.Equal(ioMark, Registers(readBack, "io_parameters")(io.Key))
+            Assert.Equal(dev.Value, Registers(readBack, "device_parameters")(dev.Key))
+        Finally
+            program.OnUI(Sub() main.io_param_cb.Checked = True)
+            Load(before, 4)
+        End Try
     End Sub
 
     <Fact>
@@ -133,6 +137,21 @@ Public Class SaveLoadTests
         Assert.True(CBool(program.OnUI(Function() main.status_success_1.Visible)))
         Return file
     End Function
+
+    ''' <summary>Loads a file through Browse and "Load to Device(s)" onto the given radios.</summary>
+    Private Sub Load(ByVal file As String, ByVal ParamArray radioIds() As Integer)
+        ChooseFile(main.lConfigBrowse, file)
+        program.OnUI(Sub()
+                         For i = 1 To 24
+                             ClickLink(main.rem_dev)
+                         Next
+                         For i = 0 To radioIds.Length - 1
+                             If i > 0 Then ClickLink(main.add_dev_label)
+                             CType(CallByName(main, "lConfig_dev_addr_" & (i + 1), CallType.Get), NumericUpDown).Value = radioIds(i)
+                         Next
+                         main.ConfigLoadButton.PerformClick()
+                     End Sub)
+    End Sub
 
     ''' <summary>Writes a value other than the saved one to a register of a radio; returns it.</summary>
     Private Function MarkRegister(ByVal radioId As Integer, ByVal register As Integer, ByVal saved As String) As String
