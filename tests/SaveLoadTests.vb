@@ -18,13 +18,10 @@ Public Class SaveLoadTests
         Me.program = program
         main = program.Main
         Directory.CreateDirectory(folder)
-        ' TCP to the stand-in, radio ID addressing, the Save/Load tab shown, one address box, all groups.
+        ' TCP to the stand-in, radio ID addressing, one address box, all groups.
+        program.UseTcp()
         program.OnUI(Sub()
-                         main.modB_tcp_cb.Checked = True
-                         main.ip_addr_box.Text = "127.0.0.1"
                          main.modbus_addressing_mode.Checked = True
-                         main.TabControl1.SelectedTab = main.TabPage5
-                         main.TabControl2.SelectedTab = main.TabPage10
                          For i = 1 To 24
                              ClickLink(main.rem_dev)
                          Next
@@ -35,25 +32,29 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesThePartNumberAndEveryGroupReadFromTheDevice()
-        Dim file As String = Save(1, "radio1.xml")
+    Public Sub SaveWritesThePartNumberAndEveryGroupAsTheDeviceHoldsThem()
+        Dim slave As RadioStandIn.Device = program.Radio.Network.Find(0, 3)
+        Dim file As String = Save(3, "radio3.xml")
         Dim doc As New XmlDocument
         doc.Load(file)
-        Assert.Equal("150101", doc("device")("part_number").InnerText)
+        Assert.Equal("150103", doc("device")("part_number").InnerText)
         For Each group In GroupNames
-            Assert.NotEmpty(Registers(file, group))
+            Dim saved = Registers(file, group)
+            Assert.NotEmpty(saved)
+            Assert.Equal(saved.Keys.Select(Function(k) slave.Registers(k).ToString("X4")), saved.Values)
         Next
     End Sub
 
     <Fact>
     Public Sub LoadOntoTwoDevicesMakesBothReadBackTheSavedConfiguration()
-        Dim source As String = Save(1, "source.xml")
-        Dim name = Registers(source, "device_parameters").First()
-        Dim before() As String = {Save(3, "before3.xml"), Save(4, "before4.xml")}
+        Dim snapshots = Snapshot(1, 3, 4)
         Try
-            ' Both targets start out different from the saved radio.
-            MarkRegister(3, name.Key, name.Value)
-            MarkRegister(4, name.Key, name.Value)
+            ' One register of each group, held by all three models, differs on the saved radio.
+            Dim master As RadioStandIn.Device = program.Radio.Network.Find(0, 1)
+            For Each register In {1001, 6831, 6201, 6601, 5001}
+                master.Registers(register) = CUShort(&HA500 + register Mod 256)
+            Next
+            Dim source As String = Save(1, "source.xml")
             Load(source, 3, 4)
             Assert.True(CBool(program.OnUI(Function() main.status_success_1.Visible)))
 
@@ -69,29 +70,39 @@ Public Class SaveLoadTests
                 Next
             Next
         Finally
-            Load(before(0), 3)
-            Load(before(1), 4)
+            Restore(snapshots)
         End Try
     End Sub
 
     <Fact>
     Public Sub LoadWritesOnlyTheCheckedGroups()
-        Dim source As String = Save(1, "groups.xml")
-        Dim before As String = Save(4, "before.xml")
-        Dim io = Registers(source, "io_parameters").First()
-        Dim dev = Registers(source, "device_parameters").First()
+        Dim snapshots = Snapshot(1, 4)
         Try
-            Dim ioMark As String = MarkRegister(4, io.Key, io.Value)
-            MarkRegister(4, dev.Key, dev.Value)
+            Dim master As RadioStandIn.Device = program.Radio.Network.Find(0, 1)
+            master.Registers(1001) = &H11     ' an I/O register
+            master.Registers(6201) = &H22     ' a radio parameter
+            Dim source As String = Save(1, "groups.xml")
             program.OnUI(Sub() main.io_param_cb.Checked = False)
             Load(source, 4)
 
-            Dim readBack As String = Save(4, "groups4.xml")
-            Assert.Equal(ioMark, Registers(readBack, "io_parameters")(io.Key))
-            Assert.Equal(dev.Value, Registers(readBack, "device_parameters")(dev.Key))
+            Dim slave As RadioStandIn.Device = program.Radio.Network.Find(0, 4)
+            Assert.Equal(snapshots(4)(1001), slave.Registers(1001))
+            Assert.Equal(&H22US, slave.Registers(6201))
         Finally
-            program.OnUI(Sub() main.io_param_cb.Checked = True)
-            Load(before, 4)
+            Restore(snapshots)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoadErrorNamesTheDeviceThatDidNotAnswer()
+        Dim source As String = Save(4, "unanswered.xml")
+        program.UseSerial()
+        Try
+            ' No radio has ID 9; over the serial line the error names the box's address.
+            Load(source, 9)
+            Assert.Equal("ERROR: Modbus Slave 9 is not responding.", program.OnUI(Function() main.status_error_1.Text))
+        Finally
+            program.UseTcp()
         End Try
     End Sub
 
@@ -114,6 +125,8 @@ Public Class SaveLoadTests
     <Fact>
     Public Sub AddAndRemoveShowTheNextAddressBoxAndHideTheLastButKeepTheFirst()
         program.OnUI(Sub()
+                         main.TabControl1.SelectedTab = main.TabPage5
+                         main.TabControl2.SelectedTab = main.TabPage10
                          Assert.True(main.lConfig_dev_addr_1.Visible)
                          Assert.False(main.lConfig_dev_addr_2.Visible)
                          For i = 1 To 8
@@ -147,21 +160,29 @@ Public Class SaveLoadTests
                          Next
                          For i = 0 To radioIds.Length - 1
                              If i > 0 Then ClickLink(main.add_dev_label)
-                             CType(CallByName(main, "lConfig_dev_addr_" & (i + 1), CallType.Get), NumericUpDown).Value = radioIds(i)
+                             CType(main.Controls.Find("lConfig_dev_addr_" & (i + 1), True)(0), NumericUpDown).Value = radioIds(i)
                          Next
                          main.ConfigLoadButton.PerformClick()
                      End Sub)
     End Sub
 
-    ''' <summary>Writes a value other than the saved one to a register of a radio; returns it.</summary>
-    Private Function MarkRegister(ByVal radioId As Integer, ByVal register As Integer, ByVal saved As String) As String
-        Dim mark As String = If(saved = "00A5", "005A", "00A5")
-        Assert.True(CBool(program.OnUI(Function() main.write_registers(0, radioId, register, 1, mark, 0))))
-        Return mark
+    ''' <summary>Copies of the radios' register memories, to put back after a test that loads onto them.</summary>
+    Private Function Snapshot(ByVal ParamArray radioIds() As Integer) As Dictionary(Of Integer, UShort())
+        Return radioIds.ToDictionary(Function(id) id, Function(id) CType(program.Radio.Network.Find(0, id).Registers.Clone(), UShort()))
     End Function
+
+    Private Sub Restore(ByVal snapshots As Dictionary(Of Integer, UShort()))
+        For Each s In snapshots
+            Array.Copy(s.Value, program.Radio.Network.Find(0, s.Key).Registers, s.Value.Length)
+        Next
+    End Sub
 
     ''' <summary>Answers the file dialog that a Browse button opens with the given file.</summary>
     Private Sub ChooseFile(ByVal browse As Button, ByVal file As String)
+        program.OnUI(Sub()
+                         main.TabControl1.SelectedTab = main.TabPage5
+                         main.TabControl2.SelectedTab = main.TabPage10
+                     End Sub)
         Dim r = program.Begin(Sub() browse.PerformClick())
         Dim dialogForm As Form = program.WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
         program.OnUI(Sub()
