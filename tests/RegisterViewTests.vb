@@ -77,9 +77,7 @@ Public Class RegisterViewTests
         program.OnUI(Sub() main.reg_box_1.Text = "")
         ProgramFixture.WaitUntil(Function() CStr(program.OnUI(Function() main.reg_box_1.Text)) = "77")
         Assert.Equal("Stop", program.OnUI(Function() main.rr_start_button.Text))
-        program.OnUI(Sub() main.rr_start_button.PerformClick())
-        program.Finish(polling)
-        Assert.Equal("Start", program.OnUI(Function() main.rr_start_button.Text))
+        StopPolling(polling)
     End Sub
 
     <Fact>
@@ -96,7 +94,15 @@ Public Class RegisterViewTests
         program.OnUI(Sub() main.reg_view_addr.Value = 2)
         Dim polling As IAsyncResult = program.Begin(Sub() main.rr_start_button.PerformClick())
         ProgramFixture.WaitUntil(Function() CStr(program.OnUI(Function() main.rr_start_button.Text)) = "Stop")
-        program.OnUI(Sub() main.rr_start_button.PerformClick())
+        StopPolling(polling)
+    End Sub
+
+    ''' <summary>Clicks Stop; a click that lands while a read has the tab disabled is ignored, so it clicks again.</summary>
+    Private Sub StopPolling(ByVal polling As IAsyncResult)
+        ProgramFixture.WaitUntil(Function() CBool(program.OnUI(Function()
+                                                                   If main.rr_start_button.Text = "Stop" Then main.rr_start_button.PerformClick()
+                                                                   Return main.rr_start_button.Text = "Start"
+                                                               End Function)))
         program.Finish(polling)
     End Sub
 End Class
