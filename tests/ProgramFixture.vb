@@ -45,7 +45,8 @@ Public Class ProgramFixture
                  FirstDialog.ip_addr_box.Text = "127.0.0.1"
                  FirstDialog.OK_Button.PerformClick()
              End Sub)
-        WaitUntil(Function() Not FirstDialog.Visible)
+        ' The start applies the answer once the dialog's ShowDialog has returned; TCP shows the IP below.
+        WaitUntil(Function() CStr(OnUI(Function() Main.status_com_1.Text)) = "127.0.0.1")
         StartedOnTcp = CBool(OnUI(Function() Main.modB_tcp_cb.Checked))
     End Sub
 

@@ -6,8 +6,6 @@ Public Class Network
     ''' <summary>The devices, the local master first.</summary>
     Public ReadOnly Devices As New List(Of Device)
 
-    ' Device addresses keep their high byte off 03 and 10: Connection takes an FA reply's third byte for the
-    ' function code, so such an address would fail its reads and writes.
     Public Sub New()
         '                radio ID, device address, part number, name,        master, repeater
         Devices.Add(Make(1, 2001, 150101, "Master 1", True, False))
