@@ -33,6 +33,6 @@ Public Class RadioTests
                                                      program.Main.btnTestCon.PerformClick()
                                                      Return program.Main.lblConStatus.Text
                                                  End Function))
-        Assert.Equal("Connected to MultiHop Master" & vbLf & "MultiHop Radio ID: 1" & vbLf & "Device Address: 2001" & vbLf, status)
+        Assert.Equal("Connected to MultiHop Master" & vbLf & "MultiHop Radio ID: 1" & vbLf & "Device Address: 1001" & vbLf, status)
     End Sub
 End Class

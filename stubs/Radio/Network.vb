@@ -8,10 +8,10 @@ Public Class Network
 
     Public Sub New()
         '                radio ID, device address, part number, name,        master, repeater
-        Devices.Add(Make(1, 2001, 150101, "Master 1", True, False))
-        Devices.Add(Make(2, 2002, 150102, "Repeater 2", False, True))
-        Devices.Add(Make(3, 2003, 150103, "Slave 3", False, False)) ' behind the repeater
-        Devices.Add(Make(4, 2004, 150101, "Slave 4", False, False)) ' directly under the master
+        Devices.Add(Make(1, 1001, 150101, "Master 1", True, False))
+        Devices.Add(Make(2, 1002, 150102, "Repeater 2", False, True))
+        Devices.Add(Make(3, 1003, 150103, "Slave 3", False, False)) ' behind the repeater
+        Devices.Add(Make(4, 1004, 150101, "Slave 4", False, False)) ' directly under the master
     End Sub
 
     Private Shared Function Make(ByVal radioId As Integer, ByVal address As Integer, ByVal partNumber As Integer, ByVal name As String, ByVal master As Boolean, ByVal repeater As Boolean) As Device
