@@ -1,6 +1,5 @@
 Imports System.Globalization
 Imports System.IO
-Imports System.Reflection
 Imports System.Xml
 
 ''' <summary>
@@ -63,11 +62,6 @@ Public Class DeviceConfigTests
         Return String.Join(",", got.Select(Function(v) If(TypeOf v Is Boolean Or TypeOf v Is String, v.ToString(), CDbl(v).ToString("0.##", CultureInfo.InvariantCulture))))
     End Function
 
-    ''' <summary>A user's click on a link label.</summary>
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
     <Fact>
     Public Sub GetBuildsTheModelsPanelsAndFillsThemFromTheDevice()
         Radio(4).Write(1218, {321US})          ' Analog IN 1's threshold (Analog Input group 1211, offset 7)
@@ -83,7 +77,7 @@ Public Class DeviceConfigTests
 
     ''' <summary>The panel's "Ext. Input Read Settings" link: Dialog1 with input 3 checked, OK.</summary>
     Private Sub SetExtendedInput3(ByVal d As DigitalInput)
-        Dim r As IAsyncResult = program.Begin(Sub() ClickLink(d.LinkLabel1))
+        Dim r As IAsyncResult = program.Begin(Sub() ProgramFixture.ClickLink(d.LinkLabel1))
         Dim dialog As Dialog1 = program.WaitForm(Of Dialog1)()
         program.OnUI(Sub()
                          dialog.c3.Checked = True
@@ -172,7 +166,7 @@ Public Class DeviceConfigTests
                                                                d.submit.PerformClick()
                                                            End Sub, Sub(d)
                                                                         program.OnUI(Sub() d.sdi_address_box.Value = 5)
-                                                                        Dim r As IAsyncResult = program.Begin(Sub() ClickLink(d.sdi_edit))
+                                                                        Dim r As IAsyncResult = program.Begin(Sub() ProgramFixture.ClickLink(d.sdi_edit))
                                                                         Dim dialog As otherSDI = program.WaitForm(Of otherSDI)()
                                                                         program.OnUI(Sub()
                                                                                          dialog.r_9_enable_box.Checked = True
@@ -362,11 +356,11 @@ Public Class DeviceConfigTests
     Public Sub ExpandAllAndCollapseAllSetEveryPanel()
         GetDevice(4)
         For Each links In {Tuple.Create(program.Main.LinkLabel2, program.Main.LinkLabel4, program.Main.ioTbl), Tuple.Create(program.Main.LinkLabel5, program.Main.LinkLabel3, program.Main.devTbl)}
-            program.OnUI(Sub() ClickLink(links.Item1))
-            program.OnUI(Sub() ClickLink(links.Item1))
+            program.OnUI(Sub() ProgramFixture.ClickLink(links.Item1))
+            program.OnUI(Sub() ProgramFixture.ClickLink(links.Item1))
             Assert.Equal("big", Sizes(links.Item3))
-            program.OnUI(Sub() ClickLink(links.Item2))
-            program.OnUI(Sub() ClickLink(links.Item2))
+            program.OnUI(Sub() ProgramFixture.ClickLink(links.Item2))
+            program.OnUI(Sub() ProgramFixture.ClickLink(links.Item2))
             Assert.Equal("small", Sizes(links.Item3))
         Next
     End Sub

@@ -93,7 +93,7 @@ Public Class NetworkViewTests
         Dim file As String = Path.Combine(Path.GetTempPath(), "network-" & Guid.NewGuid().ToString("N") & ".txt")
         GetNetwork(True, True)
         Dim r As IAsyncResult = program.Begin(Sub() main.btnSaveNetwork.PerformClick())
-        AnswerFileDialog(file)
+        program.AnswerFileDialog(file)
         program.Finish(r)
         Try
             Dim lines() As String = IO.File.ReadAllLines(file)
@@ -141,23 +141,5 @@ Public Class NetworkViewTests
         Next
         Return text
     End Function
-
-    ''' <summary>Fills in the save dialog that the running action shows, and accepts it.</summary>
-    Private Sub AnswerFileDialog(ByVal file As String)
-        Dim dialog As Form = program.WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
-        program.OnUI(Sub()
-                         Dim all As New List(Of Control)
-                         Dim add As Action(Of Control) = Nothing
-                         add = Sub(c)
-                                   all.Add(c)
-                                   For Each child As Control In c.Controls
-                                       add(child)
-                                   Next
-                               End Sub
-                         add(dialog)
-                         all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                         all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-                     End Sub)
-    End Sub
 
 End Class

@@ -101,6 +101,29 @@ Public Class ProgramFixture
         Return found
     End Function
 
+    ''' <summary>Fills in the open or save dialog that the running action shows, and accepts it.</summary>
+    Public Sub AnswerFileDialog(ByVal file As String)
+        Dim dialog As Form = WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
+        OnUI(Sub()
+                 Dim all As New List(Of Control)
+                 Dim add As Action(Of Control) = Nothing
+                 add = Sub(c)
+                           all.Add(c)
+                           For Each child As Control In c.Controls
+                               add(child)
+                           Next
+                       End Sub
+                 add(dialog)
+                 all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                 all.OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+             End Sub)
+    End Sub
+
+    ''' <summary>A user's click on a link label (LinkLabel has no PerformClick).</summary>
+    Public Shared Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
     ''' <summary>Waits for a message box and returns its text.</summary>
     Public Function WaitMessage(Optional ByVal seconds As Integer = 30) As String
         Dim box As Form = WaitForm(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm", seconds)

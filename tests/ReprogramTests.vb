@@ -58,28 +58,10 @@ Public Class ReprogramTests
         Return file
     End Function
 
-    ''' <summary>Fills in the open or save dialog that the running action shows, and accepts it.</summary>
-    Private Sub AnswerFileDialog(ByVal file As String)
-        Dim dialog As Form = program.WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
-        program.OnUI(Sub()
-                         Dim all As New List(Of Control)
-                         Dim add As Action(Of Control) = Nothing
-                         add = Sub(c)
-                                   all.Add(c)
-                                   For Each child As Control In c.Controls
-                                       add(child)
-                                   Next
-                               End Sub
-                         add(dialog)
-                         all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                         all.OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
-                     End Sub)
-    End Sub
-
     ''' <summary>Clicks a button whose handler opens a file dialog, and chooses file there.</summary>
     Private Sub Choose(ByVal button As Button, ByVal file As String)
         Dim r As IAsyncResult = Click(button)
-        AnswerFileDialog(file)
+        program.AnswerFileDialog(file)
         Done(r)
     End Sub
 
@@ -172,7 +154,7 @@ Public Class ReprogramTests
         Dim good As String = IntelHex(Image(&H200))
         Dim bad As String = WriteFile("bad.hex", good.Replace(":00000001FF", ":0000000100"))
         Dim r As IAsyncResult = Click(program.Main.read_firm_file)
-        AnswerFileDialog(bad)
+        program.AnswerFileDialog(bad)
         Assert.Contains("problem attempting to open", program.WaitMessage())
         Done(r)
         ' Write to Device parses the file after the radio's signature, and stops there.

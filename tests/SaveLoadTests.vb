@@ -23,7 +23,7 @@ Public Class SaveLoadTests
         program.OnUI(Sub()
                          main.modbus_addressing_mode.Checked = True
                          For i = 1 To 24
-                             ClickLink(main.rem_dev)
+                             ProgramFixture.ClickLink(main.rem_dev)
                          Next
                          For Each box In {main.io_param_cb, main.device_param_cb, main.radio_param_cb, main.network_param_cb, main.app_param_cb}
                              box.Checked = True
@@ -130,12 +130,12 @@ Public Class SaveLoadTests
                          Assert.True(main.lConfig_dev_addr_1.Visible)
                          Assert.False(main.lConfig_dev_addr_2.Visible)
                          For i = 1 To 8
-                             ClickLink(main.add_dev_label)
+                             ProgramFixture.ClickLink(main.add_dev_label)
                          Next
                          ' The ninth box sits in the second row, which is shown with it.
                          Assert.True(main.lConfig_dev_addr_9.Visible)
                          Assert.False(main.lConfig_dev_addr_10.Visible)
-                         ClickLink(main.rem_dev)
+                         ProgramFixture.ClickLink(main.rem_dev)
                          Assert.False(main.lConfig_dev_addr_9.Visible)
                          Assert.True(main.lConfig_dev_addr_8.Visible)
                      End Sub)
@@ -156,10 +156,10 @@ Public Class SaveLoadTests
         ChooseFile(main.lConfigBrowse, file)
         program.OnUI(Sub()
                          For i = 1 To 24
-                             ClickLink(main.rem_dev)
+                             ProgramFixture.ClickLink(main.rem_dev)
                          Next
                          For i = 0 To radioIds.Length - 1
-                             If i > 0 Then ClickLink(main.add_dev_label)
+                             If i > 0 Then ProgramFixture.ClickLink(main.add_dev_label)
                              CType(main.Controls.Find("lConfig_dev_addr_" & (i + 1), True)(0), NumericUpDown).Value = radioIds(i)
                          Next
                          main.ConfigLoadButton.PerformClick()
@@ -184,17 +184,8 @@ Public Class SaveLoadTests
                          main.TabControl2.SelectedTab = main.TabPage10
                      End Sub)
         Dim r = program.Begin(Sub() browse.PerformClick())
-        Dim dialogForm As Form = program.WaitForm(Of Form)(Function(f) f.GetType().Name = "DialogForm")
-        program.OnUI(Sub()
-                         Dim fileDialog As Object = dialogForm.GetType().GetField("owner", Hidden).GetValue(dialogForm)
-                         CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(fileDialog), ComboBox).Text = file
-                         CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(fileDialog), Button).PerformClick()
-                     End Sub)
+        program.AnswerFileDialog(file)
         program.Finish(r)
-    End Sub
-
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Hidden).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     ''' <summary>The register/value pairs of one group of a saved file.</summary>

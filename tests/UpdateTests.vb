@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports MultiHop_Configuration_Tool.My
 
 ''' <summary>
@@ -63,6 +62,6 @@ Public Class UpdateTests
 
     Private Function ClickCheckForUpdates() As IAsyncResult
         Dim link As LinkLabel = program.Main.LinkLabel1
-        Return program.Begin(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}))
+        Return program.Begin(Sub() ProgramFixture.ClickLink(link))
     End Function
 End Class
