@@ -53,7 +53,10 @@ Public Class ProgramFixture
         StartedOnTcp = CBool(OnUI(Function() Main.modB_tcp_cb.Checked))
     End Sub
 
-    ''' <summary>Serial on PortName at 19200 baud, no parity: chosen and connected on the Setup tab.</summary>
+    ''' <summary>
+    ''' Serial on PortName at 19200 baud, no parity, chosen on the Setup tab (its Connect button is
+    ''' hidden: the program opens the port for each exchange).
+    ''' </summary>
     Public Sub UseSerial()
         OnUI(Sub()
                  Main.TabControl1.SelectedTab = Main.TabPage3
@@ -61,7 +64,6 @@ Public Class ProgramFixture
                  Main.BaudRateBox.SelectedItem = "19200"
                  Main.parity_box.SelectedIndex = 2
                  Main.modB_serial_cb.Checked = True
-                 Main.connect.PerformClick()
              End Sub)
     End Sub
 
