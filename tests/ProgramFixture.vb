@@ -34,6 +34,10 @@ Public Class ProgramFixture
         WaitUntil(Function() File.Exists(PortName) AndAlso File.Exists(radioEnd))
         Dim line As New RadioStandIn.SerialLine(radioEnd, Radio)
         Dim gateway As New RadioStandIn.Gateway(Radio)
+        ' Mono's file dialog opens in the folder it last used, kept in ~/.mono/mwf_config, and hangs when
+        ' that folder is gone, as an earlier test run's folder may be; the tests' dialogs open in the temp folder.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue", Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetTempPath()})
+
         uiThread = New Thread(Sub() MultiHop_Configuration_Tool.My.MyProject.Application.Run(New String() {}))
         uiThread.IsBackground = True
         uiThread.SetApartmentState(ApartmentState.STA)
