@@ -592,6 +592,7 @@ Public Class SelectComms
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         Me.Cursor = Cursors.WaitCursor
+        index_array.Clear()
         index_array.Add(ComPortsBox.SelectedIndex)
         index_array.Add(BaudRateBox.SelectedIndex)
         index_array.Add(parity_box.SelectedIndex)
@@ -618,8 +619,6 @@ Public Class SelectComms
                 ' The selected item must convert to Integer or the catch reports the port as
                 ' unusable.
                 COMport.BaudRate = BaudRateBox.SelectedItem
-                ' Only indexes 0-2, the designer's ODD/EVEN/NONE, change Parity. Items copied in
-                ' at load sit at index 3 and up and keep the port's previous parity.
                 If parity_box.SelectedIndex = 0 Then
                     COMport.Parity = System.IO.Ports.Parity.Odd
                 ElseIf parity_box.SelectedIndex = 1 Then
@@ -654,7 +653,7 @@ Public Class SelectComms
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
-
+        index_array.Clear()
         index_array.Add(ComPortsBox.SelectedIndex)
         index_array.Add(BaudRateBox.SelectedIndex)
         index_array.Add(parity_box.SelectedIndex)
@@ -675,9 +674,6 @@ Public Class SelectComms
         Next
         For Each sItem As Object In frmMain.BaudRateBox.Items
             Me.BaudRateBox.Items.Add(sItem) ' add source data to command list
-        Next
-        For Each sItem As Object In frmMain.parity_box.Items
-            Me.parity_box.Items.Add(sItem) ' add source data to command list
         Next
         ' Needs at least four baud rates copied from the main window, or setting index 3 throws.
         BaudRateBox.SelectedIndex = 3
