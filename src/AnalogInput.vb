@@ -555,36 +555,37 @@ Public Class AnalogInput
         Dim f_str As String = ""
 
         Dim nodal As XmlNode
-        Dim e_dlg As New Dialog1
+        Using e_dlg As New Dialog1
 
-        e_dlg.COMport = cp
-        e_dlg.global_frame = g_frame
-        e_dlg.modbusTimeout = MB_TIMEOUT
-        e_dlg.ext_input_vals = s_ext_input
-        e_dlg.Text = "Extended Control Input"
+            e_dlg.COMport = cp
+            e_dlg.global_frame = g_frame
+            e_dlg.modbusTimeout = MB_TIMEOUT
+            e_dlg.ext_input_vals = s_ext_input
+            e_dlg.Text = "Extended Control Input"
 
-        Dim groupNodes As XmlElement = gNode.Item("io_parameters").Item("param_sections")
-        Dim param_list As XmlNodeList = groupNodes.GetElementsByTagName("group")
-        For Each nodal In param_list
-            actual_idx = Conversion.Int(nodal.Item("control_index").InnerText)
-            If (actual_idx = Conversion.Int(Me.Tag)) Then
+            Dim groupNodes As XmlElement = gNode.Item("io_parameters").Item("param_sections")
+            Dim param_list As XmlNodeList = groupNodes.GetElementsByTagName("group")
+            For Each nodal In param_list
+                actual_idx = Conversion.Int(nodal.Item("control_index").InnerText)
+                If (actual_idx = Conversion.Int(Me.Tag)) Then
 
-                ctrl_key = nodal.ParentNode.Attributes.Item(0).InnerText
-                If (ctrl_key = "Input") Then
-                    ' In the Input section, register offset 6 holds the extended input word:
-                    ' enable 0, interval 1-2, switch-power mask 3, warm-up 4, voltage 5, extended
-                    ' input 6, out-of-synch 7.
-                    e_dlg.s_reg = Conversion.Int(nodal.Item("start_addr").InnerText) + 6
+                    ctrl_key = nodal.ParentNode.Attributes.Item(0).InnerText
+                    If (ctrl_key = "Input") Then
+                        ' In the Input section, register offset 6 holds the extended input word:
+                        ' enable 0, interval 1-2, switch-power mask 3, warm-up 4, voltage 5, extended
+                        ' input 6, out-of-synch 7.
+                        e_dlg.s_reg = Conversion.Int(nodal.Item("start_addr").InnerText) + 6
+                    End If
+
                 End If
+            Next
 
+            If (e_dlg.ShowDialog() = DialogResult.OK) Then
+                ' The dialog result is only stored here. It reaches the device on the next Send, as
+                ' the offset-6 register of the Input payload.
+                Me.ext_input_params = e_dlg.ext_input_vals
             End If
-        Next
-
-        If (e_dlg.ShowDialog() = DialogResult.OK) Then
-            ' The dialog result is only stored here. It reaches the device on the next Send, as
-            ' the offset-6 register of the Input payload.
-            Me.ext_input_params = e_dlg.ext_input_vals
-        End If
+        End Using
 
 
     End Sub

@@ -475,33 +475,34 @@ Public Class DigitalInput
         Dim s_addr As Integer = 0, quant_regs As Integer = 0, G_SECTION As String = "", control_index As Integer = 0, control_key As String = "", data_string As String = ""
         Dim i_node As XmlNode, param_section As XmlElement
 
-        Dim myDialogBox As New Dialog1
-        myDialogBox.COMport = cp
-        myDialogBox.global_frame = g_frame 'Passing the g_frame Information to Dialog1
-        myDialogBox.modbusTimeout = MB_TIMEOUT 'Pass the modbus timeout value
-        myDialogBox.ext_input_vals = s_ext_input  'Save and load the settings for the ext in
-        myDialogBox.Text = "Extended Control Input"
-        'The control to be extended is this control
+        Using myDialogBox As New Dialog1
+            myDialogBox.COMport = cp
+            myDialogBox.global_frame = g_frame 'Passing the g_frame Information to Dialog1
+            myDialogBox.modbusTimeout = MB_TIMEOUT 'Pass the modbus timeout value
+            myDialogBox.ext_input_vals = s_ext_input  'Save and load the settings for the ext in
+            myDialogBox.Text = "Extended Control Input"
+            'The control to be extended is this control
 
-        param_section = gNode.Item("io_parameters").Item("param_sections")
-        Dim node_list As XmlNodeList = param_section.GetElementsByTagName("group")
-        For Each i_node In node_list
-            control_index = Int(i_node.Item("control_index").InnerText)
-            If control_index = Int(Me.Tag) Then
-                control_key = i_node.ParentNode.Attributes(0).InnerText
-                If control_key = "Input" Then 'Only works for input right now
-                    ' In the "Input" layout, register offsets are 0 enable, 1-2 interval, 3 SP
-                    ' mask, 4 warm-up, 5 voltage and 6 ext input. So start_addr + 6 is the
-                    ' register that s_ext_input is written to.
-                    myDialogBox.s_reg = Int(i_node.Item("start_addr").InnerText) + 6 'The first reg of the extened input control
+            param_section = gNode.Item("io_parameters").Item("param_sections")
+            Dim node_list As XmlNodeList = param_section.GetElementsByTagName("group")
+            For Each i_node In node_list
+                control_index = Int(i_node.Item("control_index").InnerText)
+                If control_index = Int(Me.Tag) Then
+                    control_key = i_node.ParentNode.Attributes(0).InnerText
+                    If control_key = "Input" Then 'Only works for input right now
+                        ' In the "Input" layout, register offsets are 0 enable, 1-2 interval, 3 SP
+                        ' mask, 4 warm-up, 5 voltage and 6 ext input. So start_addr + 6 is the
+                        ' register that s_ext_input is written to.
+                        myDialogBox.s_reg = Int(i_node.Item("start_addr").InnerText) + 6 'The first reg of the extened input control
+                    End If
                 End If
+            Next
+            If (myDialogBox.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                ' Only OK keeps the dialog's value. It goes out in the next "Input" payload sent by
+                ' parse_node.
+                ext_input_params = myDialogBox.ext_input_vals
             End If
-        Next
-        If (myDialogBox.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            ' Only OK keeps the dialog's value. It goes out in the next "Input" payload sent by
-            ' parse_node.
-            ext_input_params = myDialogBox.ext_input_vals
-        End If
+        End Using
     End Sub
 
     Private Sub sample_interval_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sample_interval.ValueChanged

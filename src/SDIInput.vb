@@ -520,15 +520,16 @@ Public Class SDIInput
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sdi_edit.LinkClicked
-        Dim otherDialog As New otherSDI
-        otherDialog.Device = dDev
-        ' On OK the edited registers replace dDev's, the address is re-applied from the box, and
-        ' the radio is re-matched. An edit equal to a template shows that sensor instead of Other.
-        If otherDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            dDev.setRegs = otherDialog.Device.RegList
-            dDev.Address = Asc(sdi_address_box.Value)
-            get_sdi_device()
-        End If
+        Using otherDialog As New otherSDI
+            otherDialog.Device = dDev
+            ' On OK the edited registers replace dDev's, the address is re-applied from the box, and
+            ' the radio is re-matched. An edit equal to a template shows that sensor instead of Other.
+            If otherDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                dDev.setRegs = otherDialog.Device.RegList
+                dDev.Address = Asc(sdi_address_box.Value)
+                get_sdi_device()
+            End If
+        End Using
     End Sub
 
     Private Sub sample_interval_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sample_interval.ValueChanged

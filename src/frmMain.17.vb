@@ -464,8 +464,6 @@ Partial Public Class frmMain
             If write_registers(2, 0, 6329, 1, "0001", 1) = False Then Exit Sub   'Enable Auto-Setup
         End If
 
-        Dim aUnknownDevice = New frmUnknownDevice
-
         'check for device PN
         get_device_pn = True
         ' A failed part-number read is taken to mean an unknown device. Its name is read from 9
@@ -482,16 +480,18 @@ Partial Public Class frmMain
                 Exit Sub
             Else
                 get_unknown_name = False
-                aUnknownDevice.PartNumber = GLOBAL_DEVICE_PN
-                aUnknownDevice.DeviceName = g_unknown_dev_name
-                aUnknownDevice.UpdateLabels()
-                If aUnknownDevice.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    gDeviceNode = get_custom_device_part_number(aUnknownDevice.DeviceTemplate)
-                Else
-                    If write_registers(2, 0, 6329, 1, "0000", 1) = False Then Exit Sub   'Disable Auto-Setup
-                    set_success()
-                    Exit Sub
-                End If
+                Using aUnknownDevice As New frmUnknownDevice
+                    aUnknownDevice.PartNumber = GLOBAL_DEVICE_PN
+                    aUnknownDevice.DeviceName = g_unknown_dev_name
+                    aUnknownDevice.UpdateLabels()
+                    If aUnknownDevice.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                        gDeviceNode = get_custom_device_part_number(aUnknownDevice.DeviceTemplate)
+                    Else
+                        If write_registers(2, 0, 6329, 1, "0000", 1) = False Then Exit Sub   'Disable Auto-Setup
+                        set_success()
+                        Exit Sub
+                    End If
+                End Using
             End If
         End If
         get_device_pn = False

@@ -32,24 +32,25 @@ Partial Public Class frmMain
 
     Private Sub restore_dev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles restore_dev.Click
 
-        ' One dialog instance serves both prompts. Cancelling either one returns before anything
-        ' is sent.
-        Dim warning As New warning
         Dim dataString As String = ""
 
-        If restore_default_system_configuration.Checked Then
-            warning.Label1.Text = "The following action will overwrite all binding codes." & Environment.NewLine & Environment.NewLine & "Continue?"
-            If warning.ShowDialog() <> DialogResult.OK Then
-                Exit Sub
+        ' One dialog instance serves both prompts. Cancelling either one returns before anything
+        ' is sent.
+        Using warning As New warning
+            If restore_default_system_configuration.Checked Then
+                warning.Label1.Text = "The following action will overwrite all binding codes." & Environment.NewLine & Environment.NewLine & "Continue?"
+                If warning.ShowDialog() <> DialogResult.OK Then
+                    Exit Sub
+                End If
             End If
-        End If
 
-        If restore_default_io_configuration.Checked Then
-            warning.Label1.Text = "The following action will set all I/O to factory defaults." & Environment.NewLine & Environment.NewLine & "Continue?"
-            If warning.ShowDialog() <> DialogResult.OK Then
-                Exit Sub
+            If restore_default_io_configuration.Checked Then
+                warning.Label1.Text = "The following action will set all I/O to factory defaults." & Environment.NewLine & Environment.NewLine & "Continue?"
+                If warning.ShowDialog() <> DialogResult.OK Then
+                    Exit Sub
+                End If
             End If
-        End If
+        End Using
 
         'Set Windows to Sending state
         set_sending_get()
@@ -316,7 +317,6 @@ WriteHAddressAndOffset:
     '*** Create HEX File
     '****************************************************************************
     Public Function writeHexFile(ByVal iFilename As String, ByVal type As String) As Boolean
-        Dim warning As New warning
         Dim ret_val As String = ""
         Dim success As Boolean = True
         Dim currLine As Integer = 0
@@ -335,10 +335,12 @@ WriteHAddressAndOffset:
         End If
 
         'Verify overwrite existing Output Files or on Load
-        warning.Label1.Text = "The following action will overwrite the selected file." & Environment.NewLine & Environment.NewLine & "Continue?"
-        If warning.ShowDialog() <> DialogResult.OK Then
-            Return False
-        End If
+        Using warning As New warning
+            warning.Label1.Text = "The following action will overwrite the selected file." & Environment.NewLine & Environment.NewLine & "Continue?"
+            If warning.ShowDialog() <> DialogResult.OK Then
+                Return False
+            End If
+        End Using
 
         Try
             'Controller Creates a New Empty File for Filename
@@ -502,7 +504,6 @@ WriteHAddressAndOffset:
     '*** Write HEX or EEPROM to Device
     '****************************************************************************
     Public Function bootload_write(ByVal BUFF As StringBuilder, ByVal BUFF_FIlE As String, ByVal type As String) As Boolean
-        Dim warning As New warning
         Dim ret_val As String = ""
         Dim success As Boolean = True
         Dim currLine As Integer = 0
@@ -515,14 +516,16 @@ WriteHAddressAndOffset:
 
             Exit Function
         Else
-            If type = "HEX" Then
-                warning.Label1.Text = "The following action will overwrite the MultiHop Radio Firmware." & Environment.NewLine & Environment.NewLine & "Continue?"
-            Else : warning.Label1.Text = "The following action will overwrite the MultiHop Radio EEPROM." & Environment.NewLine & Environment.NewLine & "Continue?"
-            End If
+            Using warning As New warning
+                If type = "HEX" Then
+                    warning.Label1.Text = "The following action will overwrite the MultiHop Radio Firmware." & Environment.NewLine & Environment.NewLine & "Continue?"
+                Else : warning.Label1.Text = "The following action will overwrite the MultiHop Radio EEPROM." & Environment.NewLine & Environment.NewLine & "Continue?"
+                End If
 
-            If warning.ShowDialog() <> DialogResult.OK Then
-                Exit Function
-            End If
+                If warning.ShowDialog() <> DialogResult.OK Then
+                    Exit Function
+                End If
+            End Using
         End If
 
         'Set Windows to Sending State

@@ -393,7 +393,6 @@ Partial Public Class frmMain
             xmlVersionDoc.XmlResolver = Nothing
             xmlVersionDoc.Load("http://updates.example/software_version/mct.xml")
 
-            Dim fupdate As New frmUpdate
             Dim root As Xml.XmlNodeList
             root = xmlVersionDoc.GetElementsByTagName("version")
             cversion = root(0).InnerText
@@ -413,26 +412,28 @@ Partial Public Class frmMain
             ' so they compare as one number. Example: server "1.10.2" becomes 001010002 and local
             ' "1.9.15" becomes 001009015, so 1.10.2 counts as newer.
             If Int(sversion(0) + sversion(1) + sversion(2)) > Int(cver(0) + cver(1) + cver(2)) Then
-                fupdate.showAgain = My.Settings.dontShowUpdates
-                If fupdate.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Using fupdate As New frmUpdate
+                    fupdate.showAgain = My.Settings.dontShowUpdates
+                    If fupdate.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                    If (BUILD_BIT_TYPE = "32") Then
-                        Process.Start("http://downloads.example/intradoc-cgi/nph-idc_cgi.exe?IdcService=GET_FILE&dDocName=b_3073111&RevisionSelectionMethod=Latest&Rendition=web")
+                        If (BUILD_BIT_TYPE = "32") Then
+                            Process.Start("http://downloads.example/intradoc-cgi/nph-idc_cgi.exe?IdcService=GET_FILE&dDocName=b_3073111&RevisionSelectionMethod=Latest&Rendition=web")
+                        End If
+
+                        If (BUILD_BIT_TYPE = "64") Then
+                            Process.Start("http://downloads.example/intradoc-cgi/nph-idc_cgi.exe?IdcService=GET_FILE&dDocName=b_3073111-1&RevisionSelectionMethod=Latest&Rendition=web")
+
+                        End If
+
+                        MsgBox("This program will need to close while the new file is downloaded and installed.")
+                        ' The dialog's "show again" choice is saved whether or not the user accepts
+                        ' the update.
+                        My.Settings.dontShowUpdates = fupdate.showAgain
+                        Me.Close()
+                    Else
+                        My.Settings.dontShowUpdates = fupdate.showAgain
                     End If
-
-                    If (BUILD_BIT_TYPE = "64") Then
-                        Process.Start("http://downloads.example/intradoc-cgi/nph-idc_cgi.exe?IdcService=GET_FILE&dDocName=b_3073111-1&RevisionSelectionMethod=Latest&Rendition=web")
-
-                    End If
-
-                    MsgBox("This program will need to close while the new file is downloaded and installed.")
-                    ' The dialog's "show again" choice is saved whether or not the user accepts
-                    ' the update.
-                    My.Settings.dontShowUpdates = fupdate.showAgain
-                    Me.Close()
-                Else
-                    My.Settings.dontShowUpdates = fupdate.showAgain
-                End If
+                End Using
             Else
                 If showBox Then
                     MsgBox("There are no software updates at this time.")
@@ -461,51 +462,52 @@ Partial Public Class frmMain
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Timer4.Stop()
-        Dim f As New SelectComms
-        f.modbusTimeout = MODBUS_TIMEOUT
-        f.COMport = COMPort
-        f.ShowDialog()
+        Using f As New SelectComms
+            f.modbusTimeout = MODBUS_TIMEOUT
+            f.COMport = COMPort
+            f.ShowDialog()
 
-        ' The index list holds the COM port index at 0, the baud index at 1, the parity index at
-        ' 2, True for serial at 3, and the IP address at 4.
-        If f.DialogResult = DialogResult.OK Then
-            Dim temparray As New ArrayList
-            temparray = f.index
-            ip_addr_box.Text = temparray(4)
-            ComPortsBox.SelectedIndex = temparray(0)
-            BaudRateBox.SelectedIndex = temparray(1)
-            parity_box.SelectedIndex = temparray(2)
-
-            If (temparray(3)) Then
-                modB_serial_cb.Checked = True
-                connect.Enabled = False
-                If (modB_tcp_cb.Checked = False) Then
-                    status_com_1.Text = COMPort.PortName
-                End If
-            Else
-                modB_tcp_cb.Checked = True
-                ip_addr_box.Text = temparray(4)
-                If (modB_tcp_cb.Checked = True) Then
-                    status_com_1.Text = ip_addr_box.Text
-                End If
-            End If
-        Else
-            ' On cancel the saved selections are still applied where available, and then the main
-            ' form closes.
-            Dim temparray As New ArrayList
-            Try
-
+            ' The index list holds the COM port index at 0, the baud index at 1, the parity index at
+            ' 2, True for serial at 3, and the IP address at 4.
+            If f.DialogResult = DialogResult.OK Then
+                Dim temparray As New ArrayList
                 temparray = f.index
                 ip_addr_box.Text = temparray(4)
                 ComPortsBox.SelectedIndex = temparray(0)
                 BaudRateBox.SelectedIndex = temparray(1)
                 parity_box.SelectedIndex = temparray(2)
-            Catch ex As Exception
 
-            End Try
+                If (temparray(3)) Then
+                    modB_serial_cb.Checked = True
+                    connect.Enabled = False
+                    If (modB_tcp_cb.Checked = False) Then
+                        status_com_1.Text = COMPort.PortName
+                    End If
+                Else
+                    modB_tcp_cb.Checked = True
+                    ip_addr_box.Text = temparray(4)
+                    If (modB_tcp_cb.Checked = True) Then
+                        status_com_1.Text = ip_addr_box.Text
+                    End If
+                End If
+            Else
+                ' On cancel the saved selections are still applied where available, and then the main
+                ' form closes.
+                Dim temparray As New ArrayList
+                Try
 
-            Me.Close()
-        End If
+                    temparray = f.index
+                    ip_addr_box.Text = temparray(4)
+                    ComPortsBox.SelectedIndex = temparray(0)
+                    BaudRateBox.SelectedIndex = temparray(1)
+                    parity_box.SelectedIndex = temparray(2)
+                Catch ex As Exception
+
+                End Try
+
+                Me.Close()
+            End If
+        End Using
         Timer3.Start()
 
 
@@ -518,16 +520,17 @@ Partial Public Class frmMain
 
     Private Sub LinkLabel8_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
-        Dim f1 As New frmUnknownDevice
+        Using f1 As New frmUnknownDevice
 
-        f1.PartNumber = 125896
-        f1.DeviceName = "klaghsjklghasfjklghaskl asj"
+            f1.PartNumber = 125896
+            f1.DeviceName = "klaghsjklghasfjklghaskl asj"
 
-        f1.UpdateLabels()
+            f1.UpdateLabels()
 
-        If (f1.ShowDialog = DialogResult.OK) Then
+            If (f1.ShowDialog = DialogResult.OK) Then
 
-        End If
+            End If
+        End Using
 
     End Sub
 
@@ -556,56 +559,57 @@ Partial Public Class frmMain
         Dim tempstring2 As String = ""
         Dim tempIndex As Integer = 0
 
-        Dim f As New frmName
-        f.ShowDialog()
+        Using f As New frmName
+            f.ShowDialog()
 
-        If (f.DialogResult = DialogResult.OK) Then
-            set_sending(0)
-            tempstring = f.TextBox1.Text
+            If (f.DialogResult = DialogResult.OK) Then
+                set_sending(0)
+                tempstring = f.TextBox1.Text
 
-            'limit string to 18 characters
-            While (tempstring.Length <> 18)
+                'limit string to 18 characters
+                While (tempstring.Length <> 18)
 
-                tempstring = tempstring + " "
+                    tempstring = tempstring + " "
 
-            End While
+                End While
 
-            tempIndex = tempstring.Length
+                tempIndex = tempstring.Length
 
-            ' The padded string is written in reverse character order, so the last padded
-            ' character goes out first.
-            While (tempIndex >= 1)
-                tempstring2 = tempstring2 + tempstring.Substring(tempIndex - 1, 1)
-                tempIndex = tempIndex - 1
+                ' The padded string is written in reverse character order, so the last padded
+                ' character goes out first.
+                While (tempIndex >= 1)
+                    tempstring2 = tempstring2 + tempstring.Substring(tempIndex - 1, 1)
+                    tempIndex = tempIndex - 1
 
-            End While
+                End While
 
-            ' Each character becomes two hex digits, since all 18 characters are printable ASCII
-            ' after padding. Example: "AB" gives 16 spaces + "BA" after reversal, then "20"
-            ' sixteen times + "4241", which is 36 hex digits, exactly the 9 registers written
-            ' below.
-            tempstring = StringToHex(tempstring2)
+                ' Each character becomes two hex digits, since all 18 characters are printable ASCII
+                ' after padding. Example: "AB" gives 16 spaces + "BA" after reversal, then "20"
+                ' sixteen times + "4241", which is 36 hex digits, exactly the 9 registers written
+                ' below.
+                tempstring = StringToHex(tempstring2)
 
-            'write the register
-            write_system_params = True
+                'write the register
+                write_system_params = True
 
-            ' Addressing mode 1 takes the device's extended address from column 3 of the selected
-            ' row.
-            If Not write_registers(1, TreeListView1.SelectedItems(0).SubItems(3).Text, 4201, 9, tempstring, 0, 0) Then
+                ' Addressing mode 1 takes the device's extended address from column 3 of the selected
+                ' row.
+                If Not write_registers(1, TreeListView1.SelectedItems(0).SubItems(3).Text, 4201, 9, tempstring, 0, 0) Then
+                    write_system_params = False
+                    Exit Sub
+                End If
+
                 write_system_params = False
-                Exit Sub
+                'set the text on the list
+                TreeListView1.SelectedItems(0).SubItems(0).Text = f.TextBox1.Text
+                For Each dev As MHDevice In NetworkTable
+                    If dev.ExtendedAddress = TreeListView1.SelectedItems(0).SubItems(3).Text Then dev.Name = f.TextBox1.Text
+                Next
+
+                set_success()
+
             End If
-
-            write_system_params = False
-            'set the text on the list
-            TreeListView1.SelectedItems(0).SubItems(0).Text = f.TextBox1.Text
-            For Each dev As MHDevice In NetworkTable
-                If dev.ExtendedAddress = TreeListView1.SelectedItems(0).SubItems(3).Text Then dev.Name = f.TextBox1.Text
-            Next
-
-            set_success()
-
-        End If
+        End Using
 
     End Sub
 
@@ -748,7 +752,6 @@ Partial Public Class frmMain
 
     Private Sub btnSetDevBaud_Click(sender As System.Object, e As System.EventArgs) Handles btnSetDevBaud.Click
         Dim sequence As String = ""
-        Dim warning As warning
         Dim mt As String = ""
         Dim mu As String = ""
         Dim baudrate As String = ""
@@ -768,12 +771,13 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        warning = New warning
-        warning.Label1.Text = "This action will reset the device. Continue?"
+        Using warning As New warning
+            warning.Label1.Text = "This action will reset the device. Continue?"
 
-        If (warning.ShowDialog <> DialogResult.OK) Then
-            Exit Sub
-        End If
+            If (warning.ShowDialog <> DialogResult.OK) Then
+                Exit Sub
+            End If
+        End Using
 
         set_sending(0)
         ToolStripProgressBar2.Value = 20

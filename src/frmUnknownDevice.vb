@@ -70,7 +70,6 @@ Public Class frmUnknownDevice
     End Sub
 
     Sub editTemplate(ByVal temp_name As String)
-        Dim f As New frmDeviceTemplate
         Dim xd As New XmlDocument()
         xd.XmlResolver = Nothing
         Dim sPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\EvvoVio\UserVariables.xml"
@@ -86,21 +85,23 @@ Public Class frmUnknownDevice
             MsgBox(ex.Message)
         End Try
 
-        f.TemplateName = temp_name
-        f.TemplateNameList = tmp
+        Using f As New frmDeviceTemplate
+            f.TemplateName = temp_name
+            f.TemplateNameList = tmp
 
-        ' The list is reloaded from the file only on OK. A cancelled edit leaves the names as they
-        ' were.
-        If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ListBox1.Items.Clear()
-            xd.Load(sPath)
+            ' The list is reloaded from the file only on OK. A cancelled edit leaves the names as they
+            ' were.
+            If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ListBox1.Items.Clear()
+                xd.Load(sPath)
 
-            Dim nodes As XmlNodeList = xd.GetElementsByTagName("template")
-            Dim n As XmlNode
-            For Each n In nodes
-                ListBox1.Items.Add(n.Item("name").InnerText)
-            Next
-        End If
+                Dim nodes As XmlNodeList = xd.GetElementsByTagName("template")
+                Dim n As XmlNode
+                For Each n In nodes
+                    ListBox1.Items.Add(n.Item("name").InnerText)
+                Next
+            End If
+        End Using
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -135,7 +136,6 @@ Public Class frmUnknownDevice
         Dim xd As New XmlDocument()
         xd.XmlResolver = Nothing
         Dim sPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\EvvoVio\UserVariables.xml"
-        Dim messageBox As New warning
 
         If ListBox1.SelectedItem = "" Then
 
@@ -147,34 +147,36 @@ Public Class frmUnknownDevice
                 ' Exit For stops after the first match. The node list is not walked again after
                 ' RemoveChild changes it, and a duplicate name needs another click.
                 If ListBox1.SelectedItem = n.Item("name").InnerText Then
-                    messageBox.Label1.Text = (ListBox1.SelectedItem & " will be deleted. Would you like to continue?")
-                    If messageBox.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        Try
-                            ' This only works when template is a direct child of the root. Any
-                            ' other placement throws, and the Catch below reports it.
-                            xd.DocumentElement.RemoveChild(n)
-                            xd.Save(sPath)
+                    Using messageBox As New warning
+                        messageBox.Label1.Text = (ListBox1.SelectedItem & " will be deleted. Would you like to continue?")
+                        If messageBox.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Try
+                                ' This only works when template is a direct child of the root. Any
+                                ' other placement throws, and the Catch below reports it.
+                                xd.DocumentElement.RemoveChild(n)
+                                xd.Save(sPath)
 
-                            ' The list is rebuilt from the saved file, so it shows what is stored
-                            ' rather than what was removed in memory.
-                            ListBox1.Items.Clear()
-                            xd.Load(sPath)
-                            Dim nodes2 As XmlNodeList = xd.GetElementsByTagName("template")
-                            Dim n_2 As XmlNode
-                            For Each n_2 In nodes2
-                                ListBox1.Items.Add(n_2.Item("name").InnerText)
-                            Next
+                                ' The list is rebuilt from the saved file, so it shows what is stored
+                                ' rather than what was removed in memory.
+                                ListBox1.Items.Clear()
+                                xd.Load(sPath)
+                                Dim nodes2 As XmlNodeList = xd.GetElementsByTagName("template")
+                                Dim n_2 As XmlNode
+                                For Each n_2 In nodes2
+                                    ListBox1.Items.Add(n_2.Item("name").InnerText)
+                                Next
 
-                        Catch ex As Exception
-                            MsgBox(ex.Message)
-                        End Try
-                        Exit For
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                            End Try
+                            Exit For
 
-                    Else
+                        Else
 
-                        Exit Sub
+                            Exit Sub
 
-                    End If
+                        End If
+                    End Using
 
                 End If
             Next
