@@ -358,7 +358,7 @@ Public Class MGageInput
 
     End Function
 
-    Private Sub enable_box_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub enable_box_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enable_box.CheckedChanged
         If enable_box.Checked = True Then
             enable_form()
         Else

@@ -430,6 +430,8 @@ Partial Public Class frmMain
                 Return "NONE"
             ElseIf err_index = 8 Then
                 Return "ERROR: Modbus Device " & nudRegMapping.Value.ToString & " is not responding."
+            ElseIf err_index = 9 Then
+                Return "ERROR: Modbus Slave " & sConfig_dev_addr.Value.ToString & " is not responding."
             Else
                 Return ""
             End If

@@ -72,7 +72,7 @@ Partial Public Class frmMain
         ' This reads three registers starting at 4111 from the chosen device.
         If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), 4111, 3, 1, 0) = False Then
             get_save_device_pn = False
-            Call set_error(return_error(1, 0))
+            Call set_error(return_error(9, 0))
             Exit Sub
         End If
         get_save_device_pn = False
@@ -147,7 +147,7 @@ Partial Public Class frmMain
 
                 save_io_parameters = True
                 If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
-                    Call set_error(return_error(1, 0))
+                    Call set_error(return_error(9, 0))
                     save_io_parameters = False
                     Return False
                 End If
@@ -187,7 +187,7 @@ Partial Public Class frmMain
 
                 save_device_parameters = True
                 If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
-                    Call set_error(return_error(1, 0))
+                    Call set_error(return_error(9, 0))
                     save_device_parameters = False
                     Return False
                 End If
@@ -227,7 +227,7 @@ Partial Public Class frmMain
 
                 save_radio_parameters = True
                 If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
-                    Call set_error(return_error(1, 0))
+                    Call set_error(return_error(9, 0))
                     save_radio_parameters = False
                     Return False
                 End If
@@ -267,7 +267,7 @@ Partial Public Class frmMain
 
                 save_network_parameters = True
                 If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
-                    Call set_error(return_error(1, 0))
+                    Call set_error(return_error(9, 0))
                     save_network_parameters = False
                     Return False
                 End If
@@ -307,7 +307,7 @@ Partial Public Class frmMain
 
                 save_application_parameters = True
                 If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
-                    Call set_error(return_error(1, 0))
+                    Call set_error(return_error(9, 0))
                     save_application_parameters = False
                     Return False
                 End If

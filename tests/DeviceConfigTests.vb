@@ -157,6 +157,19 @@ Public Class DeviceConfigTests
         Assert.Equal("False,5,77,3", Values(Function() {m.cbMedian.Checked, m.nudMedianTau.Value, m.threshold.Value, m.nudDriftTau.Value}))
     End Sub
 
+    <Fact>
+    Public Sub MGageEnableBoxLocksAndUnlocksItsFields()
+        GetDevice(3)
+        Dim m As MGageInput = Panel(Of MGageInput)()
+        Assert.Equal("False,True", Values(Function()
+                                              m.enable_box.Checked = True
+                                              m.enable_box.Checked = False
+                                              Dim unticked As Boolean = m.sample_interval.Enabled
+                                              m.enable_box.Checked = True
+                                              Return {unticked, m.sample_interval.Enabled}
+                                          End Function))
+    End Sub
+
     ''' <summary>The sensor's channels are edited in otherSDI; the Input group's 8th register is out-of-synch.</summary>
     <Fact>
     Public Sub SdiInputSendWithOtherSdiChannelsReadsBack()

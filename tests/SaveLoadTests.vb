@@ -94,7 +94,7 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
-    Public Sub LoadErrorNamesTheDeviceThatDidNotAnswer()
+    Public Sub SaveAndLoadErrorsNameTheDeviceThatDidNotAnswer()
         Dim source As String = Save(4, "unanswered.xml")
         program.UseSerial()
         Try
@@ -104,6 +104,13 @@ Public Class SaveLoadTests
         Finally
             program.UseTcp()
         End Try
+        ' Save names its own box's radio, not Device Parameters' one.
+        program.OnUI(Sub()
+                         main.slave_id.Value = 1
+                         main.sConfig_dev_addr.Value = 9
+                         main.ConfigSaveButton.PerformClick()
+                     End Sub)
+        Assert.Equal("ERROR: Modbus Slave 9 is not responding.", program.OnUI(Function() main.status_error_1.Text))
     End Sub
 
     <Fact>
