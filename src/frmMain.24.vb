@@ -182,7 +182,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' With 32 rows or fewer the step is doubled to spread the test values. For example, row 3 of
-    ''' 32 gives register 1 + 3*15*2 = 91, poll time 2 + 3*7*2 = 44 and slave ID 1 + 3*3*2 = 19.
+    ''' 32 gives register 1 + 3*15*2 = 91, poll time 8 + 3*7*2 = 50 and slave ID 1 + 3*3*2 = 19.
     ''' </summary>
     Private Sub TestFillRemIOTable()
         Try
@@ -216,7 +216,7 @@ Partial Public Class frmMain
 
                     .lstLocalRegisters(x).Value = (1 + (x * 15 * decLoop))
                     .lstRemoteRegisters(x).Value = (1 + (x * 15 * decLoop))
-                    .lstPollTimeouts(x).Value = (2 + (x * 7 * decLoop))
+                    .lstPollTimeouts(x).Value = (8 + (x * 7 * decLoop))
                     .lstSlaveIDs(x).Value = (1 + (x * 3 * decLoop))
 
                 Next
