@@ -392,7 +392,7 @@ Public Class AnalogOutput
             gIsBig = False
         Else
             PictureBox2.Image = My.Resources.small_black_minus_sign
-            Me.Size = New System.Drawing.Point(790, 230)
+            Me.Size = New System.Drawing.Point(790, 200)
             gIsBig = True
         End If
 

@@ -403,8 +403,7 @@ Public Class CounterInput
             gIsBig = False
         Else
             PictureBox2.Image = My.Resources.small_black_minus_sign
-            ' This handler expands to 230, while the other toggles use 200.
-            Me.Size = New Point(790, 230)
+            Me.Size = New Point(790, 200)
             gIsBig = True
         End If
         frmMain.LinkLabel2.Select()

@@ -590,7 +590,7 @@ Public Class DigitalInput
             gIsBig = False
         Else
             PictureBox2.Image = My.Resources.small_black_minus_sign
-            Me.Size = New Point(790, 230)
+            Me.Size = New Point(790, 200)
             gIsBig = True
         End If
         frmMain.LinkLabel2.Select()

@@ -406,8 +406,7 @@ Public Class DiscreteOutput
             gIsBig = False
         Else
             Me.PictureBox2.Image = My.Resources.small_black_minus_sign
-            ' Here the expanded height is 230, unlike the 200 set by the other toggle handlers.
-            Me.Size = New Point(790, 230)
+            Me.Size = New Point(790, 200)
             gIsBig = True
         End If
         frmMain.LinkLabel2.Select()

@@ -664,7 +664,7 @@ Public Class SDIInput
             gIsBig = False
         Else
             Me.PictureBox2.Image = My.Resources.Resources.small_black_minus_sign
-            Me.Size = New Size(790, 230)
+            Me.Size = New Size(790, 200)
             gIsBig = True
         End If
         My.Forms.frmMain.LinkLabel2.Select()
