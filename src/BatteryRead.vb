@@ -53,17 +53,19 @@ Public Class BatteryRead
         ' shown.
         If (payload_string = "") Then
             conn.set_error("")
+            If enable_box.Checked Then Me.enable_form()
             Exit Sub
         End If
 
         write_device_params = True
         If (Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 6051, 4, payload_string, 1, 0)) Then
             write_device_params = False
+            If enable_box.Checked Then Me.enable_form()
             Exit Sub
         End If
         write_device_params = False
         conn.set_success()
-        Me.enable_form()
+        If enable_box.Checked Then Me.enable_form()
 
     End Sub
     ''' <summary>
@@ -171,6 +173,7 @@ Public Class BatteryRead
                     ' and ends the whole run with False.
                     payload_string = build_payload_string(reg_quantity, node_control_type)
                     If (payload_string = "") Then
+                        conn.set_error("")
                         Return False
                     End If
 
@@ -233,6 +236,10 @@ Public Class BatteryRead
                 payload_string = payload_string + "0000"
             Else
                 payload_string = payload_string + "0001"
+            End If
+
+            If (quant_reg <> payload_string.Length / 4) Then
+                Return ""
             End If
 
         Catch ex As Exception
