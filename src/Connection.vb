@@ -97,15 +97,15 @@ Public Class Connection
                 NS.Write(d_byte_array, 0, d_byte_array.Length)
 
                 Application.DoEvents()
-                NS.Read(chunk_buff, 0, tc.ReceiveBufferSize)
+                Dim bytes_read As Integer = NS.Read(chunk_buff, 0, tc.ReceiveBufferSize)
 
-                rsp_str = Encoding.ASCII.GetString(chunk_buff)
+                rsp_str = Encoding.ASCII.GetString(chunk_buff, 0, bytes_read)
                 rsp = rsp_str.Split(New Char() {","c})
                 rsp_code_str = rsp(0)
                 ' The reply is comma-separated, and its first field is the status code.
-                If rsp_code_str.Substring(0, 3) = "IPC" Then
+                If rsp_code_str.StartsWith("IPC", StringComparison.Ordinal) Then
                     timeout_ctr += 1
-                ElseIf rsp_code_str.Substring(0, 3) = "RSP" Then
+                ElseIf rsp_code_str.StartsWith("RSP", StringComparison.Ordinal) Then
 
                     If addressing_mode = 0 Then
                         modbus_command = Hex(m_addr).PadLeft(2, "0"c)
@@ -174,7 +174,7 @@ Public Class Connection
                         modbus_tcp_txrx = False
                         Exit Function
                     End If
-                ElseIf rsp_code_str.Substring(0, 5) = "QFULL" Then
+                ElseIf rsp_code_str.StartsWith("QFULL", StringComparison.Ordinal) Then
                     qfull_ctr += 1
                 Else
                     timeout_ctr += 1
