@@ -302,6 +302,7 @@ Public Class CounterInput
                         If conn.write_registers(frmMain.AddressingMode, _
                                                 Convert.ToInt32(frmMain.slave_id.Value), offset, quant_reg, modbus_payload, 1, 0) = False Then
                             write_device_params = False
+                            Exit Sub
                         End If
                         write_device_params = False
                     End If
