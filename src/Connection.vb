@@ -331,9 +331,6 @@ Public Class Connection
             End If
 
             If modbus_receive(COMport, this_is_the_first_try) = False Then
-                ' A failed receive also advances ctr, so the loop steps by two. A retry_count of
-                ' 10 allows at most 6 attempts: ctr 0, 2, 4, 6, 8 and 10.
-                ctr += 1
                 txrx_ok = False
             Else
                 txrx_ok = True

@@ -110,9 +110,6 @@ Public Class Dialog1
 
             ' Receive modbus data
             If modbus_receive(COMport, first_try) <> True Then
-                ' Together with the For step, each failed receive advances ncount by two. With
-                ' retry_count 10, at most six attempts are made, at ncount 0, 2, 4, 6, 8 and 10.
-                ncount += 1
                 bReturn = False
             Else
                 bReturn = True

@@ -100,7 +100,6 @@ Partial Public Class FlashPattern
 
             '*** Receive a modbus message
             If modbus_receive(COMport, TX) = False Then
-                retries += 1
                 RX = False
             Else
                 RX = True
