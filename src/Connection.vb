@@ -417,6 +417,7 @@ Public Class Connection
                         an_array(ctr) = &HF
                     Else
                         DisplaycpError("The command entered is not valid. Please enter a valid command.")
+                        Return False
                     End If
                 Next
 
@@ -713,7 +714,7 @@ Public Class Connection
                 an_array(i) = &HF
             Else
                 MsgBox("Please enter a valid command")
-                an_array(3) = &H1
+                an_array(i) = &H1
             End If
         Next
 

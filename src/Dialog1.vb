@@ -200,7 +200,7 @@ Public Class Dialog1
                         b_send(idx) = 15
                     Else
                         DisplaycpError("The command entered is not valid. Please enter a valid command.")
-                        ' Please enter a valid command
+                        Return False
                     End If
                 Next
                 '******************************************************************************************
@@ -507,7 +507,7 @@ Public Class Dialog1
                 CRC_arr(p) = 15
             Else
                 MsgBox("Please enter a valid command")
-                CRC_arr(3) = 1
+                CRC_arr(p) = 1
             End If
         Next
 

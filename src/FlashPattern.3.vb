@@ -84,6 +84,7 @@ Partial Public Class FlashPattern
                         bytes(i) = &HF
                     Else
                         DisplaycpError("The command entered is not valid. Please enter a valid command.")
+                        Return False
                     End If
                 Next
 
@@ -290,7 +291,7 @@ Partial Public Class FlashPattern
             End If
 
             If (get_led_vals = True) Then
-                If (parse_LED(register_values) = False) Then
+                If (parse_LED(Buffer) = False) Then
                     Return False
                 End If
             End If
@@ -575,7 +576,7 @@ Partial Public Class FlashPattern
                 resultArray(i) = CType(&HF, Byte)
             Else
                 MsgBox("Please enter a valid command")
-                resultArray(3) = CType(1, Byte)
+                resultArray(i) = CType(1, Byte)
             End If
 
         Next
