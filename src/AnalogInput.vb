@@ -134,7 +134,7 @@ Public Class AnalogInput
             ip_volt = ip_volt / (Vout - 1.255)
         End If
 
-        Return ip_volt
+        Return Math.Min(ip_volt, 255)
 
     End Function
 

@@ -95,7 +95,7 @@ Public Class AnalogOutput
         Else
             volt = (-34.68) * (Vout - 28.9388)
             volt = volt / (Vout - 1.255)
-            Return volt
+            Return Math.Min(volt, 255)
         End If
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

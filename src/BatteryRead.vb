@@ -37,7 +37,7 @@ Public Class BatteryRead
             ' (10 − 1.255) = 8.745 gives 75.1, rounded to 75.
             temp_voltage = -(34.68) * (Vout - 28.9388)
             temp_voltage = temp_voltage / (Vout - 1.255)
-            result_voltage = CUShort(temp_voltage)
+            result_voltage = CUShort(Math.Min(temp_voltage, 255))
 
         End If
         calc_voltage = result_voltage

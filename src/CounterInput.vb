@@ -96,7 +96,7 @@ Public Class CounterInput
             Dim frac As Double
             frac = -34.68 * (Vout - 28.9388)
             frac = frac / (Vout - 1.255)
-            Return Math.Round(frac)
+            Return Math.Min(Math.Round(frac), 255)
         End If
     End Function
 

@@ -104,7 +104,7 @@ Public Class DigitalInput
         Else
             fraction = -34.68 * (Vout - 28.9388)
             fraction = fraction / (Vout - 1.255)
-            Return fraction
+            Return Math.Min(fraction, 255)
         End If
 
     End Function

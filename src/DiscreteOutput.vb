@@ -88,7 +88,7 @@ Public Class DiscreteOutput
         V2 = -34.68 * (Vout - 28.9388)
         V2 = V2 / (Vout - 1.255)
 
-        Return CUShort(V2)
+        Return CUShort(Math.Min(V2, 255))
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
         If (parse_node() = False) Then

@@ -74,7 +74,7 @@ Public Class HBridgeSwitchPowerOutput
             Dim register_range As Double = (-34.68 * (Vout - 28.9388)) / (Vout - 1.255)
             ' CType rounds to the nearest whole number, so 12 V is sent as 55 and 5 V as 222. At
             ' the 0.1 V steps of sp_voltage, 4.6 V gives 252.
-            Return CType(register_range, UInt16)
+            Return CType(Math.Min(register_range, 255), UInt16)
         End If
     End Function
 

@@ -126,7 +126,7 @@ Public Class MGageInput
         Else
             io_num = -34.68 * (Vout - 28.9388)
             io_num = io_num / (Vout - 1.255)
-            calc_voltage = Math.Round(io_num)
+            calc_voltage = Math.Min(Math.Round(io_num), 255)
         End If
 
 

@@ -190,7 +190,7 @@ Public Class SDIInput
         Else
             Dim R As Double = -34.68 * (Vout - 28.9388)
             R = R / (Vout - 1.255)
-            Return CType(R, UInt16)
+            Return CType(Math.Min(R, 255), UInt16)
         End If
     End Function
 

@@ -87,7 +87,7 @@ Public Class SwitchPowerOutput
         Else
             cal_value = -34.68 * (Vout - 28.9388)
             cal_value = cal_value / (Vout - 1.255)
-            Return CUShort(cal_value)
+            Return CUShort(Math.Min(cal_value, 255))
         End If
     End Function
 

@@ -97,7 +97,7 @@ Public Class TempInput
         Else
             updated_ref = -34.68 * (Vout - 28.9388)
             updated_ref = updated_ref / (Vout - 1.255)
-            Return CUShort(updated_ref)
+            Return CUShort(Math.Min(updated_ref, 255))
         End If
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

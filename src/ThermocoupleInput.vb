@@ -100,7 +100,7 @@ Public Class ThermocoupleInput
         Dim voltage As Double
         voltage = -34.68 * (Vout - 28.9388)
         voltage = voltage / (Vout - 1.255)
-        Return CType(voltage, UInt16)
+        Return CType(Math.Min(voltage, 255), UInt16)
 
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

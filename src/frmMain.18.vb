@@ -410,7 +410,7 @@ Partial Public Class frmMain
             t = t / (Vout - mod1)
         End If
 
-        Return CUShort(t)
+        Return CUShort(Math.Min(t, 255))
 
     End Function
 
