@@ -69,14 +69,13 @@ Public Class SelectComms
         global_modbus_command = modbus_command
         Dim send_once As Boolean = True
 
-        ' A failed receive advances cNT twice, here and at Next. So retry_count 0 or 1 gives one
-        ' attempt and 2 gives two. Only the first attempt passes send_once as True.
+        ' A failed receive advances cNT once, at Next. So retry_count 0 gives one attempt and each
+        ' extra count adds one retry. Only the first attempt passes send_once as True.
         For cNT = 0 To retry_count
             If modbus_transmit(modbus_command, cp, send_once) = False Then
                 Return False
             End If
             If modbus_receive(cp, send_once) = False Then
-                cNT = cNT + 1
                 bRes = False
             Else
                 bRes = True
@@ -160,6 +159,7 @@ Public Class SelectComms
                         temp(d) = 15
                     Else
                         DisplaycpError("The command entered is not valid. Please enter a valid command.")
+                        Return False
                     End If
                 Next
 
@@ -441,7 +441,7 @@ Public Class SelectComms
                 temp(d) = &HF
             Else
                 MsgBox("Please enter a valid command")
-                temp(3) = &H1
+                temp(d) = &H1
             End If
         Next
 
