@@ -116,7 +116,7 @@ Public Class SerialSensor
 
         retval = -34.68 * (Vout - 28.9388)
         retval /= (Vout - 1.255)
-        Return CUShort(retval)
+        Return CUShort(Math.Min(retval, 255))
 
     End Function
 
