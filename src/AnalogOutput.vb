@@ -187,9 +187,8 @@ Public Class AnalogOutput
                 Else
                     data_str = data_str + "0000"
                 End If
-                ' SelectedIndex is -1 when nothing is selected, and putting -1 into a UInt16
-                ' throws, so the Catch returns "".
-                num = fp_dropdown.SelectedIndex
+                ' SelectedIndex is -1 when nothing is selected, and index 0 is sent then.
+                num = Math.Max(fp_dropdown.SelectedIndex, 0)
 
                 ' With items "1" and "2", index 1 becomes "0001". A -1 from
                 ' get_flash_pattern_index gives eight hex digits, so the length check fails.

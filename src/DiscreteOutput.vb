@@ -204,9 +204,8 @@ Public Class DiscreteOutput
                     payload_string = payload_string & "0000"
                 End If
 
-                ' With nothing selected, SelectedIndex is -1. CUShort then throws, and the catch
-                ' returns "" after showing the message.
-                Dim index As UShort = CUShort(fp_dropdown.SelectedIndex)
+                ' With nothing selected, SelectedIndex is -1 and index 0 is sent.
+                Dim index As UShort = CUShort(Math.Max(fp_dropdown.SelectedIndex, 0))
                 payload_string = payload_string & Hex(get_flash_pattern_index(index)).PadLeft(4, CChar("0"))
 
             ElseIf control_key = "Discrete Output" Then

@@ -317,10 +317,8 @@ Public Class HBridgeSwitchPowerOutput
                     message += "0000"          'set enable flash pattern bit to 0
                 End If
                 ' SelectedIndex, not the item text, picks the pattern: item "1" sends index 0 and
-                ' item "2" sends 1. With nothing selected the index is -1. Either the conversion
-                ' fails into the Catch, or the -1 from get_flash_pattern_index hexes to eight
-                ' digits and fails the length check. In both cases "" is returned.
-                Dim temp As UInt16 = fp_dropdown.SelectedIndex
+                ' item "2" sends 1. With nothing selected the index is -1, and index 0 is sent.
+                Dim temp As UInt16 = Math.Max(fp_dropdown.SelectedIndex, 0)
                 message += Hex(get_flash_pattern_index(temp)).PadLeft(4, "0")   'insert flash pattern index. added 11.26.12
             ElseIf control_key = "HBridge Switch Power" Then
                 ' 12 V becomes register 55, sent as "0037".

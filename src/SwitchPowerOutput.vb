@@ -273,8 +273,8 @@ Public Class SwitchPowerOutput
                     payload = payload & "0000"
                 End If
                 ' This is the zero-based index, so pattern "2" is sent as "0001". If nothing is
-                ' selected, SelectedIndex is -1.
-                Dim tmp As UShort = fp_dropdown.SelectedIndex()
+                ' selected, SelectedIndex is -1 and index 0 is sent.
+                Dim tmp As UShort = Math.Max(fp_dropdown.SelectedIndex(), 0)
 
                 payload = payload & Hex(tmp).PadLeft(4, "0")
 
@@ -507,7 +507,7 @@ Public Class SwitchPowerOutput
             gIsBig = False
         Else
             Me.PictureBox2.Image = My.Resources.small_black_minus_sign
-            Me.Size() = New Point(790, 230)
+            Me.Size() = New Point(790, 200)
             gIsBig = True
         End If
 
