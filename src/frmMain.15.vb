@@ -336,8 +336,8 @@ Partial Public Class frmMain
                     If local_ubyte > 0 Then
                         ioPanelList.Item(gControlIndex).twoX_ON.Checked = True
 
-                        ' In 2x mode, a value the control rejects becomes the control's Maximum
-                        ' instead of aborting the whole update.
+                        ' In 2x mode, a value the control rejects becomes one of the control's
+                        ' limits instead of aborting the whole update.
                         Try
                             ioPanelList.Item(gControlIndex).max_value.Value = submission_short / 20
                         Catch ex As Exception
@@ -347,7 +347,7 @@ Partial Public Class frmMain
                         Try
                             ioPanelList.Item(gControlIndex).min_value.Value = submission_short2 / 20
                         Catch ex2 As Exception
-                            ioPanelList.Item(gControlIndex).min_value.Value = ioPanelList.Item(gControlIndex).min_value.Maximum
+                            ioPanelList.Item(gControlIndex).min_value.Value = If(submission_short2 / 20 < ioPanelList.Item(gControlIndex).min_value.Minimum, ioPanelList.Item(gControlIndex).min_value.Minimum, ioPanelList.Item(gControlIndex).min_value.Maximum)
                         End Try
 
                     Else
@@ -400,7 +400,7 @@ Partial Public Class frmMain
                         Try
                             ioPanelList.Item(gControlIndex).min_value.Value = tc_submission_short2 / 20
                         Catch ex2 As Exception
-                            ioPanelList.Item(gControlIndex).min_value.Value = ioPanelList.Item(gControlIndex).min_value.Maximum
+                            ioPanelList.Item(gControlIndex).min_value.Value = If(tc_submission_short2 / 20 < ioPanelList.Item(gControlIndex).min_value.Minimum, ioPanelList.Item(gControlIndex).min_value.Minimum, ioPanelList.Item(gControlIndex).min_value.Maximum)
                         End Try
                     Else
                         ioPanelList.Item(gControlIndex).twoX_OFF.Checked = True
