@@ -100,7 +100,7 @@ Partial Public Class frmMain
         Dim node As XmlNode
         'Sample String: 0x3535020100103DEC-809FC735
         'Convert hex to decimal -number tacked onto the end is unique identification number for the module
-        Dim part_number As Integer =
+        Dim part_number As Long =
             Int("&H" & Buffer.Substring(16, 2) & Buffer.Substring(14, 2) & Buffer.Substring(12, 2) & Buffer.Substring(10, 2))
         For Each node In xmlList
             ' In the chip list, part_number is decimal, while max_ee, max_firmware and eeprom_size
@@ -218,7 +218,6 @@ Partial Public Class frmMain
                     Return (False)
                 End If
                 If ascii_receive(COMPort, modbus_command, write_flag) = False Then
-                    i = i + 1
                     mRtrn = False
                 Else
                     mRtrn = True
