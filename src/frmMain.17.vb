@@ -55,8 +55,8 @@ Partial Public Class frmMain
                 End Try
                 'get TCP response
                 networkStream.ReadTimeout = MODBUS_TIMEOUT * 4
-                networkStream.Read(receive_buffer, 0, tcpClientA.ReceiveBufferSize)
-                string_captured = System.Text.Encoding.ASCII.GetString(receive_buffer)
+                Dim bytes_read As Integer = networkStream.Read(receive_buffer, 0, tcpClientA.ReceiveBufferSize)
+                string_captured = System.Text.Encoding.ASCII.GetString(receive_buffer, 0, bytes_read)
                 'if first byte is empty then request was invalid
                 If string_captured = "" Then
                     tcpClientA.Close()
@@ -68,9 +68,9 @@ Partial Public Class frmMain
                 ' Replies are comma-separated with a status word first. IPC and any unrecognised
                 ' status use up a retry; QFULL counts only toward the limit of ten, and the
                 ' command is sent again.
-                If result_string.Substring(0, 3) = "IPC" Then   'incomplete packet
+                If result_string.StartsWith("IPC", StringComparison.Ordinal) Then   'incomplete packet
                     retries += 1
-                ElseIf result_string.Substring(0, 3) = "RSP" Then   'response
+                ElseIf result_string.StartsWith("RSP", StringComparison.Ordinal) Then   'response
                     ' Same address prefixes as the requests built in read_registers.
                     If addressing_mode = 0 Then     'config device
                         holding_object = Hex(m_addr).PadLeft(2, "0")
@@ -131,7 +131,7 @@ Partial Public Class frmMain
                         tcpClientA.Close()
                         Return False
                     End If
-                ElseIf result_string.Substring(0, 5) = "QFULL" Then
+                ElseIf result_string.StartsWith("QFULL", StringComparison.Ordinal) Then
                     error_count += 1
                 Else                                'error
                     retries += 1
@@ -139,10 +139,10 @@ Partial Public Class frmMain
                 End If
             Loop
         Catch except As Exception
+            MsgBox(except.Message)
             Try
                 tcpClientA.Close()
             Catch closeEx As Exception
-                MsgBox(except.Message)
             End Try
             Return False
         End Try
@@ -185,12 +185,13 @@ Partial Public Class frmMain
 
                 'get TCP response
                 If reset_flag = True Then
+                    tcpClientA.Close()
                     Return True
                 End If
 
                 networkStream.ReadTimeout = MODBUS_TIMEOUT * 4
-                networkStream.Read(receive_buffer, 0, tcpClientA.ReceiveBufferSize)
-                string_captured = System.Text.Encoding.ASCII.GetString(receive_buffer)
+                Dim bytes_read As Integer = networkStream.Read(receive_buffer, 0, tcpClientA.ReceiveBufferSize)
+                string_captured = System.Text.Encoding.ASCII.GetString(receive_buffer, 0, bytes_read)
 
                 'if first byte is empty then request was invalid
                 If string_captured = "" Then
@@ -202,11 +203,11 @@ Partial Public Class frmMain
                 'first value in array will be either the error code or the command type
 
                 result_string = result_array(0)
-                If result_string.Substring(0, 3) = "IPC" Then   'incomplete packet
+                If result_string.StartsWith("IPC", StringComparison.Ordinal) Then   'incomplete packet
                     retries += 1
                     Continue While
 
-                ElseIf result_string.Substring(0, 3) = "RSP" Then   'response
+                ElseIf result_string.StartsWith("RSP", StringComparison.Ordinal) Then   'response
                     Dim counter As Integer = 0
                     ' A status of RSP0007 carries a number after its first seven characters, which
                     ' is stored in num_bytes; "RSP000712" gives 12.
@@ -243,7 +244,7 @@ Partial Public Class frmMain
                             Return True
                         End If
                     End If
-                ElseIf result_string.Substring(0, 5) = "QFULL" Then
+                ElseIf result_string.StartsWith("QFULL", StringComparison.Ordinal) Then
                     error_count += 1
                 Else                                'error
                     retries += 1
@@ -252,10 +253,10 @@ Partial Public Class frmMain
 
             End While
         Catch except As Exception
+            MsgBox(except.Message)
             Try
                 tcpClientA.Close()
             Catch closeEx As Exception
-                MsgBox(except.Message)
             End Try
             Return False
         End Try
@@ -632,7 +633,7 @@ Partial Public Class frmMain
     Public Sub RemoveRow(ByVal tableLayoutPanel As TableLayoutPanel, ByVal rowNumber As Integer)
         Dim tblControl As New Control
 
-        For Each tblControl In tableLayoutPanel.Controls
+        For Each tblControl In New System.Collections.ArrayList(tableLayoutPanel.Controls)
             Dim r As Integer = tableLayoutPanel.GetRow(tblControl)
             If r = rowNumber Then tableLayoutPanel.Controls.Remove(tblControl)
         Next

@@ -21,7 +21,9 @@ Public Class SetupTests
     <Fact>
     Public Sub TestConnectionWithNoGatewayShowsNotConnected()
         program.OnUI(Sub() main.ip_addr_box.Text = "127.0.0.2")
-        program.OnUI(Sub() main.btnTestCon.PerformClick())
+        Dim r As IAsyncResult = program.Begin(Sub() main.btnTestCon.PerformClick())
+        Assert.Equal("Connection refused", program.WaitMessage())
+        program.Finish(r)
         Assert.Equal("Not Connected", program.OnUI(Function() main.lblConStatus.Text))
         Assert.Equal("ERROR: The given Modbus Device is not a Modbus Master.", RadioJobs.ErrorShown(program))
     End Sub
