@@ -111,6 +111,7 @@ Partial Public Class frmMain
         If ascii_txrx(combuf, 5) = False Then
             set_error("")
             enter_flag = False
+            Exit Sub
         End If
         enter_flag = False
         ToolStripProgressBar2.Value = 40
