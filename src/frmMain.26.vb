@@ -74,9 +74,9 @@ Partial Public Class frmMain
                     TreeNode.SubItems.Add("---")
                     TreeNode.SubItems.Add("---")
                 Else
-                    ' Green, yellow and red are summed as the delivered share, e.g. 80 + 10 + 5
-                    ' with 5 missed shows "95 %".
-                    TreeNode.SubItems.Add((tList(ParentID).GreenCount + tList(ParentID).YellowCount + tList(ParentID).RedCount).ToString() + " %")
+                    ' Green, yellow and red are summed and divided by all packets as the delivered
+                    ' share, e.g. 80 + 10 + 5 with 5 missed shows "95 %".
+                    TreeNode.SubItems.Add(((tList(ParentID).GreenCount + tList(ParentID).YellowCount + tList(ParentID).RedCount) * 100 \ (tList(ParentID).GreenCount + tList(ParentID).YellowCount + tList(ParentID).RedCount + tList(ParentID).MissedCount)).ToString() + " %")
                     TreeNode.SubItems.Add(tList(ParentID).GreenCount)
                     TreeNode.SubItems.Item(TreeNode.SubItems.Count - 1).ForeColor = Color.Green
 
