@@ -76,6 +76,7 @@ Partial Public Class frmMain
 
             set_success()
         Catch ex As Exception
+            set_error(ex.Message)
 
 
         End Try
@@ -724,6 +725,7 @@ Partial Public Class frmMain
         response += "User-Agent: Mozilla/4.0 (compatible; MSIE 7.0; Windows NT 5.1; .NET CLR 1.1.4322; .NET CLR 2.0.50727; .NET CLR 3.0.4506.2152; .NET CLR) " + vbCr + vbLf
         response += "Host: 192.168.0.1 " + vbCr + vbLf
         response += "Connection: Keep-Alive " + vbCr + vbLf
+        response += vbCr + vbLf
 
 
         If Not ascii_txrx(response, 1) Then
