@@ -304,7 +304,7 @@ Public Class Register
             ' This uses the same hex text as UnsignedValue but targets a 16-bit signed type. Every
             ' read recomputes and overwrites rSignedValue, so the field only holds the result of
             ' the last read.
-            rSignedValue = Int(("&H" & rValue))
+            rSignedValue = BitConverter.ToInt16(BitConverter.GetBytes(UnsignedValue), 0)
             Return (rSignedValue)
         End Get
     End Property
