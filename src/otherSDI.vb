@@ -185,7 +185,7 @@ Partial Public Class otherSDI
             dDev.RegList(start_reg + 2) = tmp
             dDev.RegList(start_reg + 3) = tmp
             dDev.RegList(start_reg + 4) = tmp
-            dDev.RegList(start_reg + 5) = tmp
+            dDev.RegList(start_reg + 1) = tmp
             Return True
         End If
         If (isUnsigned) Then
