@@ -178,16 +178,24 @@ Public Class DeviceConfigTests
                                                                d.out_of_synch_box.Checked = True
                                                                d.submit.PerformClick()
                                                            End Sub, Sub(d)
-                                                                        program.OnUI(Sub() d.sdi_address_box.Value = 5)
+                                                                        program.OnUI(Sub()
+                                                                                         d.sdi_address_box.Value = 5
+                                                                                         ' Channel 1 (registers 11-20): enabled, step 2, register 16 set.
+                                                                                         d.setVals.RegList(11) = 1
+                                                                                         d.setVals.RegList(12) = 2
+                                                                                         d.setVals.RegList(16) = 7
+                                                                                     End Sub)
                                                                         Dim r As IAsyncResult = program.Begin(Sub() ProgramFixture.ClickLink(d.sdi_edit))
                                                                         Dim dialog As otherSDI = program.WaitForm(Of otherSDI)()
                                                                         program.OnUI(Sub()
+                                                                                         dialog.r_1_enable_box.Checked = False
                                                                                          dialog.r_9_enable_box.Checked = True
                                                                                          dialog.OK_Button.PerformClick()
                                                                                      End Sub)
                                                                         program.Finish(r)
                                                                     End Sub)
-        Assert.Equal("True,True,5,1", Values(Function() {p.enable_box.Checked, p.out_of_synch_box.Checked, p.sdi_address_box.Value, p.setVals.RegList(91)}))
+        ' Disabling channel 1 clears its enable and step and leaves register 16 as it was.
+        Assert.Equal("True,True,5,1,0,0,7", Values(Function() {p.enable_box.Checked, p.out_of_synch_box.Checked, p.sdi_address_box.Value, p.setVals.RegList(91), p.setVals.RegList(11), p.setVals.RegList(12), p.setVals.RegList(16)}))
     End Sub
 
     <Fact>
@@ -274,7 +282,10 @@ Public Class DeviceConfigTests
         Assert.Equal("1234,True,Analog IN 1,20", Values(Function() {p.nudRegNum1.Value, p.rbInput2.Checked, p.cbPushReg2.Text, p.nudSampleRate.Value}))
     End Sub
 
-    ''' <summary>A Send (or Flash Pattern read) that no device answers leaves the panel ready to retry.</summary>
+    ''' <summary>
+    ''' A Send (or Flash Pattern read) that no device answers leaves the panel ready to retry, and the
+    ''' Counter's preset update, sent last, ends in the error state.
+    ''' </summary>
     <Fact>
     Public Sub DevicePanelsStayUsableWhenTheDeviceDoesNotAnswer()
         GetDevice(1)
@@ -284,8 +295,11 @@ Public Class DeviceConfigTests
                 Panel(Of DeviceName)().submit.PerformClick()
                 Panel(Of PushRegisters)().submit.PerformClick()
                 Panel(Of FlashPattern)().flash_pattern_box.SelectedIndex = 0
+                Panel(Of BatteryRead)().enable_box.Checked = True
+                Panel(Of BatteryRead)().submit.PerformClick()
+                Panel(Of CounterInput)().update_preset.PerformClick()
             End Sub)
-        Assert.Equal("True,True,True,True,True", Values(Function() {program.Main.status_error_1.Visible, Panel(Of DefaultConditions)().submit.Enabled, Panel(Of DeviceName)().submit.Enabled, Panel(Of PushRegisters)().submit.Enabled, Panel(Of FlashPattern)().flash_pattern_box.Enabled}))
+        Assert.Equal("True,True,True,True,True,True", Values(Function() {program.Main.status_error_1.Visible, Panel(Of DefaultConditions)().submit.Enabled, Panel(Of DeviceName)().submit.Enabled, Panel(Of PushRegisters)().submit.Enabled, Panel(Of FlashPattern)().flash_pattern_box.Enabled, Panel(Of BatteryRead)().sample_interval.Enabled}))
     End Sub
 
     ''' <summary>A pattern sent by radio ID reads back by device address (FA replies).</summary>
