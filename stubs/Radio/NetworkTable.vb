@@ -1,5 +1,5 @@
 ' Stand-in for the network table that a MultiHop radio keeps, the part of the simulated network that
-' Network View reads (the program's read_device_formation_parameters, frmMain.29.vb). Each device holds:
+' Network View reads (the program's read_device_formation_parameters, frmMain.NetworkNodes.vb). Each device holds:
 '   7001        the number of devices in its table, 7002... their device addresses, its own first,
 '   7202...     the next hop toward each of them, in the same order (its own address for itself),
 '   7401-7404   green, yellow, red and missed packet counts,

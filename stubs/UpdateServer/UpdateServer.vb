@@ -1,5 +1,5 @@
 ' Stand-in for the maker's software update server, which can't be had. The program's update check
-' (check_for_updates, frmMain.27.vb) loads http://updates.example/software_version/mct.xml; started
+' (check_for_updates, frmMain.MiscHandlers.vb) loads http://updates.example/software_version/mct.xml; started
 ' with http_proxy pointing here, the program's request comes to this server as to a proxy, and it
 ' answers that path with a version document holding the version it was given.
 Imports System.IO
