@@ -537,11 +537,11 @@ Public Class AnalogInput
 
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel4_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -682,7 +682,7 @@ Public Class AnalogInput
     End Property
 
 
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If (gIsBig = True) Then
             Me.PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)

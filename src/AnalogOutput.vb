@@ -307,7 +307,7 @@ Public Class AnalogOutput
     ''' <summary>
     ''' Six defaults, with an Integer at index 4 and Booleans elsewhere.
     ''' </summary>
-    Private Sub AnalogInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AnalogOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sp_state.Add(False)
         sp_state.Add(False)
         sp_state.Add(False)
@@ -320,15 +320,15 @@ Public Class AnalogOutput
     ''' <summary>
     ''' Clicking empty panel area moves focus to frmMain.LinkLabel2.
     ''' </summary>
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel2.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel31_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -384,7 +384,7 @@ Public Class AnalogOutput
     End Property
 
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If (gIsBig = True) Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New System.Drawing.Point(790, 30)

@@ -317,11 +317,11 @@ Public Class BatteryRead
     Public Function enable_form() As Boolean
         sample_interval.Enabled = True
     End Function
-    Private Sub AnalogInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BatteryRead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -389,7 +389,7 @@ Public Class BatteryRead
 
         End Set
     End Property
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel8.Click
+    Private Sub Panel8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel8.Click
 
         If (gIsBig = True) Then
             PictureBox2.Image = My.Resources.small_black_plus_sign

@@ -247,15 +247,15 @@ Public Class CounterInput
     ''' <summary>
     ''' Clicking empty panel area moves focus to frmMain.LinkLabel2, away from this panel's inputs.
     ''' </summary>
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel4_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.Click
+    Private Sub Panel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -397,7 +397,7 @@ Public Class CounterInput
         End Get
     End Property
 
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If gIsBig = True Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)

@@ -184,7 +184,7 @@ Public Class DefaultConditions
 
     End Function
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
+    Private Sub Panel5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
         ' Hack to get around second click issue
         frmMain.LinkLabel2.Select()
     End Sub
@@ -247,7 +247,7 @@ Public Class DefaultConditions
         End Get
     End Property
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If gIsBig Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)

@@ -132,7 +132,7 @@ Public Class DeviceName
         dev_name_box.Enabled = True
     End Function
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
+    Private Sub Panel5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -195,7 +195,7 @@ Public Class DeviceName
         End Set
     End Property
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If gIsBig = True Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)

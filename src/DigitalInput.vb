@@ -446,7 +446,7 @@ Public Class DigitalInput
             sp_voltage.ForeColor = Color.Black
         End If
     End Sub
-    Private Sub AnalogInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DigitalInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sp_state.Add(False)
         sp_state.Add(False)
         sp_state.Add(False)
@@ -463,11 +463,11 @@ Public Class DigitalInput
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -582,7 +582,7 @@ Public Class DigitalInput
             gIsBig = value
         End Set
     End Property
-    Private Sub Panel4_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel4.Click
         '-- This sub will handle toggling of the expand/collapse of each dragged control
         If gIsBig = True Then
             PictureBox2.Image = My.Resources.small_black_plus_sign

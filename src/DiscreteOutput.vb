@@ -337,15 +337,15 @@ Public Class DiscreteOutput
     ''' Clicking a background panel moves focus to frmMain.LinkLabel2, away from this control's
     ''' inputs.
     ''' </summary>
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel2.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
         frmMain.LinkLabel2.Select()
     End Sub
     ''' <summary>
@@ -398,7 +398,7 @@ Public Class DiscreteOutput
             Return gIsBig
         End Get
     End Property
-    Private Sub Panel4_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         If gIsBig = True Then
             Me.PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)

@@ -559,7 +559,7 @@ Partial Public Class FlashPattern
         End If
     End Sub
 
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         If gIsBig Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Size = New Point(790, 30)

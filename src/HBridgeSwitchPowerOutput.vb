@@ -512,14 +512,14 @@ Public Class HBridgeSwitchPowerOutput
         End If
     End Sub
 
-    Private Sub Panel1_Paint(sender As Object, e As EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(sender As Object, e As EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(sender As Object, e As EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(sender As Object, e As EventArgs) Handles Panel2.Click
         frmMain.LinkLabel2.Select()
     End Sub
-    Private Sub Panel3_Paint(sender As Object, e As EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(sender As Object, e As EventArgs) Handles Panel3.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -721,7 +721,7 @@ Public Class HBridgeSwitchPowerOutput
         End Set
     End Property
 
-    Private Sub Panel8_Paint(sender As Object, e As EventArgs) Handles Panel8.Click
+    Private Sub Panel8_Click(sender As Object, e As EventArgs) Handles Panel8.Click
         If gIsBig = True Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New System.Drawing.Point(790, 30)

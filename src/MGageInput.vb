@@ -498,7 +498,7 @@ Public Class MGageInput
         End Set
     End Property
 
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If gIsBig Then
             'transform into small panel
             PictureBox2.Image = My.Resources.small_black_plus_sign

@@ -346,7 +346,7 @@ Public Class PushRegisters
 
     End Function
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
+    Private Sub Panel5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel5.Click
         ' Moves focus off the clicked panel to a control on the main form.
         frmMain.LinkLabel2.Select()
     End Sub
@@ -423,7 +423,7 @@ Public Class PushRegisters
         End Set
     End Property
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         If gIsBig Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Point(790, 30)
@@ -437,7 +437,7 @@ Public Class PushRegisters
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbInput1.CheckedChanged
+    Private Sub rbInput1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbInput1.CheckedChanged
         If rbInput1.Checked Then
             cbPushReg1.Visible = True
             nudRegNum1.Visible = False

@@ -507,19 +507,19 @@ Public Class SDIInput
         End If
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Panel1.Click
         My.Forms.frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As Object, ByVal e As EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Panel2.Click
         My.Forms.frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Panel3.Click
         My.Forms.frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sdi_edit.LinkClicked
+    Private Sub sdi_edit_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sdi_edit.LinkClicked
         Using otherDialog As New otherSDI
             otherDialog.Device = dDev
             ' On OK the edited registers replace dDev's, the address is re-applied from the box, and
@@ -657,7 +657,7 @@ Public Class SDIInput
         End Set
     End Property
 
-    Private Sub Panel8_Paint(ByVal sender As Object, ByVal e As EventArgs) Handles Panel8.Click
+    Private Sub Panel8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Panel8.Click
         If (gIsBig) Then
             Me.PictureBox2.Image = My.Resources.Resources.small_black_plus_sign
             Me.Size = New Size(790, 30)

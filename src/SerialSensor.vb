@@ -342,7 +342,7 @@ Public Class SerialSensor
         sample_interval.Enabled = True
     End Function
 
-    Private Sub AnalogInput_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub SerialSensor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Paint, Panel1.Click
@@ -427,7 +427,7 @@ Public Class SerialSensor
         End Set
     End Property
 
-    Private Sub Panel4_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         If gIsBig Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New System.Drawing.Point(790, 30)

@@ -436,15 +436,15 @@ Public Class SwitchPowerOutput
     ''' <summary>
     ''' Despite the name, this handles Click and moves focus to frmMain.LinkLabel2.
     ''' </summary>
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.Click
+    Private Sub Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
-    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
+    Private Sub Panel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel3.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -499,7 +499,7 @@ Public Class SwitchPowerOutput
         End Set
     End Property
 
-    Private Sub Panel8_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel8.Click
+    Private Sub Panel8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel8.Click
 
         If gIsBig Then
             Me.PictureBox2.Image = My.Resources.small_black_plus_sign

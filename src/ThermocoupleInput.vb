@@ -343,16 +343,16 @@ Public Class ThermocoupleInput
 
     End Function
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
+    Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
 
     End Sub
 
-    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
+    Private Sub Panel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel4.Click
         frmMain.LinkLabel2.Select()
 
     End Sub
-    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.Click
+    Private Sub Panel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.Click
         frmMain.LinkLabel2.Select()
     End Sub
 
@@ -495,7 +495,7 @@ Public Class ThermocoupleInput
 
     End Property
 
-    Private Sub Panel4_Paint(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel8.Click
+    Private Sub Panel8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel8.Click
         If gIsBig = True Then
             PictureBox2.Image = My.Resources.small_black_plus_sign
             Me.Size = New Size(790, 30)

@@ -442,14 +442,11 @@ Partial Public Class frmMain
         LinkLabel2.Select()
     End Sub
 
-    Private Sub GroupBox10_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles io_group_box.Enter
+    Private Sub io_group_box_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles io_group_box.Enter
         LinkLabel2.Select()
     End Sub
 
-    ''' <summary>
-    ''' Runs on Click, not Paint.
-    ''' </summary>
-    Private Sub TableLayoutPanel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableLayoutPanel1.Click
+    Private Sub TableLayoutPanel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableLayoutPanel1.Click
         LinkLabel2.Select()
     End Sub
 

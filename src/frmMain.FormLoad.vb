@@ -27,7 +27,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <param name="sender">The source of the event.</param>
     ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '---------------------------------------------------
         ' Variable Declarations
         '---------------------------------------------------

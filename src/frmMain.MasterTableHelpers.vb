@@ -490,7 +490,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub cPanel1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cPanel1.Click
+    Private Sub cPanel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cPanel1.Click
         Dim com1 As StaffDotNet.CollapsiblePanel.CollapsiblePanel
 
         Dim out As Object = ""
@@ -524,7 +524,7 @@ Partial Public Class frmMain
         ioTbl.ResumeLayout()
     End Sub
 
-    Private Sub TreeListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles TreeListView1.ColumnClick
+    Private Sub TreeListView1_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles TreeListView1.ColumnClick
         ' The clicked column is kept for the Timer2 pass, which refills the view after it is
         ' cleared here.
         gTLColumn = e.Column

@@ -6,13 +6,13 @@ Imports System.Math
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub TreeListView2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeListView2.ColumnClick
+    Private Sub TreeListView2_ColumnClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeListView2.ColumnClick
 
         MsgBox("here")
 
     End Sub
 
-    Private Sub TreeListView3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeListView3.ColumnClick
+    Private Sub TreeListView3_ColumnClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TreeListView3.ColumnClick
 
         MsgBox("here")
 

@@ -108,7 +108,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Same layout rule as rr_num_box_ValueChanged, applied to the write rows and wr tables.
     ''' </summary>
-    Private Sub wr_num_reg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wr_num_box.ValueChanged
+    Private Sub wr_num_box_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wr_num_box.ValueChanged
         Dim count As Integer = 0
         For count = 0 To wrList.Count - 1 Step 1
             If count >= wr_num_box.Value Then

@@ -51,7 +51,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub sConfigSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigSaveButton.Click
+    Private Sub ConfigSaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigSaveButton.Click
 
         Dim lVal As Double = 0
 

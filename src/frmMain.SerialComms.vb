@@ -11,7 +11,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Handles FormClosing, saving the IP and COM port choice.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.ip = ip_addr_box.Text
         My.Settings.comport = Me.ComPortsBox.SelectedItem
     End Sub
