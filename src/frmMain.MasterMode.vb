@@ -216,8 +216,8 @@ Partial Public Class frmMain
 
                     .lstLocalRegisters(x).Value = (1 + (x * 15 * decLoop))
                     .lstRemoteRegisters(x).Value = (1 + (x * 15 * decLoop))
-                    .lstPollTimeouts(x).Value = (8 + (x * 7 * decLoop))
-                    .lstSlaveIDs(x).Value = (1 + (x * 3 * decLoop))
+                    .lstPollTimeouts(x).Value = (clsRemoteIOTable.MIN_POLL + (x * 7 * decLoop))
+                    .lstSlaveIDs(x).Value = (clsRemoteIOTable.MIN_SLAVID + (x * 3 * decLoop))
 
                 Next
 
