@@ -633,7 +633,7 @@ Partial Public Class frmMain
     Public Sub RemoveRow(ByVal tableLayoutPanel As TableLayoutPanel, ByVal rowNumber As Integer)
         Dim tblControl As New Control
 
-        For Each tblControl In New System.Collections.ArrayList(tableLayoutPanel.Controls)
+        For Each tblControl In New ArrayList(tableLayoutPanel.Controls)
             Dim r As Integer = tableLayoutPanel.GetRow(tblControl)
             If r = rowNumber Then tableLayoutPanel.Controls.Remove(tblControl)
         Next
