@@ -631,7 +631,7 @@ Partial Public Class frmMain
     End Function
 
     Public Sub RemoveRow(ByVal tableLayoutPanel As TableLayoutPanel, ByVal rowNumber As Integer)
-        Dim tblControl As New Control
+        Dim tblControl As Control
 
         For Each tblControl In New ArrayList(tableLayoutPanel.Controls)
             Dim r As Integer = tableLayoutPanel.GetRow(tblControl)
