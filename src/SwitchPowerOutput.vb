@@ -434,7 +434,7 @@ Public Class SwitchPowerOutput
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this handles Click and moves focus to frmMain.LinkLabel2.
+    ''' Moves focus to frmMain.LinkLabel2.
     ''' </summary>
     Private Sub Panel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
         frmMain.LinkLabel2.Select()
