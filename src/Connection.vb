@@ -75,7 +75,7 @@ Public Class Connection
         Dim rsp() As String
         Dim rsp_code_str As String = ""
         Dim modbus_cmd_str As String = ""
-        Dim rsp_code As UShort
+        Dim reg_value As UShort
         Dim item As String = ""
         Dim return_str As String = ""
 
@@ -129,8 +129,8 @@ Public Class Connection
                                     ' Every field after the status code becomes one register in
                                     ' four hex characters: "255" becomes "00FF". Fields that do
                                     ' not convert are skipped.
-                                    rsp_code = CUShort(Int(item))
-                                    return_str += Hex(rsp_code).PadLeft(4, "0"c)
+                                    reg_value = CUShort(Int(item))
+                                    return_str += Hex(reg_value).PadLeft(4, "0"c)
                                 Catch vException As Exception
                                 End Try
                             End If
@@ -468,7 +468,7 @@ Public Class Connection
         Dim modbus_timeout_ctr As Integer = 0
         Dim sleep_inc As Integer = 25
         Dim bytein As Byte
-        Dim slcdb1 As Byte
+        Dim hex_char As Byte
         Dim modbus_reply As String
 
         Try
@@ -514,19 +514,19 @@ Public Class Connection
                 ' Adding &H30 maps nibbles 0 to 9 onto "0" to "9". Values above "9" get 7 more to
                 ' land on "A" to "F": 10 becomes &H3A, then &H41, which is "A". For example, a
                 ' byte of &H3F gives "3F".
-                slcdb1 = CByte((bytein >> 4) + &H30)
-                If slcdb1 > &H39 Then
-                    slcdb1 += &H7
+                hex_char = CByte((bytein >> 4) + &H30)
+                If hex_char > &H39 Then
+                    hex_char += &H7
                 End If
 
-                rec_array(ctr) = Chr(slcdb1)
+                rec_array(ctr) = Chr(hex_char)
                 ctr += 1
-                slcdb1 = CByte((bytein And &HF) + &H30)
-                If slcdb1 > &H39 Then
-                    slcdb1 += &H7
+                hex_char = CByte((bytein And &HF) + &H30)
+                If hex_char > &H39 Then
+                    hex_char += &H7
                 End If
 
-                rec_array(ctr) = Chr(slcdb1)
+                rec_array(ctr) = Chr(hex_char)
                 ctr += 1
             Loop
 

@@ -116,7 +116,7 @@ Public Class DefaultConditions
     End Sub
 
     Private Sub submit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles submit.Click
-        Dim command As String = ""
+        Dim payload As String = ""
 
         conn.set_sending()
 
@@ -125,11 +125,11 @@ Public Class DefaultConditions
         disable_form()
 
         ' WRITE SYSTEM PARAMS
-        command = build_sys_param_payload_string(4)
+        payload = build_sys_param_payload_string(4)
 
         ' An empty payload means the register count check or the payload build failed, so nothing
         ' is sent.
-        If command = "" Then
+        If payload = "" Then
             conn.set_error("")
             enable_form()
             Exit Sub
@@ -138,7 +138,7 @@ Public Class DefaultConditions
         write_system_params = True
         ' Writes four registers starting at 2951 in the order the payload was built. Reordering
         ' the fields in build_sys_param_payload_string changes which register gets each value.
-        If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 2951, 4, command, 1, 0) Then
+        If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 2951, 4, payload, 1, 0) Then
             write_system_params = False
             enable_form()
             Exit Sub
@@ -146,16 +146,16 @@ Public Class DefaultConditions
         write_system_params = False
 
         ' DEAL WITH THE 'power_save' register since it is not part of the configuration
-        Dim temp_string As String = ""
+        Dim power_save_payload As String = ""
         If power_save.Checked Then
-            temp_string = "0000"
+            power_save_payload = "0000"
         Else
-            temp_string = "0001"
+            power_save_payload = "0001"
         End If
         write_system_params = True
         ' The power-save register 6367 is written as a separate one-register write. It is reached
         ' only after the four-register write succeeds.
-        If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 6367, 1, temp_string, 1, 0) Then
+        If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), 6367, 1, power_save_payload, 1, 0) Then
             write_system_params = False
             enable_form()
             Exit Sub

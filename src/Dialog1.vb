@@ -261,7 +261,7 @@ Public Class Dialog1
         Dim inputbuffer(2047) As Char
         Dim byteslen As Integer = 0
         Dim i As Integer = 0
-        Dim cp_out As Byte
+        Dim byte_in As Byte
         Dim hex_char As Byte
 
         Try
@@ -292,10 +292,10 @@ Public Class Dialog1
             While byteslen < num_bytes
                 System.Windows.Forms.Application.DoEvents()
                 ' read input status
-                cp_out = CByte(port.ReadByte())
+                byte_in = CByte(port.ReadByte())
 
                 ' Get first four bits
-                hex_char = CByte((cp_out >> 4) + 48)
+                hex_char = CByte((byte_in >> 4) + 48)
                 ' Adding 48 maps a nibble of 0-9 to "0"-"9". Above 57, the extra 7 lands on
                 ' "A"-"F", so the byte &H3C becomes "3C" in upper case.
                 If hex_char > 57 Then hex_char = CByte(hex_char + 7)
@@ -303,7 +303,7 @@ Public Class Dialog1
                 byteslen += 1
 
                 ' Get second four bits
-                hex_char = CByte((cp_out And 15) + 48)
+                hex_char = CByte((byte_in And 15) + 48)
                 If hex_char > 57 Then hex_char = CByte(hex_char + 7)
                 inputbuffer(byteslen) = Chr(hex_char)
                 byteslen += 1
@@ -330,11 +330,9 @@ Public Class Dialog1
         Dim displayString As String = ""
         Dim StartingAD As UShort
         Dim num_valsToRead As UShort
-        Dim ByCntTo_R As UShort
+        Dim byte_count As UShort
         Dim recieveString As String = ""
-        Dim modFilesPrinted As String = ""
         Dim tempBuff As String = ""
-        Dim numFiles_toPrint As UShort
         Dim counter As Integer = 0
 
         Try
@@ -374,11 +372,11 @@ Public Class Dialog1
             If FuncCode = "03" Then
 
                 ' parse response of function code 3
-                ByCntTo_R = Int("&H" & Buffer.Substring(startIndex + 2, 2))
+                byte_count = Int("&H" & Buffer.Substring(startIndex + 2, 2))
 
                 ' For function 03, the byte count gives the length of the data, at two hex
                 ' characters per byte.
-                displayString = Buffer.Substring(startIndex + 4, ByCntTo_R * 2)
+                displayString = Buffer.Substring(startIndex + 4, byte_count * 2)
 
             ElseIf FuncCode = "10" Then
 
@@ -406,38 +404,38 @@ Public Class Dialog1
     ''' </summary>
     Public Function CRC(ByVal buf() As Byte, _
                         ByVal lbuf As Integer) As Integer
-        Dim us_reg_crc_hi As Integer = &HFFFF
+        Dim crc_reg As Integer = &HFFFF
         Dim i As Integer
         Dim j As Integer
-        Dim flag_check As Integer
+        Dim lsb As Integer
 
         For i = 0 To lbuf - 1
-            us_reg_crc_hi = us_reg_crc_hi Xor buf(i)
+            crc_reg = crc_reg Xor buf(i)
 
             For j = 0 To 7
-                flag_check = us_reg_crc_hi And &H1
+                lsb = crc_reg And &H1
                 ' Masking off bit 0 first makes the division by 2 exact, so this is a one-bit
                 ' right shift. The And &H7FFF keeps the result within 16 bits.
-                us_reg_crc_hi = ((us_reg_crc_hi And &HFFFE) / 2) And &H7FFF
-                If flag_check > 0 Then
-                    us_reg_crc_hi = us_reg_crc_hi Xor &HA001
+                crc_reg = ((crc_reg And &HFFFE) / 2) And &H7FFF
+                If lsb > 0 Then
+                    crc_reg = crc_reg Xor &HA001
                 End If
             Next
         Next
 
-        Return us_reg_crc_hi
+        Return crc_reg
 
     End Function
 
     Public Function appendCRC(ByVal command As String) As String
         ' str2hex packs two digits per byte, so Len / 2 is the byte count. The command must hold
         ' an even number of hex digits.
-        Dim trial As Integer = CRC(str2hex(command), Len(command) / 2)
-        Dim TL As Integer = trial >> 8
-        Dim TR As Integer = trial And 255
+        Dim crc_value As Integer = CRC(str2hex(command), Len(command) / 2)
+        Dim crc_high As Integer = crc_value >> 8
+        Dim crc_low As Integer = crc_value And 255
         ' Modbus RTU sends the CRC low byte first. For example, a CRC of &H1234 appends "34" and
         ' then "12".
-        command = command & Hex(TR).PadLeft(2, "0") & Hex(TL).PadLeft(2, "0")
+        command = command & Hex(crc_low).PadLeft(2, "0") & Hex(crc_high).PadLeft(2, "0")
         Return command
     End Function
 
@@ -741,7 +739,6 @@ Public Class Dialog1
 
     Private Sub send_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles send_button.Click
         Dim binary_val As UInt16 = 0
-        Dim modbus_command As String = ""
         Dim idx As Integer = 0
 
         set_sending()
@@ -752,8 +749,6 @@ Public Class Dialog1
             binary_val <<= 1            ' bit shift
             If cbList(idx).Checked = True Then binary_val += 1
         Next
-
-        modbus_command = Hex(binary_val).PadLeft(4, "0")          ' First byte of first module
 
         Me.s_ext_input = binary_val
 

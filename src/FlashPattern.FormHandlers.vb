@@ -482,7 +482,7 @@ Partial Public Class FlashPattern
         'insert converted hex to string
         data_str = Hex(chunk).PadLeft(16, "0") + data_str
 
-        'data_str now holds final converted hex data to sent to device starting from g_start_addr. reg_count variable holds how many register to write.
+        'data_str now holds final converted hex data to sent to device starting from gStartAddr. reg_count variable holds how many register to write.
         reg_count = data_str.Length / 4
 
         ' The flag is held True only while write_registers runs and is cleared on both outcomes.

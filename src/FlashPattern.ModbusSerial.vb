@@ -94,7 +94,7 @@ Partial Public Class FlashPattern
                     ' "1A" gives 10 + 0A = 1A.
                     byte_val = CType((bytes(2 * j) << 4), Byte)
                     byte_val = CType((byte_val + bytes((2 * j) + 1)), Byte)
-                    txbuf(j) = CType(byte_val, Byte)
+                    txbuf(j) = byte_val
 
                 Next
 
@@ -146,7 +146,7 @@ Partial Public Class FlashPattern
         ' ends in False.
         Dim buf As Char() = New Char(2047) {}
         Dim a_byte As Byte
-        Dim x As Byte
+        Dim hex_char As Byte
         Dim i As Integer
         Dim j As Integer
         Dim count As Integer = 0
@@ -196,20 +196,20 @@ Partial Public Class FlashPattern
 
                 ' Adding 7 past "9" jumps from ":" to "A", so nibble 12 becomes 48 + 12 + 7 = 67,
                 ' which is "C", giving uppercase hex.
-                x = CType(((a_byte >> 4) + Asc("0")), Byte)
-                If (x > Asc("9")) Then
-                    x = CType((x + 7), Byte)
+                hex_char = CType(((a_byte >> 4) + Asc("0")), Byte)
+                If (hex_char > Asc("9")) Then
+                    hex_char = CType((hex_char + 7), Byte)
                 End If
 
-                buf(i) = Chr(x)
+                buf(i) = Chr(hex_char)
                 i += 1
 
-                x = CType(((a_byte And &HF) + Asc("0")), Byte)
-                If (x > Asc("9")) Then
-                    x = CType((x + 7), Byte)
+                hex_char = CType(((a_byte And &HF) + Asc("0")), Byte)
+                If (hex_char > Asc("9")) Then
+                    hex_char = CType((hex_char + 7), Byte)
                 End If
 
-                buf(i) = Chr(x)
+                buf(i) = Chr(hex_char)
                 i += 1
 
             Loop
@@ -312,7 +312,7 @@ Partial Public Class FlashPattern
 
         Dim i As Integer
         Dim temp As String
-        Dim temp2 As UInt16
+        Dim device_addr As UInt16
         Dim index As Integer
         Dim flash_pattern As String
         Dim iCount As Integer
@@ -332,7 +332,7 @@ Partial Public Class FlashPattern
         ' F8 and FA (Device Address mode) replies both carry a two-byte address before the function.
         If (Buffer.Substring(0, 2) = "F8" Or Buffer.Substring(0, 2) = "FA") Then
             i = 6
-            temp2 = CType(Int("&H" & Buffer.Substring(2, 4)), UInt16)
+            device_addr = CType(Int("&H" & Buffer.Substring(2, 4)), UInt16)
         Else
             i = 2
             slave_id = CType(Int("&H" & Buffer.Substring(0, 2)), UInt16)
@@ -516,7 +516,7 @@ Partial Public Class FlashPattern
         Dim j As Integer
         Dim k As Integer
         Dim p As Integer
-        Dim temp2 As Byte
+        Dim byte_val As Byte
 
         Dim resultArray(Len(str) - 1) As Byte
         ReDim txbuf(Len(str) \ 2 - 1)
@@ -583,10 +583,10 @@ Partial Public Class FlashPattern
 
         For j = 0 To (txbuf.Length - 1)
 
-            temp2 = CType((resultArray(2 * j) << 4), Byte)
+            byte_val = CType((resultArray(2 * j) << 4), Byte)
 
-            temp2 = CType(temp2 + resultArray((2 * j) + 1), Byte)
-            txbuf(j) = CType(temp2, Byte)
+            byte_val = CType(byte_val + resultArray((2 * j) + 1), Byte)
+            txbuf(j) = byte_val
 
         Next
 
@@ -604,7 +604,7 @@ Partial Public Class FlashPattern
         Try
 
             If (err_index = 1) Then
-                result = "ERROR: Modbus Slave " + CType(frmMain.slave_id.Value.ToString(), String) + " is not responding."
+                result = "ERROR: Modbus Slave " + frmMain.slave_id.Value.ToString() + " is not responding."
             Else
                 result = ""
             End If

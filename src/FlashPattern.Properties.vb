@@ -65,7 +65,7 @@ Partial Public Class FlashPattern
             ByVal retry_count As Integer _
         ) As Boolean
 
-        Dim TX As Boolean
+        Dim first_try As Boolean
         Dim RX As Boolean = False
         Dim retries As Integer = 0
 
@@ -85,13 +85,13 @@ Partial Public Class FlashPattern
         global_modbus_command = modbus_command
         '*************************************
 
-        TX = True
+        first_try = True
         ' Attempts stop at the first good reply. A failed transmit ends the call at once with no
         ' retry; only a failed receive leads to another pass.
         For retries = 0 To retry_count
 
             '*** Transmit a modbus message
-            If modbus_transmit(modbus_command, COMport, TX) = False Then
+            If modbus_transmit(modbus_command, COMport, first_try) = False Then
                 ' The port is closed on every way out of this function, so each call opens it
                 ' afresh and callers should not expect it to stay open afterwards.
                 COMport.Close()
@@ -99,15 +99,15 @@ Partial Public Class FlashPattern
             End If
 
             '*** Receive a modbus message
-            If modbus_receive(COMport, TX) = False Then
+            If modbus_receive(COMport, first_try) = False Then
                 RX = False
             Else
                 RX = True
                 COMport.Close()
                 Return True
             End If
-            ' Only the first pass sends with TX set to True; every later pass sends with it False.
-            TX = False
+            ' Only the first pass sends with first_try set to True; every later pass sends with it False.
+            first_try = False
 
         Next
 

@@ -119,32 +119,32 @@ Public Class PushRegisters
 
     Public Function getSampleRate(ByVal tString As String) As String
 
-        Dim xint As System.UInt32
+        Dim frame_count As System.UInt32
         Try
             If tString = "10 seconds" Then
                 ' The value is seconds divided by the frame time, sent as eight hex digits, e.g.
                 ' "1 minute" with g_frame 0.5 gives 120, "00000078". An unlisted label returns
                 ' only four digits.
-                xint = (10 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (10 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "20 seconds" Then
-                xint = (20 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (20 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "30 seconds" Then
-                xint = (30 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (30 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "1 minute" Then
-                xint = (60 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (60 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "5 minutes" Then
-                xint = (300 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (300 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "15 minutes" Then
-                xint = (900 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (900 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             ElseIf tString = "30 minutes" Then
-                xint = (1800 / g_frame)
-                Return Hex(xint).PadLeft(8, "0")
+                frame_count = (1800 / g_frame)
+                Return Hex(frame_count).PadLeft(8, "0")
             Else
                 Return "0000"
             End If
@@ -164,7 +164,7 @@ Public Class PushRegisters
         Dim pl_string As String = ""
         Dim read_string As String = ""
         Dim ret_string As String
-        Dim xint As System.UInt32
+        Dim frame_count As System.UInt32
         Dim x As Integer = 0
 
         Try
@@ -172,11 +172,11 @@ Public Class PushRegisters
                 ' Seconds are converted to frame counts, e.g. 30 s with g_frame 0.5 gives 60, sent
                 ' as "0000003C". A g_frame of 0 gives an infinite quotient that fails the UInt32
                 ' conversion and ends in the Catch.
-                xint = CType(nudSampleRate.Value / g_frame, UInt32)
-                pl_string &= Hex(xint).PadLeft(8, "0")
+                frame_count = CType(nudSampleRate.Value / g_frame, UInt32)
+                pl_string &= Hex(frame_count).PadLeft(8, "0")
 
-                xint = CType(nudMasterInterval.Value / g_frame, UInt32)
-                pl_string &= Hex(xint).PadLeft(8, "0")
+                frame_count = CType(nudMasterInterval.Value / g_frame, UInt32)
+                pl_string &= Hex(frame_count).PadLeft(8, "0")
 
                 ' A modulus of 0 is replaced by 16, and the replacement is kept in the field, so
                 ' later reads of RandomModulus return 16.
@@ -266,7 +266,7 @@ Public Class PushRegisters
     ''' </summary>
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
 
-        Dim global_payload_string As String = ""
+        Dim payload_string As String = ""
         Dim quant_regs, start_addr, end_addr As Integer
         Dim key As String = ""
         Dim cnode As XmlNode
@@ -296,11 +296,11 @@ Public Class PushRegisters
                     start_addr = Int(cnode("start_addr").InnerText)
                     ' The address range is inclusive, e.g. start 100 and end 104 give 5 registers.
                     quant_regs = (Int(cnode("end_addr").InnerText) - start_addr) + 1
-                    global_payload_string = build_payload_string(quant_regs, key)
+                    payload_string = build_payload_string(quant_regs, key)
 
                     ' On any failure the loop stops at this section. Sections already written stay
                     ' written on the device.
-                    If global_payload_string = "" Then
+                    If payload_string = "" Then
                         conn.set_error("")
                         enable_form()
                         Exit Sub
@@ -308,7 +308,7 @@ Public Class PushRegisters
                         ' write_device_params is True only while a write is in progress.
                         write_device_params = True
 
-                        If Not conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, start_addr, quant_regs, global_payload_string, 1, 0) Then
+                        If Not conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, start_addr, quant_regs, payload_string, 1, 0) Then
                             write_device_params = False
                             conn.set_error("")
                             enable_form()

@@ -67,21 +67,21 @@ Public Class SelectComms
         ' go through here or set them itself.
         modbus_command_length = modbus_command.Length
         global_modbus_command = modbus_command
-        Dim send_once As Boolean = True
+        Dim first_try As Boolean = True
 
         ' A failed receive advances cNT once, at Next. So retry_count 0 gives one attempt and each
-        ' extra count adds one retry. Only the first attempt passes send_once as True.
+        ' extra count adds one retry. Only the first attempt passes first_try as True.
         For cNT = 0 To retry_count
-            If modbus_transmit(modbus_command, cp, send_once) = False Then
+            If modbus_transmit(modbus_command, cp, first_try) = False Then
                 Return False
             End If
-            If modbus_receive(cp, send_once) = False Then
+            If modbus_receive(cp, first_try) = False Then
                 bRes = False
             Else
                 bRes = True
                 Return True
             End If
-            send_once = False
+            first_try = False
         Next cNT
 
        
@@ -290,7 +290,7 @@ Public Class SelectComms
 
         idx = 0
 
-        Dim modbus_command As String = ""
+        Dim reg_data As String = ""
         Dim offset As Integer
         Try
             'calculate CRC of response
@@ -326,7 +326,7 @@ Public Class SelectComms
                 ' after the function code and is count*2 digits long; for example "02" takes
                 ' "0001" from "...03020001...".
                 regStart = Int("&H" & Buffer.Substring(offset + 2, 2))
-                modbus_command = Buffer.Substring(offset + 4, regStart * 2)
+                reg_data = Buffer.Substring(offset + 4, regStart * 2)
 
             ElseIf (sVal = "10") Then
                 regStart = Int("&H" & Buffer.Substring(offset + 2, 2))
@@ -368,15 +368,15 @@ Public Class SelectComms
     ' for this to work, the command must be in ASCII charcters internally
     '
     Function appendCRC(ByVal command As String) As String
-        Dim crca As Integer, crc1L As Integer, crc1H As Integer
+        Dim crc_value As Integer, crc_high As Integer, crc_low As Integer
         ' The command must have an even number of hex digits; each pair is one byte, so Len / 2 is
         ' the byte count.
-        crca = CRC(str2hex(command), Len(command) / 2)
-        ' crc1L takes the high byte and crc1H the low byte, and the low byte is appended first,
-        ' which is Modbus RTU order. For example, crca = &H0A84 appends "840A".
-        crc1L = crca >> 8              'high byte
-        crc1H = crca And &HFF        'low byte
-        command = command & Hex(crc1H).PadLeft(2, "0") & Hex(crc1L).PadLeft(2, "0")
+        crc_value = CRC(str2hex(command), Len(command) / 2)
+        ' crc_high takes the high byte and crc_low the low byte, and the low byte is appended first,
+        ' which is Modbus RTU order. For example, crc_value = &H0A84 appends "840A".
+        crc_high = crc_value >> 8              'high byte
+        crc_low = crc_value And &HFF        'low byte
+        command = command & Hex(crc_low).PadLeft(2, "0") & Hex(crc_high).PadLeft(2, "0")
         Return command
     End Function
     '

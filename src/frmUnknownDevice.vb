@@ -75,11 +75,11 @@ Public Class frmUnknownDevice
         Dim sPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\EvvoVio\UserVariables.xml"
         Dim num As Integer = 0
 
-        Dim tmp As New List(Of String)
+        Dim template_names As New List(Of String)
         Dim ctr As Integer = 0
         Try
             For ctr = 0 To ListBox1.Items.Count - 1
-                tmp.Add(ListBox1.Items.Item(ctr))
+                template_names.Add(ListBox1.Items.Item(ctr))
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -87,7 +87,7 @@ Public Class frmUnknownDevice
 
         Using f As New frmDeviceTemplate
             f.TemplateName = temp_name
-            f.TemplateNameList = tmp
+            f.TemplateNameList = template_names
 
             ' The list is reloaded from the file only on OK. A cancelled edit leaves the names as they
             ' were.
