@@ -323,7 +323,7 @@ WriteHAddressAndOffset:
         Dim currLine As Integer = 0
         Dim block_addr_hex As String = ""
         Dim max_addr As Integer = 0
-        Dim End_Char As Integer
+        Dim num_blocks As Integer
         'Local Variable that holds the Original BaudRate
         Dim origBaud As Integer = COMPort.BaudRate
         Dim sw As StreamWriter
@@ -412,13 +412,13 @@ WriteHAddressAndOffset:
                     ' The / operator gives a Double, and CType rounds it to the nearest whole
                     ' number. MAX_HEX_ADDR 32768 with BLOCK_SIZE 128 gives 256 block reads.
                     ToolStripProgressBar2.Maximum = CType(MAX_HEX_ADDR / BLOCK_SIZE, Integer)
-                    End_Char = CType(MAX_HEX_ADDR / BLOCK_SIZE, Integer)
+                    num_blocks = CType(MAX_HEX_ADDR / BLOCK_SIZE, Integer)
                 ElseIf type.ToUpper = "EEPROM" Then
                     ToolStripProgressBar2.Maximum = CType(EE_SIZE / BLOCK_SIZE, Integer)
-                    End_Char = CType(EE_SIZE / BLOCK_SIZE, Integer)
+                    num_blocks = CType(EE_SIZE / BLOCK_SIZE, Integer)
                 End If
 
-                For currLine = 0 To End_Char - 1
+                For currLine = 0 To num_blocks - 1
                     step_tBar(1)
                     block_addr_hex = (Hex(currLine)).PadLeft(4, "0"c)
 
@@ -509,7 +509,7 @@ WriteHAddressAndOffset:
         Dim success As Boolean = True
         Dim currLine As Integer = 0
         Dim block_addr_hex As String = ""
-        Dim max_addr As String = ""
+        Dim packet_len_hex As String = ""
 
         'Verify overwrite existing Output Files or on Load
         If (type = "HEX" And hex_text_box.Text = "") Or (type = "EEPROM" And ee_text_box.Text = "") Then
@@ -566,7 +566,7 @@ WriteHAddressAndOffset:
         ret_val = ret_val & ComputeChecksum(ret_val)
 
         Dim startingAddress As Integer
-        Dim checkStartingAddress As String = ""
+        Dim file_pn As String = ""
 
         While success = True
 
@@ -600,7 +600,7 @@ WriteHAddressAndOffset:
                         ' Cleared first so the comparison below sees no value left from an earlier
                         ' load.
                         g_hexPN = ""
-                        checkStartingAddress = ""
+                        file_pn = ""
                         ' The offset 528 is a character index into HEX_BUF, which is byte 264.
                         ' HEX_BUF is the same builder that hex_write_Click passes in as BUFF.
                         startingAddress = 528
@@ -610,15 +610,15 @@ WriteHAddressAndOffset:
                                 Int("&H" & HEX_BUF.ToString(i, 2)) > &H39 Then
 
                                 'Calls Function to Get Changed Addressing Offset
-                                checkStartingAddress = try_other_addressing_hex(False)
+                                file_pn = try_other_addressing_hex(False)
                             Else
-                                checkStartingAddress = checkStartingAddress & Chr(CType("&H" & HEX_BUF.ToString(i, 2), Integer))
+                                file_pn = file_pn & Chr(CType("&H" & HEX_BUF.ToString(i, 2), Integer))
                             End If
                         Next
 
 
                         'Splices out the PN, since long PNs need to be sliced
-                        checkStartingAddress = checkStartingAddress.Substring(0, 6)
+                        file_pn = file_pn.Substring(0, 6)
 
                         'Send/Receive Firmware Part Number and Firmware Version
                         Dim hex_index As String
@@ -643,7 +643,7 @@ WriteHAddressAndOffset:
                         ' Compared as numbers, so leading zeros do not matter: "001234" equals
                         ' "1234". A value that is not numeric throws and is reported as a
                         ' mismatch.
-                        If Int(checkStartingAddress) <> Int(g_hexPN) Then
+                        If Int(file_pn) <> Int(g_hexPN) Then
                             MsgBox("Device Part Number and File Part Number do not match." & Environment.NewLine & _
                                 "The device will not be programmed.")
                             set_error("")
@@ -654,17 +654,16 @@ WriteHAddressAndOffset:
 
                     ElseIf type.ToUpper = "EEPROM" Then
                         g_eePN = ""
-                        checkStartingAddress = ""
-                        startingAddress = 1476
+                        file_pn = ""
                         ' Character index 0x5C4 (1476) is byte 738. Unlike the firmware path,
                         ' these six bytes are not checked for digits.
                         startingAddress = &H5C4
                         For i = startingAddress To startingAddress + 10 Step 2
-                            checkStartingAddress = checkStartingAddress & Chr(CType("&H" & EE_BUF.ToString(i, 2), Integer))
+                            file_pn = file_pn & Chr(CType("&H" & EE_BUF.ToString(i, 2), Integer))
                         Next
 
                         'Splices out the PN, since long PNs need to be sliced
-                        checkStartingAddress = checkStartingAddress.Substring(0, 6)
+                        file_pn = file_pn.Substring(0, 6)
 
                         Dim hex_index As String
                         hex_index = (Hex(EE_VER_BLOCK).PadLeft(4, "0"c))
@@ -684,7 +683,7 @@ WriteHAddressAndOffset:
                         get_ee_pn = False
 
                         read_ee_dev_box.Text = ""
-                        If Int(checkStartingAddress) <> Int(g_eePN) Then
+                        If Int(file_pn) <> Int(g_eePN) Then
                             MsgBox("Device Part Number and File Part Number do not match." & Environment.NewLine & _
                                 "The device will not be programmed.")
                             set_error("")
@@ -718,7 +717,7 @@ WriteHAddressAndOffset:
                 ' The length field is BLOCK_SIZE plus the two address bytes. block_addr_hex is
                 ' four digits for block numbers up to FFFF, so with BLOCK_SIZE 128 this gives 130,
                 ' "0082", which is sent as 82 00.
-                max_addr = Hex(BLOCK_SIZE + (block_addr_hex.Length / 2)).PadLeft(4, "0"c)
+                packet_len_hex = Hex(BLOCK_SIZE + (block_addr_hex.Length / 2)).PadLeft(4, "0"c)
 
                 If type.ToUpper = "HEX" Then
                     ret_val = "F44021"
@@ -733,7 +732,7 @@ WriteHAddressAndOffset:
                     Exit Function
                 End If
 
-                ret_val = ret_val & max_addr.Substring(2, 2) & max_addr.Substring(0, 2)
+                ret_val = ret_val & packet_len_hex.Substring(2, 2) & packet_len_hex.Substring(0, 2)
                 ' Write packet: prefix, length low byte first, block number low byte first, one
                 ' block of data, checksum.
                 ret_val = ret_val & block_addr_hex.Substring(2, 2) & block_addr_hex.Substring(0, 2) & BUFF.ToString(currLine, BLOCK_SIZE * 2)

@@ -281,26 +281,26 @@ Partial Public Class frmMain
                 Return True
             End If
 
-            Dim ctrl_indx As Integer = 0
-            Dim last_index As Integer = 0
+            Dim start_reg As Integer = 0
+            Dim reg_count As Integer = 0
             Dim control_type As String = ""
             Dim pb_steps As Double = 0
 
             Dim tbl As XmlElement = gDeviceNode.Item("io_parameters").Item("param_sections")
-            Dim frame As XmlNodeList = tbl.GetElementsByTagName("group")
+            Dim group_nodes As XmlNodeList = tbl.GetElementsByTagName("group")
 
 
             ' For example, Maximum 100 with 3 groups gives 33.33 per step; CInt rounds it to 33,
             ' so the bar ends at 99. With no groups the loop never runs, so the infinite step is
             ' never used.
-            pb_steps = (ToolStripProgressBar2.Maximum / (frame.Count))
+            pb_steps = (ToolStripProgressBar2.Maximum / (group_nodes.Count))
 
 
-            For Each t As XmlNode In frame
+            For Each t As XmlNode In group_nodes
 
-                ctrl_indx = Int(t.Item("start_addr").InnerText)
+                start_reg = Int(t.Item("start_addr").InnerText)
                 ' This is a register count, not an index: start 100 and end 109 give 10 registers.
-                last_index = Int(t.Item("end_addr").InnerText) - ctrl_indx + 1
+                reg_count = Int(t.Item("end_addr").InnerText) - start_reg + 1
 
                 gControlIndex = CInt(Int(t.Item("control_index").InnerText))
                 ' Takes the first attribute of the enclosing element, by position.
@@ -311,7 +311,7 @@ Partial Public Class frmMain
                 ' section's read.
                 get_device_params = True
 
-                If Not read_registers(gAddressingMode, CType(slave_id.Value, Integer), ctrl_indx, last_index, 1, 0) Then
+                If Not read_registers(gAddressingMode, CType(slave_id.Value, Integer), start_reg, reg_count, 1, 0) Then
                     set_error(return_error(1, 0))
                     get_device_params = False
                     Return False
@@ -397,17 +397,14 @@ Partial Public Class frmMain
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UShort
         Dim t As Double = 0.0
-        Dim Vvar As Double = 28.9388
-        Dim mod1 As Double = 1.255
-        Dim mconst As Double = -34.68
 
         If Vout >= 28.5 Then
             Return 1
         ElseIf Vout <= 4.5 Then
             Return 255
         Else
-            t = mconst * (Vout - Vvar)
-            t = t / (Vout - mod1)
+            t = -34.68 * (Vout - 28.9388)
+            t = t / (Vout - 1.255)
         End If
 
         Return CUShort(Math.Min(t, 255))

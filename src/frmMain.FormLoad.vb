@@ -33,7 +33,7 @@ Partial Public Class frmMain
         '---------------------------------------------------
         Dim directory As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\EvvoVio"
         Dim dirPath As New System.IO.DirectoryInfo(directory)
-        Dim ComPort As String
+        Dim portName As String
         Dim xmlPath As String
         'check if directory exists
         If Not dirPath.Exists Then
@@ -50,17 +50,17 @@ Partial Public Class frmMain
         ' The file is created only when missing, so templates saved in earlier runs are never
         ' overwritten.
         If Not File.Exists(xmlPath) Then
-            Dim xmlDoc As XmlDocument = New XmlDocument()
+            Dim templatesDoc As XmlDocument = New XmlDocument()
             Dim rootNode As XmlElement
             ' The encoding and standalone values are Nothing, so the declaration carries only
             ' version 1.0.
-            Dim dec As XmlDeclaration = xmlDoc.CreateXmlDeclaration("1.0", Nothing, Nothing)
-            xmlDoc.AppendChild(dec)
-            rootNode = xmlDoc.CreateElement("templates")
-            xmlDoc.AppendChild(rootNode)
+            Dim dec As XmlDeclaration = templatesDoc.CreateXmlDeclaration("1.0", Nothing, Nothing)
+            templatesDoc.AppendChild(dec)
+            rootNode = templatesDoc.CreateElement("templates")
+            templatesDoc.AppendChild(rootNode)
             ' A new file holds only the declaration and an empty root, <?xml
             ' version="1.0"?><templates />, meaning no templates yet.
-            xmlDoc.Save(xmlPath)
+            templatesDoc.Save(xmlPath)
         End If
 
         'allow all threads to show unhandled exceptions
@@ -114,8 +114,8 @@ Partial Public Class frmMain
             Try
                 ' If the machine has no serial ports the box stays empty. The items are sorted
                 ' later, when Sorted is set to True.
-                For Each ComPort In My.Computer.Ports.SerialPortNames
-                    ComPortsBox.Items.Add(ComPort)
+                For Each portName In My.Computer.Ports.SerialPortNames
+                    ComPortsBox.Items.Add(portName)
                 Next
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -488,7 +488,7 @@ Partial Public Class frmMain
                 item.Visible = False
             Next
 
-            Dim innerPnl As New Panel
+            Dim innerPnl As Panel
             For Each innerPnl In cInnerPanelList
                 ' The inner panel sits 25 pixels down inside its collapsible panel. Equal
                 ' minimum, maximum and size pin it at 790x160, matching the ExpandedHeight of

@@ -10,7 +10,7 @@ Partial Public Class frmMain
         Dim DataStartIndex As Integer = 0
         Dim ModbusFunc As String = ""
         Dim tmp As String = ""
-        Dim low As UShort
+        Dim unit_id As UShort
         Dim function_code As Integer
         Dim valid_response As Boolean
         Dim address As UShort
@@ -18,7 +18,7 @@ Partial Public Class frmMain
         Dim data As String = ""
         Dim buffer_length As Integer = 0
         Dim temp As Integer = 0
-        Dim frame_size As UShort
+        Dim byte_count As UShort
         Dim temp_short As UShort
         Dim i As Integer
 
@@ -54,18 +54,18 @@ Partial Public Class frmMain
                     DataStartIndex = 2
 
                     'Unit ID
-                    low = Int("&H" + Buffer.Substring(0, 2))
+                    unit_id = Int("&H" + Buffer.Substring(0, 2))
                 End If
                 'Modbus Function
                 ModbusFunc = Buffer.Substring(DataStartIndex, 2)
                 If (ModbusFunc = "03") Then
                     'Low byte of bytes to follow
-                    frame_size = Int("&H" + Buffer.Substring(DataStartIndex + 2, 2))
-                    ' frame_size is the byte count from the reply, so data holds twice that many
+                    byte_count = Int("&H" + Buffer.Substring(DataStartIndex + 2, 2))
+                    ' byte_count comes from the reply, so data holds twice that many
                     ' hex characters. A count of 04 gives 8 characters, or two registers.
-                    data = Buffer.Substring(DataStartIndex + 4, frame_size * 2)
+                    data = Buffer.Substring(DataStartIndex + 4, byte_count * 2)
                 ElseIf (ModbusFunc = "10") Then
-                    frame_size = Int("&H" + Buffer.Substring(DataStartIndex + 2, 2))
+                    byte_count = Int("&H" + Buffer.Substring(DataStartIndex + 2, 2))
                 End If
 
                 ' The flags are tested in this order and only the first one set is handled. A
@@ -296,7 +296,7 @@ Partial Public Class frmMain
                 ElseIf (get_software_info) Then
                     buffer_length = data.Length
                     While buffer_length >= 2
-                        temp_short = CType(Int("&H" + data.Substring(buffer_length - 2, 2)), Short)
+                        temp_short = Int("&H" + data.Substring(buffer_length - 2, 2))
                         ' Bytes outside 32 to 122 become a space rather than being dropped, so tmp
                         ' keeps one character per byte and the fixed 10-character offsets below
                         ' stay aligned.

@@ -71,7 +71,7 @@ hasresponse:
                 Application.DoEvents()
                 Dim ch As Byte = CByte(COMPort.ReadByte())
                 'Put bytes into character array
-                highnib = CType(CType(ch >> 4, Byte) + 48, Byte)
+                highnib = CType((ch >> 4) + 48, Byte)
 
                 ' Maps a nibble to uppercase hex: 0xB gives 11+48=59, plus 7 is 66, "B".
                 If highnib > 57 Then

@@ -86,7 +86,7 @@ Partial Public Class frmMain
         Dim num_bytes_to_compare As Integer = 0
         Dim address As Integer = 0
         Dim current_start_address As Integer = 0
-        Dim value_to_compare As String = 0
+        Dim value_to_compare As String = ""
 
         Try
             'find the number of bytes to copy from buffer to current start address - HEX(12-13) + HEX(10-11)
@@ -272,7 +272,7 @@ Partial Public Class frmMain
         Dim retry_command As Boolean = False
         Dim count As Integer = 0
         Dim command_to_mh As String = ""
-        Dim tFlag As Boolean
+        Dim first_try As Boolean
 
         If modB_serial_cb.Checked = True Then
             ' The serial path opens the port with its current settings. Unlike modbus_txrx, it
@@ -288,24 +288,24 @@ Partial Public Class frmMain
             End If
             modbus_command_length = modbus_command.Length
             global_modbus_command = modbus_command
-            tFlag = True
+            first_try = True
             ' Makes retry_count + 1 attempts. Only the first passes True to byte_transmit and
             ' byte_receive, and the port is closed again on every exit.
             For count = 0 To retry_count
                 'enque packet into to tx
-                If Not byte_transmit(modbus_command, tFlag) Then
+                If Not byte_transmit(modbus_command, first_try) Then
                     COMPort.Close()
                     Return False
                 End If
                 'de-queue response from device
-                If Not byte_receive(tFlag) Then
+                If Not byte_receive(first_try) Then
                     retry_command = False
                 Else
                     retry_command = True
                     COMPort.Close()
                     Return True
                 End If
-                tFlag = False
+                first_try = False
             Next
             If Not retry_command = True Then
                 COMPort.Close()
@@ -496,7 +496,6 @@ Partial Public Class frmMain
 
             '-------------------------------------------------------
             ' CRC may or may not be present....for now, lets check if the CRC is present
-            temp_str = ""
             temp_str = appendCRC(data_y)
 
             ' Do we have a CRC
@@ -585,7 +584,7 @@ Partial Public Class frmMain
     Public Function modbus_txrx(ByVal modbus_command As String, ByVal retry_count As Integer) As Boolean
         Dim retry_command As Boolean = False
         Dim count As Integer = 0
-        Dim tFlag As Boolean
+        Dim first_try As Boolean
 
         ' The port is always closed before set_cp, since PortName cannot change while open. If
         ' opening fails, only a message is shown, and modbus_transmit then reports the closed port
@@ -609,17 +608,17 @@ Partial Public Class frmMain
         End If
         modbus_command_length = modbus_command.Length
         global_modbus_command = modbus_command
-        tFlag = True
+        first_try = True
         For count = 0 To retry_count
 
             'enque packet into to tx
-            If Not modbus_transmit(modbus_command, tFlag) Then
+            If Not modbus_transmit(modbus_command, first_try) Then
                 COMPort.Close()
                 Return False
             End If
 
             'de-queue response from device
-            If Not modbus_receive(modbus_command, tFlag) Then
+            If Not modbus_receive(modbus_command, first_try) Then
                 retry_command = False
             Else
                 retry_command = True
@@ -627,7 +626,7 @@ Partial Public Class frmMain
                 Return True
             End If
 
-            tFlag = False
+            first_try = False
 
         Next
         If Not retry_command = True Then

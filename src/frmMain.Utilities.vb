@@ -242,21 +242,21 @@ Partial Public Class frmMain
             End If
         Else
             'TCP
-            Dim flag_temp As Integer = TIME_CONSTANT
+            Dim tcp_timeout As Integer = TIME_CONSTANT
             ' The command sequence is sent without a line ending and with longer timings.
             ' DEAD_TIME keeps 1200 for every later TCP command.
             If modbus_command <> getCommandSequence() Then
                 modbus_command &= Environment.NewLine
             Else
                 DEAD_TIME = 1200
-                flag_temp = 2000
+                tcp_timeout = 2000
             End If
 
             ' The frame is "CMD0007" then payload length, timeout, dead time, 0, 1 and the
             ' payload. The length includes the line ending. For example, "AT" is counted as 4.
             tcp_cmd = "CMD0007"
             tcp_cmd &= modbus_command.Length.ToString & ","
-            tcp_cmd &= flag_temp.ToString & ","
+            tcp_cmd &= tcp_timeout.ToString & ","
             tcp_cmd &= DEAD_TIME.ToString & ","
             tcp_cmd &= "0" & ","
             tcp_cmd &= "1" & ","
