@@ -159,7 +159,7 @@ Partial Public Class frmMain
     ''' Returns Ok if the dialog cannot be shown, so callers then go ahead as if the user confirmed.
     ''' </summary>
     Private Function GetUserInput(ByVal InType As frmMsg.CustomMessages) As MsgBoxResult
-        Dim editBit As MsgBoxResult = MsgBoxResult.Ok
+        Dim userAnswer As MsgBoxResult = MsgBoxResult.Ok
 
         Try
 
@@ -169,7 +169,7 @@ Partial Public Class frmMain
                 frmEdit.Init(InType, "DX80 User Configuration Tool")
                 frmEdit.Owner = Me
 
-                editBit = CType(frmEdit.ShowDialog(Me), MsgBoxResult)
+                userAnswer = CType(frmEdit.ShowDialog(Me), MsgBoxResult)
 
             End Using
 
@@ -177,7 +177,7 @@ Partial Public Class frmMain
             MsgBox("Internal Error : GetUserInput" & vbNewLine & vbNewLine & ex.Message)
         End Try
 
-        Return editBit
+        Return userAnswer
     End Function
 
     ''' <summary>
@@ -239,7 +239,7 @@ Partial Public Class frmMain
                 DbgTrace("Initializing Remote I/O Table", True)
 
                 'Set the number of rows (event triggers)
-                mCRemIO.RowCount = 32
+                mCRemIO.RowCount = clsRemoteIOTable.ROW_COUNT_DEFAULT
 
                 ' A saved rule count of zero or less keeps the default of 32 rows.
                 If My.Settings.msterModeRulCT > 0 Then
@@ -269,19 +269,19 @@ Partial Public Class frmMain
                     .Controls.Add(GetTblLabel(n, "Map", (n + 1).ToString), 0, n)
 
                     'Fill Local Reg (Dropdown)
-                    mCRemIO.lstLocalRegisters.Add(GetTblNumUpDown(n, "LocReg", 0, 999))
+                    mCRemIO.lstLocalRegisters.Add(GetTblNumUpDown(n, "LocReg", clsRemoteIOTable.MIN_LOCREG, clsRemoteIOTable.MAX_LOCREG))
                     'Fill Action (Dropdown)
                     mCRemIO.lstActions.Add(GetTblCombobox(n, "Act", RemoteIOTableDropdowns.ActionTypes))
                     'Fill Remote Type (Dropdown)
                     mCRemIO.lstRemoteTypes.Add(GetTblCombobox(n, "RemTyp", RemoteIOTableDropdowns.RemoteRegisterTypes))
                     'Fill Remote Reg (Control)
-                    mCRemIO.lstRemoteRegisters.Add(GetTblNumUpDown(n, "RemReg", 0, 999))
+                    mCRemIO.lstRemoteRegisters.Add(GetTblNumUpDown(n, "RemReg", clsRemoteIOTable.MIN_REMREG, clsRemoteIOTable.MAX_REMREG))
                     'Fill Slave ID (Control)
-                    mCRemIO.lstSlaveIDs.Add(GetTblNumUpDown(n, "SlId", 1, 247))
+                    mCRemIO.lstSlaveIDs.Add(GetTblNumUpDown(n, "SlId", clsRemoteIOTable.MIN_SLAVID, clsRemoteIOTable.MAX_SLAVID))
                     'Fill Poll Rate (Control)
-                    mCRemIO.lstPollTimeouts.Add(GetTblNumUpDown(n, "Poll", 8, 64000))
+                    mCRemIO.lstPollTimeouts.Add(GetTblNumUpDown(n, "Poll", clsRemoteIOTable.MIN_POLL, clsRemoteIOTable.MAX_POLL))
                     ' 800 matches the value ClearRemoteIOEntries restores.
-                    mCRemIO.lstPollTimeouts(n).Value = 800
+                    mCRemIO.lstPollTimeouts(n).Value = clsRemoteIOTable.DEF_POLL
 
                     'Add all the controls to the panel
                     .Controls.Add(mCRemIO.lstLocalRegisters(n), 1, n)
@@ -378,7 +378,7 @@ Partial Public Class frmMain
             Dim nTimeMasterTimeout As Integer = 0
 
             Dim my_frmMsg As frmMsg.CustomMessages = frmMsg.CustomMessages.EnteringMasterMode
-            Dim bMaster As String = "Master"
+            Dim modeName As String = "Master"
 
             ' Slave mode sends a timeout of 0. Master mode sends the value from the timeout box.
             If Me.optRemIOMaster.Checked Then
@@ -388,7 +388,7 @@ Partial Public Class frmMain
                 ' Cancel here stops before anything is sent.
                 If ans = MsgBoxResult.Cancel Then Return
 
-                bMaster = "Slave"
+                modeName = "Slave"
                 my_frmMsg = frmMsg.CustomMessages.Reconnect
 
             End If
@@ -403,7 +403,7 @@ Partial Public Class frmMain
                     Try
                         InitSendMasterModeCommand(False)
 
-                        DbgTrace("Sending Change To " & bMaster & " Mode Request", True)
+                        DbgTrace("Sending Change To " & modeName & " Mode Request", True)
 
                         Dim intervalDelay As IModbusCommand_x68_MasterModeTimeDelay
                         intervalDelay = New clsModbusCommand
@@ -477,10 +477,10 @@ Partial Public Class frmMain
             mCRemIO.RemoteIOList = GetRemoteIOEntries()
 
             If Not CheckRuleOrder() Then
-                Dim blah As MsgBoxResult = MsgBox("Valid rules exist after a blank rule - do you wish to continue?", MsgBoxStyle.YesNo)
+                Dim answer As MsgBoxResult = MsgBox("Valid rules exist after a blank rule - do you wish to continue?", MsgBoxStyle.YesNo)
 
                 ' Answering No skips the send and reports success rather than an error.
-                If blah = MsgBoxResult.No Then bSuccess = True
+                If answer = MsgBoxResult.No Then bSuccess = True
 
             End If
 
@@ -533,7 +533,7 @@ Partial Public Class frmMain
                 mCRemIO.lstActions(i).Text = "None"
                 mCRemIO.lstRemoteTypes(i).Text = "None"
                 mCRemIO.lstLocalRegisters(i).Value = 0
-                mCRemIO.lstPollTimeouts(i).Value = 800
+                mCRemIO.lstPollTimeouts(i).Value = clsRemoteIOTable.DEF_POLL
                 mCRemIO.lstRemoteRegisters(i).Value = 0
                 mCRemIO.lstSlaveIDs(i).Value = 1
             Catch ex As Exception

@@ -17,21 +17,16 @@ Partial Public Class frmMain
     ''' local register (base address 0) returns 0 with no further checks.
     ''' </summary>
     Private Function CheckValid(C As clsRemoteIOEntry) As DataTypes
-        Dim M As Integer
+        Dim localBase As Integer
         Dim R As Integer
-        Dim T As String
-        Dim S As Integer
+        Dim remoteType As String
+        Dim slaveID As Integer
         CheckValid = 0
 
-        M = 0
-        R = 0
-        T = ""
-        S = 0
-
-        M = clsModbusCommand.GetBaseAddress(C.LocalRegister)
-        If M = 0 Then
+        localBase = clsModbusCommand.GetBaseAddress(C.LocalRegister)
+        If localBase = 0 Then
             'blank register so throw out
-        ElseIf Not (M >= 0 AndAlso M <= 999) Then
+        ElseIf Not (localBase >= clsRemoteIOTable.MIN_LOCREG AndAlso localBase <= clsRemoteIOTable.MAX_LOCREG) Then
             ' A local range error is reported alone, because the other fields are not checked in
             ' this case.
             CheckValid = DataTypes.LocalRangeError
@@ -45,21 +40,21 @@ Partial Public Class frmMain
 
             'RRegister
             R = clsModbusCommand.GetBaseAddress(C.RemoteRegister)
-            If R < 0 OrElse R > 999 Then
+            If R < clsRemoteIOTable.MIN_REMREG OrElse R > clsRemoteIOTable.MAX_REMREG Then
                 'error number out of range
                 CheckValid = CheckValid Or DataTypes.RemoteRangeError
             End If
 
             'RemoteRegister Type
-            T = C.RemoteType
-            If T = "None" Then
+            remoteType = C.RemoteType
+            If remoteType = "None" Then
                 CheckValid = CheckValid Or DataTypes.TypeError
             End If
 
             'Slave ID
-            S = C.SlaveID
+            slaveID = C.SlaveID
             ' 1 to 247 is the Modbus unicast slave address range.
-            If S < 1 OrElse S > 247 Then
+            If slaveID < clsRemoteIOTable.MIN_SLAVID OrElse slaveID > clsRemoteIOTable.MAX_SLAVID Then
                 'error id out fo range
                 CheckValid = CheckValid Or DataTypes.SlaveIDError
             End If
@@ -128,14 +123,14 @@ Partial Public Class frmMain
         ' The reply's map index is 1-based and the table rows are 0-based. An index outside the
         ' table is dropped without a message.
         Dim M_Index As Integer = pCmd.Index - 1
-        Dim TStr As Integer
+        Dim pollTimeout As Integer
 
         If M_Index < 0 OrElse M_Index > mCRemIO.RowCount - 1 Then
         Else
             WriteNUD(mCRemIO.lstLocalRegisters(M_Index), clsModbusCommand.GetBaseAddress(pCmd.LocalRegister))
             WriteNUD(mCRemIO.lstRemoteRegisters(M_Index), clsModbusCommand.GetBaseAddress(pCmd.RemoteRegister))
             WriteNUD(mCRemIO.lstSlaveIDs(M_Index), CInt(Val(pCmd.RemoteID)))
-            TStr = pCmd.PollTimeout
+            pollTimeout = pCmd.PollTimeout
 
             '0 = .5 sec
             '2 = 1 sec
@@ -145,30 +140,30 @@ Partial Public Class frmMain
             '10 = 16 sec
             '12 = 32 sec
             '14 = 64 sec
-            If TStr = 0 Then
-                TStr = 500 'per SXI application engineest (5sep2012)
-            ElseIf TStr = 2 Then
-                TStr = 1000
-            ElseIf TStr = 4 Then
-                TStr = 2000
-            ElseIf TStr = 6 Then
-                TStr = 4000
-            ElseIf TStr = 8 Then
-                TStr = 8000
-            ElseIf TStr = 10 Then
-                TStr = 16000
-            ElseIf TStr = 12 Then
-                TStr = 32000
-            ElseIf TStr = 14 Then
-                TStr = 64000
+            If pollTimeout = 0 Then
+                pollTimeout = 500 'per SXI application engineest (5sep2012)
+            ElseIf pollTimeout = 2 Then
+                pollTimeout = 1000
+            ElseIf pollTimeout = 4 Then
+                pollTimeout = 2000
+            ElseIf pollTimeout = 6 Then
+                pollTimeout = 4000
+            ElseIf pollTimeout = 8 Then
+                pollTimeout = 8000
+            ElseIf pollTimeout = 10 Then
+                pollTimeout = 16000
+            ElseIf pollTimeout = 12 Then
+                pollTimeout = 32000
+            ElseIf pollTimeout = 14 Then
+                pollTimeout = 64000
             End If
             ' This check must stay after the mapping above, or the codes 0, 2, 4 and 6 would be
             ' overwritten. Here it only catches the odd codes 1, 3, 5 and 7, which become 800. Any
             ' other unmapped code of 8 or more passes through raw.
-            If TStr < 8 Then
-                TStr = 800
+            If pollTimeout < 8 Then
+                pollTimeout = clsRemoteIOTable.DEF_POLL
             End If
-            WriteNUD(mCRemIO.lstPollTimeouts(M_Index), TStr)
+            WriteNUD(mCRemIO.lstPollTimeouts(M_Index), pollTimeout)
             Try
                 Dim ResultStr As String = "None"
                 ' The action is reset to "None" first, so a short or unparsable register does not
@@ -538,7 +533,6 @@ Partial Public Class frmMain
         '1 : Remote Devices
         Dim sortedList As New List(Of MHDevice)
         Dim i As Integer = 0
-        Dim thing As String = ""
 
         ' updateTreeListView gets a separate list, so changes to its order do not touch
         ' NetworkTable. An empty table gives an empty list.
