@@ -20,14 +20,13 @@ Partial Public Class frmMain
     Public Function get_dev_pn(ByVal type As String) As Boolean
 
         Dim cmd_string As String = ""
-        Dim try_count As Boolean = True
-        Dim bSwitchBack As Integer
-        Dim version_str As New String("")
+        Dim first_pass As Boolean = True
+        Dim userBaudRate As Integer
+        Dim version_str As String = ""
 
         ' Holds the user's baud rate. Every exit after the switch to 19200 puts it back, so each
         ' new exit path must restore it too.
-        bSwitchBack = COMPort.BaudRate
-        version_str = ""
+        userBaudRate = COMPort.BaudRate
 
         set_sending(0)
         ToolStripProgressBar2.Maximum = 100
@@ -68,18 +67,18 @@ Partial Public Class frmMain
         cmd_string += ComputeChecksum(cmd_string)
 
         ToolStripProgressBar2.Value = 50
-        While try_count
+        While first_pass
 
             ' A failure on this first frame is reported as a signature mismatch.
             If (Not byte_txrx(cmd_string, 300)) Then
                 set_error("")
                 MsgBox("Device signature does not match.  The device cannot be read.")
-                COMPort.BaudRate = bSwitchBack
+                COMPort.BaudRate = userBaudRate
                 Exit Function
             End If
 
             ' Cleared at once, so the loop runs exactly one pass.
-            try_count = False
+            first_pass = False
 
             If type.ToUpper = "EEPROM" Then
                 ' The block number becomes four hex digits with its two bytes swapped. For
@@ -101,7 +100,7 @@ Partial Public Class frmMain
                 TIME_CONSTANT = 200
                 get_hex_pn = True
             Else
-                COMPort.BaudRate = bSwitchBack
+                COMPort.BaudRate = userBaudRate
                 get_dev_pn = False
                 Exit Function
             End If
@@ -115,7 +114,7 @@ Partial Public Class frmMain
                 set_error("")
                 get_hex_pn = False
                 get_ee_pn = False
-                COMPort.BaudRate = bSwitchBack
+                COMPort.BaudRate = userBaudRate
                 Exit Function
             End If
 
@@ -123,7 +122,7 @@ Partial Public Class frmMain
             get_hex_pn = False
         End While
 
-        COMPort.BaudRate = bSwitchBack
+        COMPort.BaudRate = userBaudRate
         set_success()
 
     End Function
@@ -137,7 +136,7 @@ Partial Public Class frmMain
     Private Function try_other_addressing_hex(ByVal isReadVer As Boolean) As String
 
         Dim index As Integer = 0
-        Dim cmd_string As New String("")
+        Dim version_digits As String = ""
 
         If isReadVer Then
 
@@ -175,11 +174,11 @@ Partial Public Class frmMain
                     Return ""
                 End If
 
-                cmd_string += Chr(Int("&H" & HEX_BUF.ToString(index, 2)))
+                version_digits += Chr(Int("&H" & HEX_BUF.ToString(index, 2)))
                 index += 2
 
             End While
-            Return cmd_string
+            Return version_digits
         End If
 
 
@@ -194,7 +193,7 @@ Partial Public Class frmMain
     Private Function try_other_addressing_ee(ByVal isReadVer As Boolean) As String
 
         Dim index As Integer = 0
-        Dim cmd_string As New String("")
+        Dim version_digits As String = ""
 
         If isReadVer Then
 
@@ -229,11 +228,11 @@ Partial Public Class frmMain
                     Return ""
                 End If
 
-                cmd_string += Chr(Int("&H" & HEX_BUF.ToString(index, 2)))
+                version_digits += Chr(Int("&H" & HEX_BUF.ToString(index, 2)))
                 index += 2
 
             End While
-            Return cmd_string
+            Return version_digits
         End If
 
 
@@ -444,9 +443,6 @@ Partial Public Class frmMain
     ''' IsOpen test throws, and the Catch treats that like a failed open.
     ''' </summary>
     Private Sub connect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connect.Click
-
-        Dim errstrs As String = ""
-        Dim retry_counter As Integer = 0
 
         valid_com = True
         Me.Cursor = Cursors.WaitCursor

@@ -22,9 +22,8 @@ Partial Public Class frmMain
     Sub get_a_device(ByVal get_sig As Boolean, ByVal get_factory As Boolean)
 
 
-        Dim tempIndex As New Integer
+        Dim tempIndex As Integer
         Dim ext_addr As Integer = -1
-        tempIndex = 0
 
         Try
 
@@ -166,8 +165,6 @@ Partial Public Class frmMain
         'stop the timer in case the user spams the buttons on the listview
         Dim newNetTable As List(Of MHDevice) = New List(Of MHDevice)
         Dim tempIndex As Integer = 0
-
-        Dim oldName As String = ""
 
         ' Sorting a separate list leaves the order of NetworkTable unchanged; only the displayed
         ' order follows the sort.
@@ -386,7 +383,7 @@ Partial Public Class frmMain
 
         Try
             Dim sversion() As String
-            Dim cversion As String
+            Dim server_version As String
             Dim cver() As String
             set_sending(0)
 
@@ -396,11 +393,11 @@ Partial Public Class frmMain
 
             Dim root As Xml.XmlNodeList
             root = xmlVersionDoc.GetElementsByTagName("version")
-            cversion = root(0).InnerText
+            server_version = root(0).InnerText
 
             ' Both version strings need at least three dot-separated parts. With fewer, indexing
             ' throws and the catch treats it like a failed connection.
-            sversion = cversion.Split(".")
+            sversion = server_version.Split(".")
             cver = VER_NUMBER.Split(".")
             sversion(0) = sversion(0).PadLeft(3, "0")
             sversion(1) = sversion(1).PadLeft(3, "0")
@@ -471,7 +468,7 @@ Partial Public Class frmMain
             ' The index list holds the COM port index at 0, the baud index at 1, the parity index at
             ' 2, True for serial at 3, and the IP address at 4.
             If f.DialogResult = DialogResult.OK Then
-                Dim temparray As New ArrayList
+                Dim temparray As ArrayList
                 temparray = f.index
                 ip_addr_box.Text = temparray(4)
                 ComPortsBox.SelectedIndex = temparray(0)
@@ -494,7 +491,7 @@ Partial Public Class frmMain
             Else
                 ' On cancel the saved selections are still applied where available, and then the main
                 ' form closes.
-                Dim temparray As New ArrayList
+                Dim temparray As ArrayList
                 Try
 
                     temparray = f.index
@@ -557,7 +554,7 @@ Partial Public Class frmMain
 
     Private Sub EditDeviceNameToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EditDeviceNameToolStripMenuItem.Click
         Dim tempstring As String = ""
-        Dim tempstring2 As String = ""
+        Dim reversed_name As String = ""
         Dim tempIndex As Integer = 0
 
         Using f As New frmName
@@ -579,7 +576,7 @@ Partial Public Class frmMain
                 ' The padded string is written in reverse character order, so the last padded
                 ' character goes out first.
                 While (tempIndex >= 1)
-                    tempstring2 = tempstring2 + tempstring.Substring(tempIndex - 1, 1)
+                    reversed_name = reversed_name + tempstring.Substring(tempIndex - 1, 1)
                     tempIndex = tempIndex - 1
 
                 End While
@@ -588,7 +585,7 @@ Partial Public Class frmMain
                 ' after padding. Example: "AB" gives 16 spaces + "BA" after reversal, then "20"
                 ' sixteen times + "4241", which is 36 hex digits, exactly the 9 registers written
                 ' below.
-                tempstring = StringToHex(tempstring2)
+                tempstring = StringToHex(reversed_name)
 
                 'write the register
                 write_system_params = True
@@ -663,7 +660,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        Dim response As Object
+        Dim request As Object
 
         write_at_cmd_flag = True
 
@@ -717,18 +714,18 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        response = "GET /pushtest/Push.aspx?id=4000&reg1=1 HTTP/1.1" + vbCr + vbLf
-        response += "Accept: image/gif, image/x-xbitmap, image/jpeg, image/pjpeg, application/x-shockwave-flash, application/x-ms-application " + vbCr + vbLf
-        response += "Accept-Language : en-us " + vbCr + vbLf
-        response += "UA-CPU : x86 " + vbCr + vbLf
-        response += "Accept-Encoding : gzip, deflate " + vbCr + vbLf
-        response += "User-Agent: Mozilla/4.0 (compatible; MSIE 7.0; Windows NT 5.1; .NET CLR 1.1.4322; .NET CLR 2.0.50727; .NET CLR 3.0.4506.2152; .NET CLR) " + vbCr + vbLf
-        response += "Host: 192.168.0.1 " + vbCr + vbLf
-        response += "Connection: Keep-Alive " + vbCr + vbLf
-        response += vbCr + vbLf
+        request = "GET /pushtest/Push.aspx?id=4000&reg1=1 HTTP/1.1" + vbCr + vbLf
+        request += "Accept: image/gif, image/x-xbitmap, image/jpeg, image/pjpeg, application/x-shockwave-flash, application/x-ms-application " + vbCr + vbLf
+        request += "Accept-Language : en-us " + vbCr + vbLf
+        request += "UA-CPU : x86 " + vbCr + vbLf
+        request += "Accept-Encoding : gzip, deflate " + vbCr + vbLf
+        request += "User-Agent: Mozilla/4.0 (compatible; MSIE 7.0; Windows NT 5.1; .NET CLR 1.1.4322; .NET CLR 2.0.50727; .NET CLR 3.0.4506.2152; .NET CLR) " + vbCr + vbLf
+        request += "Host: 192.168.0.1 " + vbCr + vbLf
+        request += "Connection: Keep-Alive " + vbCr + vbLf
+        request += vbCr + vbLf
 
 
-        If Not ascii_txrx(response, 1) Then
+        If Not ascii_txrx(request, 1) Then
             write_at_cmd_flag = False
             Exit Sub
         End If

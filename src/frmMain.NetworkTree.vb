@@ -7,16 +7,12 @@ Partial Public Class frmMain
 
 
     Sub updateTreeListView(ByVal tList)
-        Dim parentID, DeviceCounter, ModbusDeviceCounter, ModbusDeviceAddress, SerialIterator, RFIterator, RadioIterator, DeviceIterator, ModbusIterator As Integer
+        Dim parentID, ModbusDeviceCounter, ModbusDeviceAddress As Integer
         Dim TreeNode As System.Windows.Forms.TreeListViewItem
-        Dim parentNode As System.Windows.Forms.TreeListViewItem = Nothing
 
 
         ModbusDeviceCounter = 0
-        DeviceCounter = 0
         ModbusDeviceAddress = 0
-        SerialIterator = 0
-        RFIterator = 0
 
         gTreeViewList.Clear()
         TreeListView1.Items.Clear()
@@ -150,7 +146,6 @@ Partial Public Class frmMain
             gTreeViewList(gTreeViewList.Count - 1).Add(tList(ParentID).ExtendedAddress)
             gTreeViewList(gTreeViewList.Count - 1).Add(New ArrayList())
 
-            parentNode = TreeNode
             ' Sorting stays off around Add so rows keep tList's order.
             TreeListView1.Sorting = SortOrder.None
             TreeListView1.Items.Add(TreeNode)

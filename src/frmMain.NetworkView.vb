@@ -16,10 +16,9 @@ Partial Public Class frmMain
     Public Function add_tree_nodes(ByVal get_sig_q As Boolean) As Boolean
 
         Dim node As TreeListViewItem
-        Dim hqn As TreeListViewItem = Nothing
         Dim gCtr As Integer = 0
         Dim hCtr As Integer = 0
-        Dim i, j, grouparray As Integer
+        Dim i, nextHop, targetAddress As Integer
 
         gTreeViewList.Clear()
         TreeListView1.Items.Clear()
@@ -29,13 +28,13 @@ Partial Public Class frmMain
             If NetworkTable(gCtr).DeviceType <> "NA" Then
 
 
-                Dim tmp As Integer = NetworkTable(gCtr).ModbusAddress
+                Dim modbus_address As Integer = NetworkTable(gCtr).ModbusAddress
 
                 ' Compares against every entry, including ones marked NA. Every device that shares
                 ' its Modbus address with another entry is turned red.
                 For hCtr = 0 To NetworkTable.Count - 1
                     If (hCtr = gCtr) Then
-                    ElseIf NetworkTable(hCtr).ModbusAddress = tmp Then
+                    ElseIf NetworkTable(hCtr).ModbusAddress = modbus_address Then
                         NetworkTable(gCtr).FontColor = Color.Red
 
                     End If
@@ -170,7 +169,6 @@ Partial Public Class frmMain
             gTreeViewList(gTreeViewList.Count - 1).Add(node)
             gTreeViewList(gTreeViewList.Count - 1).Add(NetworkTable(gCtr).ExtendedAddress)
             gTreeViewList(gTreeViewList.Count - 1).Add(New ArrayList())
-            hqn = node
         Next
 
         For gCtr = 0 To NetworkTable.Count - 1
@@ -187,19 +185,19 @@ Partial Public Class frmMain
                     End Try
                 Else
 
-                    grouparray = gTreeViewList(gCtr)(1)
-                    j = grouparray
+                    targetAddress = gTreeViewList(gCtr)(1)
+                    nextHop = targetAddress
                     ' Assumes entry 0's DeviceAddressList and NextHopList are parallel: the same
                     ' index gives a device and its next hop.
                     For i = 0 To NetworkTable(0).DeviceAddressList.Count - 1
 
-                        If NetworkTable(0).DeviceAddressList.Item(i) = grouparray Then
-                            j = NetworkTable(0).NextHopList.Item(i)
+                        If NetworkTable(0).DeviceAddressList.Item(i) = targetAddress Then
+                            nextHop = NetworkTable(0).NextHopList.Item(i)
                         End If
 
                     Next
 
-                    gTreeViewList(gCtr)(2) = get_node_route(0, grouparray, j, gTreeViewList(0)(1), New ArrayList)
+                    gTreeViewList(gCtr)(2) = get_node_route(0, targetAddress, nextHop, gTreeViewList(0)(1), New ArrayList)
 
                 End If
 
@@ -240,7 +238,7 @@ Partial Public Class frmMain
     ''' existing node instead of adding it twice.
     ''' </summary>
     Public Function buildTree(ByVal nList As TreeListViewItemCollection, ByVal hopList As ArrayList, ByVal hopListIndex As Integer) As Boolean
-        Dim tree_node As Integer = 0
+        Dim node_index As Integer = 0
         Dim node_plr As TreeListViewItem = Nothing
         Dim i As Integer = 0
 
@@ -270,7 +268,7 @@ Partial Public Class frmMain
                         nList.Add(node_plr)
                     End If
 
-                    tree_node = nList.GetIndexOf(node_plr)
+                    node_index = nList.GetIndexOf(node_plr)
 
 
                     hopListIndex = hopListIndex + 1
@@ -278,7 +276,7 @@ Partial Public Class frmMain
                     If hopListIndex > hopList.Count - 1 Then
                         Return True
                     Else
-                        buildTree(nList.Item(tree_node).Items, hopList, hopListIndex)
+                        buildTree(nList.Item(node_index).Items, hopList, hopListIndex)
                     End If
 
 
@@ -319,10 +317,8 @@ Partial Public Class frmMain
 
     Public Function get_network_view() As Boolean
         'GET # OF DEVICES IN NETWORK
-        Dim device_count As Integer = 0
         Dim ctr As Integer = 0
-        Dim date_size As Double = 0
-        Dim tmp As Integer = 0
+        Dim progress_step As Double = 0
 
         ' Set only for this read and cleared on both outcomes.
         get_num_devs_in_ft = True
@@ -370,7 +366,7 @@ Partial Public Class frmMain
                 ' 250. With no devices the Double division gives Infinity instead of throwing, and
                 ' the loop below does not run.
                 ToolStripProgressBar2.Maximum = ToolStripProgressBar2.Maximum * 10
-                date_size = ToolStripProgressBar2.Maximum / NetworkTable.Count
+                progress_step = ToolStripProgressBar2.Maximum / NetworkTable.Count
                 lblNumDevsInNetwork.Text = NetworkTable.Count.ToString
 
                 For ctr = 0 To ((NetworkTable.Count) - 1)
@@ -378,9 +374,8 @@ Partial Public Class frmMain
                     gDeviceAddressIndex = ctr
                     ' Keeps the form responsive between device reads, which can take a while each.
                     Application.DoEvents()
-                    tmp = ToolStripProgressBar2.Value
 
-                    If Not read_device_formation_parameters(NetworkTable(ctr).ExtendedAddress, 1, get_sig_quality_box.Checked, date_size, get_factory_box.Checked) Then
+                    If Not read_device_formation_parameters(NetworkTable(ctr).ExtendedAddress, 1, get_sig_quality_box.Checked, progress_step, get_factory_box.Checked) Then
 
                         ' A failed read or a failed validity check marks the entry NA. It then
                         ' appears as a bare node instead of being dropped.
@@ -404,16 +399,6 @@ Partial Public Class frmMain
                     set_error("")
 
                 Else
-                    Dim tmp3 As Integer
-
-                    For ctr = 0 To (TreeListView1.Items.Count - 1)
-                        tmp3 = 0
-                        Try
-
-                        Catch ex As Exception
-                        End Try
-                    Next
-
 
                     set_success()
 
@@ -427,10 +412,9 @@ Partial Public Class frmMain
     End Function
 
     Public Function get_device_view() As Boolean
-        Dim date_size As Integer
+        Dim progress_step As Integer
 
         'GET # OF DEVICES IN NETWORK
-        Dim device_count As Integer = 0
 
         'NOW WE HAVE THE NUMBER OF DEVICES IN THE NETWORK
         TreeListView1.Items.Clear()
@@ -444,7 +428,7 @@ Partial Public Class frmMain
         NetworkTable.Add(New MHDevice)
 
         ' With one entry the whole progress range goes to that device.
-        date_size = ToolStripProgressBar2.Maximum / NetworkTable.Count
+        progress_step = ToolStripProgressBar2.Maximum / NetworkTable.Count
         gDeviceAddressIndex = 0
         If cbFullMacWhen.Checked = True Then
             If write_registers(2, 0, 6329, 1, "0001", 7, 0) = False Then
@@ -453,7 +437,7 @@ Partial Public Class frmMain
         End If
         ' Unlike the network view, the address comes from the box and the mode from
         ' gAddressingMode.
-        If Not read_device_formation_parameters(query_network_box.Value, gAddressingMode, get_sig_quality_box.Checked, date_size, get_factory_box.Checked) Then
+        If Not read_device_formation_parameters(query_network_box.Value, gAddressingMode, get_sig_quality_box.Checked, progress_step, get_factory_box.Checked) Then
 
             NetworkTable(0).DeviceType = "NA"
 

@@ -317,7 +317,6 @@ Partial Public Class frmMain
     Private Sub wr_submit_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wr_submit_button.Click
         Dim data_str As String = ""
         Dim word As UInt16 = 0
-        Dim word1 As String = ""
         Dim word2 As Int16 = 0
         Dim z As Integer = 0
 

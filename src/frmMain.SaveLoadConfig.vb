@@ -53,7 +53,7 @@ Partial Public Class frmMain
 
     Private Sub ConfigSaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigSaveButton.Click
 
-        Dim lVal As Double = 0
+        Dim lStep As Double = 0
 
         If sConfigFilename_box.Text = "" Then
             MsgBox("You must provide a filename before downloading.")
@@ -63,7 +63,7 @@ Partial Public Class frmMain
         ToolStripProgressBar2.Value = ToolStripProgressBar2.Minimum
         ' Each completed read or save step moves the bar by one seventh of its range. With a
         ' Maximum of 100 each step is about 14.29.
-        lVal = ToolStripProgressBar2.Maximum / 7
+        lStep = ToolStripProgressBar2.Maximum / 7
 
         Call set_sending(0)
 
@@ -76,32 +76,32 @@ Partial Public Class frmMain
             Exit Sub
         End If
         get_save_device_pn = False
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         If get_io_parameters() = False Then
             Exit Sub
         End If
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         If get_device_parameters() = False Then
             Exit Sub
         End If
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         If get_radio_parameters() = False Then
             Exit Sub
         End If
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         If get_network_parameters() = False Then
             Exit Sub
         End If
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         If get_application_parameters() = False Then
             Exit Sub
         End If
-        step_tBar(lVal)
+        step_tBar(lStep)
 
         ' A False result from doSave shows an error with an empty message.
         If doSave() = False Then
@@ -120,9 +120,8 @@ Partial Public Class frmMain
     '********************************************************************************************************************************
 
     Public Function get_io_parameters() As Boolean
-        Dim lResult As String = ""
         Dim lStartAddr As Integer = 0
-        Dim lEndAddr As Integer = 0
+        Dim lRegCount As Integer = 0
         Try
 
             'find start/end addr
@@ -140,13 +139,13 @@ Partial Public Class frmMain
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
                 ' This is a register count, not an end address: start 10 and end 14 give 5.
-                lEndAddr = Int((entry("end_addr").InnerText)) - lStartAddr + 1
+                lRegCount = Int((entry("end_addr").InnerText)) - lStartAddr + 1
                 ' gStartAddr and the save flag are set before each read and the flag is
                 ' cleared after it, so one flag is true only during its own group's reads.
                 gStartAddr = lStartAddr
 
                 save_io_parameters = True
-                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
+                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lRegCount, 1, 0) = False Then
                     Call set_error(return_error(9, 0))
                     save_io_parameters = False
                     Return False
@@ -164,9 +163,8 @@ Partial Public Class frmMain
     '********************************************************************************************************************************
 
     Public Function get_device_parameters() As Boolean
-        Dim lResult As String = ""
         Dim lStartAddr As Integer = 0
-        Dim lEndAddr As Integer = 0
+        Dim lRegCount As Integer = 0
         Try
 
             'find start/end addr
@@ -182,11 +180,11 @@ Partial Public Class frmMain
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
                 ' This is a register count, not an end address: start 10 and end 14 give 5.
-                lEndAddr = Int((entry("end_addr").InnerText)) - lStartAddr + 1
+                lRegCount = Int((entry("end_addr").InnerText)) - lStartAddr + 1
                 gStartAddr = lStartAddr
 
                 save_device_parameters = True
-                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
+                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lRegCount, 1, 0) = False Then
                     Call set_error(return_error(9, 0))
                     save_device_parameters = False
                     Return False
@@ -204,9 +202,8 @@ Partial Public Class frmMain
     '********************************************************************************************************************************
 
     Public Function get_radio_parameters() As Boolean
-        Dim lResult As String = ""
         Dim lStartAddr As Integer = 0
-        Dim lEndAddr As Integer = 0
+        Dim lRegCount As Integer = 0
         Try
 
             'find start/end addr
@@ -222,11 +219,11 @@ Partial Public Class frmMain
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
                 ' This is a register count, not an end address: start 10 and end 14 give 5.
-                lEndAddr = Int((entry("end_addr").InnerText)) - lStartAddr + 1
+                lRegCount = Int((entry("end_addr").InnerText)) - lStartAddr + 1
                 gStartAddr = lStartAddr
 
                 save_radio_parameters = True
-                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
+                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lRegCount, 1, 0) = False Then
                     Call set_error(return_error(9, 0))
                     save_radio_parameters = False
                     Return False
@@ -244,9 +241,8 @@ Partial Public Class frmMain
     '********************************************************************************************************************************
 
     Public Function get_network_parameters() As Boolean
-        Dim lResult As String = ""
         Dim lStartAddr As Integer = 0
-        Dim lEndAddr As Integer = 0
+        Dim lRegCount As Integer = 0
         Try
 
             'find start/end addr
@@ -262,11 +258,11 @@ Partial Public Class frmMain
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
                 ' This is a register count, not an end address: start 10 and end 14 give 5.
-                lEndAddr = Int((entry("end_addr").InnerText)) - lStartAddr + 1
+                lRegCount = Int((entry("end_addr").InnerText)) - lStartAddr + 1
                 gStartAddr = lStartAddr
 
                 save_network_parameters = True
-                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
+                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lRegCount, 1, 0) = False Then
                     Call set_error(return_error(9, 0))
                     save_network_parameters = False
                     Return False
@@ -284,9 +280,8 @@ Partial Public Class frmMain
     '********************************************************************************************************************************
 
     Public Function get_application_parameters() As Boolean
-        Dim lResult As String = ""
         Dim lStartAddr As Integer = 0
-        Dim lEndAddr As Integer = 0
+        Dim lRegCount As Integer = 0
         Try
 
             'find start/end addr
@@ -302,11 +297,11 @@ Partial Public Class frmMain
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
                 ' This is a register count, not an end address: start 10 and end 14 give 5.
-                lEndAddr = Int((entry("end_addr").InnerText)) - lStartAddr + 1
+                lRegCount = Int((entry("end_addr").InnerText)) - lStartAddr + 1
                 gStartAddr = lStartAddr
 
                 save_application_parameters = True
-                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lEndAddr, 1, 0) = False Then
+                If read_registers(gAddressingMode, Convert.ToInt32(sConfig_dev_addr.Value), lStartAddr, lRegCount, 1, 0) = False Then
                     Call set_error(return_error(9, 0))
                     save_application_parameters = False
                     Return False
@@ -472,7 +467,7 @@ Partial Public Class frmMain
 
     Private Sub ConfigLoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigLoadButton.Click
         Dim xmlDocument As New Xml.XmlDocument
-        Dim lVal As Double = 0
+        Dim lStep As Double = 0
         Dim lGroups() As CheckBox = {io_param_cb, device_param_cb, radio_param_cb, network_param_cb, app_param_cb}
         Dim lGroupNames() As String = {"io_parameters", "device_parameters", "radio_parameters", "network_parameters", "application_parameters"}
 
@@ -482,7 +477,7 @@ Partial Public Class frmMain
         End If
 
         ToolStripProgressBar2.Value = ToolStripProgressBar2.Minimum
-        lVal = ToolStripProgressBar2.Maximum / lGroups.Length
+        lStep = ToolStripProgressBar2.Maximum / lGroups.Length
 
         Call set_sending(0)
 
@@ -505,7 +500,7 @@ Partial Public Class frmMain
                     Exit Sub
                 End If
             End If
-            step_tBar(lVal)
+            step_tBar(lStep)
         Next
 
         Call set_success()
@@ -549,8 +544,8 @@ Partial Public Class frmMain
         Try
             ' If pNode has no child with this name, the null access is caught below, shown in
             ' a message box, and the method returns False.
-            Dim byteElement As Xml.XmlElement = pNode(param_string)
-            Dim registers As XmlNodeList = byteElement.GetElementsByTagName("dev_data")
+            Dim groupElement As Xml.XmlElement = pNode(param_string)
+            Dim registers As XmlNodeList = groupElement.GetElementsByTagName("dev_data")
             ' A group with no saved registers counts as success and writes nothing.
             If registers.Count = 0 Then
                 Return True
@@ -599,14 +594,14 @@ Partial Public Class frmMain
             tempArray(tempArray.Count - 1).Add(tempStr)
 
             'now send it
-            For ibyte = 0 To tempArray.Count - 1
+            For iPackage = 0 To tempArray.Count - 1
                 For idevAddr = 0 To config_dev_addr_list.Count - 1
                     ' Only address controls that are currently shown are write targets. Hidden
                     ' entries in the list are skipped.
                     If config_dev_addr_list(idevAddr).Visible = True Then
                         ' The last argument is the box's index, which return_error uses to name
                         ' the device that did not answer.
-                        If write_registers(gAddressingMode, config_dev_addr_list(idevAddr).Value, tempArray(ibyte)(0), tempArray(ibyte)(1), tempArray(ibyte)(2), 2, idevAddr) = False Then
+                        If write_registers(gAddressingMode, config_dev_addr_list(idevAddr).Value, tempArray(iPackage)(0), tempArray(iPackage)(1), tempArray(iPackage)(2), 2, idevAddr) = False Then
                             Return False
                         End If
                     End If
