@@ -123,18 +123,18 @@ Public Class AnalogInput
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UInt16
 
-        Dim ip_volt As Double
+        Dim voltage_code As Double
 
         If (Vout >= 28.5) Then
-            ip_volt = 1
+            voltage_code = 1
         ElseIf Vout <= 4.5 Then
-            ip_volt = 255
+            voltage_code = 255
         Else
-            ip_volt = (-34.68 * (Vout - 28.9388))
-            ip_volt = ip_volt / (Vout - 1.255)
+            voltage_code = (-34.68 * (Vout - 28.9388))
+            voltage_code = voltage_code / (Vout - 1.255)
         End If
 
-        Return Math.Min(ip_volt, 255)
+        Return Math.Min(voltage_code, 255)
 
     End Function
 
@@ -161,7 +161,7 @@ Public Class AnalogInput
         e_sp.Add(New ArrayList)
         e_sp.Add(New ArrayList)
 
-        Dim set_output_as_di As Boolean = False
+        Dim sp_output_enabled As Boolean = False
 
         For i = 0 To ioPanelList.Count - 1
             Try
@@ -170,7 +170,7 @@ Public Class AnalogInput
                 ' skips the rest of that panel.
                 If (ioPanelList(i).Name = "HBridgeSwitchPowerOutput" Or ioPanelList(i).Name = "SwitchPowerOutput") Then
                     If (ioPanelList(i).enable_box.Checked) Then
-                        set_output_as_di = True
+                        sp_output_enabled = True
                     End If
                 End If
 
@@ -200,7 +200,7 @@ Public Class AnalogInput
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & _
                            "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
-                ElseIf ((e_sp(i).Count = 1) And (set_output_as_di = True)) Then
+                ElseIf ((e_sp(i).Count = 1) And (sp_output_enabled = True)) Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & _
                            "Use extended input read to use Switch Power on multiple inputs.")
                     Return False

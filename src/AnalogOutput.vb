@@ -86,16 +86,16 @@ Public Class AnalogOutput
     ''' returned as UInt16.
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UInt16
-        Dim volt As Double
+        Dim voltage_code As Double
 
         If (Vout >= 28.5) Then
             Return 1
         ElseIf (Vout <= 4.5) Then
             Return 255
         Else
-            volt = (-34.68) * (Vout - 28.9388)
-            volt = volt / (Vout - 1.255)
-            Return Math.Min(volt, 255)
+            voltage_code = (-34.68) * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            Return Math.Min(voltage_code, 255)
         End If
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

@@ -25,22 +25,22 @@ Public Class BatteryRead
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UInt16
 
-        Dim temp_voltage As Double
-        Dim result_voltage As UInt16
+        Dim voltage_code As Double
+        Dim result_code As UInt16
 
         If Vout >= 28.5 Then
-            result_voltage = 1
+            result_code = 1
         ElseIf Vout <= 4.5 Then
-            result_voltage = 255
+            result_code = 255
         Else
             ' Between the bounds, for example 10 V: -34.68 × (10 − 28.9388) = 656.80, divided by
             ' (10 − 1.255) = 8.745 gives 75.1, rounded to 75.
-            temp_voltage = -(34.68) * (Vout - 28.9388)
-            temp_voltage = temp_voltage / (Vout - 1.255)
-            result_voltage = CUShort(Math.Min(temp_voltage, 255))
+            voltage_code = -(34.68) * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            result_code = CUShort(Math.Min(voltage_code, 255))
 
         End If
-        calc_voltage = result_voltage
+        calc_voltage = result_code
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
         Dim payload_string As String = ""
@@ -84,7 +84,7 @@ Public Class BatteryRead
         inputs_used.Add(New ArrayList)
         inputs_used.Add(New ArrayList)
 
-        Dim temp_sp_counter As Boolean = False
+        Dim sp_output_enabled As Boolean = False
 
         ' Panels are late-bound. One lacking a member throws, and the Catch skips the rest of that
         ' panel's checks.
@@ -94,7 +94,7 @@ Public Class BatteryRead
                 ' is refused.
                 If ioPanelList(i).Name = "HBridgeSwitchPowerOutput" Or ioPanelList(i).Name = "SwitchPowerOutput" Then
                     If ioPanelList(i).enable_box.Checked Then
-                        temp_sp_counter = True
+                        sp_output_enabled = True
                     End If
                 End If
                 If ioPanelList(i).enable_sp_1.Checked = True And ioPanelList(i).enable_sp_1.Enabled Then
@@ -123,7 +123,7 @@ Public Class BatteryRead
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If
-                If (inputs_used(i).Count = 1 And temp_sp_counter) Then
+                If (inputs_used(i).Count = 1 And sp_output_enabled) Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If

@@ -93,10 +93,10 @@ Public Class CounterInput
             Return 255 'enables full power on driver
         Else
             ' Example: Vout 12 gives 587.44 / 10.745, about 54.67, which rounds to 55.
-            Dim frac As Double
-            frac = -34.68 * (Vout - 28.9388)
-            frac = frac / (Vout - 1.255)
-            Return Math.Min(Math.Round(frac), 255)
+            Dim voltage_code As Double
+            voltage_code = -34.68 * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            Return Math.Min(Math.Round(voltage_code), 255)
         End If
     End Function
 
@@ -110,8 +110,8 @@ Public Class CounterInput
     Public Function parse_node() As Boolean
         Dim offset As Integer = 0
         Dim quant_reg As Integer = 0
-        Dim ptr As String = ""
-        Dim ctr As Integer = 0
+        Dim control_key As String = ""
+        Dim control_index As Integer = 0
         Dim modbus_payload As String = ""
         Dim progress_rate As Double = 0
 
@@ -131,17 +131,17 @@ Public Class CounterInput
             conn.set_sending()
 
             For Each item As Xml.XmlNode In element_list
-                ctr = Int(item("control_index").InnerText)
+                control_index = Int(item("control_index").InnerText)
                 ' Only groups whose control_index matches this panel's Tag are written. Other
                 ' groups only advance the progress bar.
-                If ctr = Int(Me.Tag) Then
+                If control_index = Int(Me.Tag) Then
                     offset = Int(item("start_addr").InnerText)
                     ' The address range is inclusive, so start 10 and end 14 give 5 registers.
                     quant_reg = Int(item("end_addr").InnerText) - offset + 1
                     ' The parent section's first attribute picks the payload layout, either
                     ' "Input" or "Counter Input".
-                    ptr = item.ParentNode.Attributes(0).InnerText
-                    modbus_payload = build_payload_string(quant_reg, ptr)
+                    control_key = item.ParentNode.Attributes(0).InnerText
+                    modbus_payload = build_payload_string(quant_reg, control_key)
                     If modbus_payload = "" Then
                         Return False
                     End If
@@ -173,7 +173,7 @@ Public Class CounterInput
     Public Function build_payload_string(ByVal quant_reg As Integer, ByVal control_key As String) As String
         Dim modbus_payload As String = ""
         Dim seg As String = ""
-        Dim const_value As UInt32 = 0
+        Dim frame_count As UInt32 = 0
 
         Try
             If control_key = "Input" Then
@@ -181,9 +181,9 @@ Public Class CounterInput
                 ' The interval is sent as a count of frames. For example, 1.00 s with g_frame 0.04
                 ' gives 25, which is written as "00000019". If g_frame is 0 the division gives
                 ' infinity, the UInt32 conversion throws, and the catch returns "".
-                const_value = sample_interval.Value / g_frame
+                frame_count = sample_interval.Value / g_frame
                 ' Eight hex digits fill two registers, with the high word first.
-                seg = Hex(const_value).PadLeft(8, "0")
+                seg = Hex(frame_count).PadLeft(8, "0")
                 modbus_payload &= seg
                 ' Entries 3 to 6 are copied as they stand. Each must be four hex digits or the
                 ' length check below fails.
@@ -263,13 +263,13 @@ Public Class CounterInput
         ' This rounds the interval up to the next multiple of the frame. For example, 0.10 mod
         ' 0.04 = 0.02, so it becomes 0.12. Only remainders of 0.01 to 0.03 are handled, which fits
         ' a 0.04 frame. Setting Value raises this event again, but the remainder is then 0.
-        Dim mode As Double = Math.Round(sample_interval.Value Mod g_frame, 2)
-        If (mode <> 0) Then
-            If mode = 0.03 Then
+        Dim remainder As Double = Math.Round(sample_interval.Value Mod g_frame, 2)
+        If (remainder <> 0) Then
+            If remainder = 0.03 Then
                 sample_interval.Value = sample_interval.Value + 0.01
-            ElseIf mode = 0.02 Then
+            ElseIf remainder = 0.02 Then
                 sample_interval.Value = sample_interval.Value + 0.02
-            ElseIf mode = 0.01 Then
+            ElseIf remainder = 0.01 Then
                 sample_interval.Value = sample_interval.Value + 0.03
             End If
         End If
@@ -278,8 +278,8 @@ Public Class CounterInput
     Private Sub update_preset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles update_preset.Click
         Dim offset As Integer = 0
         Dim quant_reg As Integer = 0
-        Dim ptr As String = ""
-        Dim ctr As Integer = 0
+        Dim control_key As String = ""
+        Dim control_index As Integer = 0
         Dim modbus_payload As String = ""
 
         Try
@@ -288,10 +288,10 @@ Public Class CounterInput
             conn.set_sending()
 
             For Each item As Xml.XmlNode In element_list
-                ctr = Int(item("control_index").InnerText)
-                If ctr = Int(Me.Tag) Then
-                    ptr = item.ParentNode.Attributes(0).InnerText
-                    If ptr = "Counter Input" Then
+                control_index = Int(item("control_index").InnerText)
+                If control_index = Int(Me.Tag) Then
+                    control_key = item.ParentNode.Attributes(0).InnerText
+                    If control_key = "Counter Input" Then
                         offset = Int(item("start_addr").InnerText) + 2
                         quant_reg = 3
                         ' This writes the last three registers of the counter layout, skipping

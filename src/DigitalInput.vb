@@ -93,7 +93,7 @@ Public Class DigitalInput
     ''' past one byte, so 255 is returned instead.
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UInt16
-        Dim fraction As Double
+        Dim voltage_code As Double
 
         If Vout >= 28.5 Then
             '-- set to max voltage
@@ -102,9 +102,9 @@ Public Class DigitalInput
             '-- set to lowest voltage output
             Return 255
         Else
-            fraction = -34.68 * (Vout - 28.9388)
-            fraction = fraction / (Vout - 1.255)
-            Return Math.Min(fraction, 255)
+            voltage_code = -34.68 * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            Return Math.Min(voltage_code, 255)
         End If
 
     End Function
@@ -122,7 +122,7 @@ Public Class DigitalInput
         sw_device.Add(New ArrayList)
         sw_device.Add(New ArrayList)
         sw_device.Add(New ArrayList)
-        Dim digital_in_checkbox As Boolean = False
+        Dim sp_output_enabled As Boolean = False
 
         ' ioPanelList is walked late-bound. A panel lacking one of these members throws, and the
         ' Catch skips the rest of that panel.
@@ -131,7 +131,7 @@ Public Class DigitalInput
                 If (ioPanelList.Item(i).Name = "HBridgeSwitchPowerOutput") Or (ioPanelList.Item(i).Name = "SwitchPowerOutput") Then
                     'Do I have that odd SP on the digital input
                     If (ioPanelList.Item(i).enable_box.Checked) Then
-                        digital_in_checkbox = True
+                        sp_output_enabled = True
                     End If
                 End If
                 'Check to see if SP's overlap
@@ -164,7 +164,7 @@ Public Class DigitalInput
                 If sw_device(i).Count > 1 Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
-                ElseIf (sw_device(i).Count = 1) And digital_in_checkbox Then
+                ElseIf (sw_device(i).Count = 1) And sp_output_enabled Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If
@@ -174,7 +174,7 @@ Public Class DigitalInput
     End Function
     Public Function parse_node() As Boolean
         Dim s_addr As Integer = 0, quant_regs As Integer = 0, G_SECTION As String = "", control_index As Integer = 0, control_key As String = ""
-        Dim param_section As XmlElement, i_node As XmlNode, data_string As String = "", cur_val As Double = 0.0
+        Dim param_section As XmlElement, i_node As XmlNode, data_string As String = "", progress_step As Double = 0.0
 
         Try
             ' Rounding to 2 places absorbs floating Mod error. A remainder that rounds to g_frame
@@ -192,7 +192,7 @@ Public Class DigitalInput
             param_section = gNode.Item("io_parameters").Item("param_sections")
             Dim node_list As XmlNodeList = param_section.GetElementsByTagName("group")
             ' Progress advances by this step once per group, whether or not the group matched.
-            cur_val = frmMain.ToolStripProgressBar2.Maximum / node_list.Count
+            progress_step = frmMain.ToolStripProgressBar2.Maximum / node_list.Count
 
             conn.set_sending()
 
@@ -233,7 +233,7 @@ Public Class DigitalInput
                 ' Progress overshoot or a bad step value is swallowed so it never aborts the
                 ' write.
                 Try
-                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + cur_val
+                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + progress_step
                 Catch ex As Exception
 
                 End Try

@@ -74,8 +74,7 @@ Public Class DiscreteOutput
 
     Function calc_voltage(ByVal Vout As Double) As UInt16
         'equation for calculating voltage is given in the manual 
-        'this equation is a quadratic with two solutions:  V1 and V2
-        Dim V2 As Double
+        Dim voltage_code As Double
         ' Above 28.5 the formula would drop toward 0, so the result is pinned at 1.
         If Vout >= 28.5 Then 'voltage is maxed out
             Return 1        'will correspond to 28.5V when converted back
@@ -85,10 +84,10 @@ Public Class DiscreteOutput
 
         ' Higher voltage gives a smaller code. Example: Vout 12 gives -34.68 * (12 - 28.9388) =
         ' 587.44, then / (12 - 1.255) = 54.67, and CUShort rounds it to 55.
-        V2 = -34.68 * (Vout - 28.9388)
-        V2 = V2 / (Vout - 1.255)
+        voltage_code = -34.68 * (Vout - 28.9388)
+        voltage_code = voltage_code / (Vout - 1.255)
 
-        Return CUShort(Math.Min(V2, 255))
+        Return CUShort(Math.Min(voltage_code, 255))
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
         If (parse_node() = False) Then
@@ -116,7 +115,7 @@ Public Class DiscreteOutput
 
         Dim status As Boolean
 
-        Dim address_key As String = ""
+        Dim control_key As String = ""
         Dim payload_string As String = ""
         Dim increment_factor As Double = 0
         Try
@@ -139,9 +138,9 @@ Public Class DiscreteOutput
 
                     ' The first attribute of the group's parent picks the payload layout. It must
                     ' be "Output" or "Discrete Output".
-                    address_key = curr_io_param_node.ParentNode.Attributes(0).InnerText
+                    control_key = curr_io_param_node.ParentNode.Attributes(0).InnerText
                     'get the payload to be written
-                    payload_string = Me.build_payload_string(quant_reg, address_key)
+                    payload_string = Me.build_payload_string(quant_reg, control_key)
 
                     ' Any failure returns at once, so later groups are not written and
                     ' conn.set_success is not called.

@@ -71,10 +71,10 @@ Public Class HBridgeSwitchPowerOutput
         Else
             ' Between the clamps the register falls as voltage rises. For example, 12 V gives
             ' (-34.68 * -16.9388) / 10.745 = 54.67, and 5 V gives 221.68.
-            Dim register_range As Double = (-34.68 * (Vout - 28.9388)) / (Vout - 1.255)
+            Dim voltage_code As Double = (-34.68 * (Vout - 28.9388)) / (Vout - 1.255)
             ' CType rounds to the nearest whole number, so 12 V is sent as 55 and 5 V as 222. At
             ' the 0.1 V steps of sp_voltage, 4.6 V gives 252.
-            Return CType(Math.Min(register_range, 255), UInt16)
+            Return CType(Math.Min(voltage_code, 255), UInt16)
         End If
     End Function
 
@@ -138,38 +138,38 @@ Public Class HBridgeSwitchPowerOutput
     ''' </summary>
     Public Function check_for_multiple_switchpowers() As Boolean
         Dim inputCount As Integer = 0
-        ' alta(i) gets one entry per input panel that has switch power i+1 checked and enabled.
-        Dim alta As New ArrayList
-        alta.Add(New ArrayList)
-        alta.Add(New ArrayList)
-        alta.Add(New ArrayList)
-        alta.Add(New ArrayList)
+        ' inputs_used(i) gets one entry per input panel that has switch power i+1 checked and enabled.
+        Dim inputs_used As New ArrayList
+        inputs_used.Add(New ArrayList)
+        inputs_used.Add(New ArrayList)
+        inputs_used.Add(New ArrayList)
+        inputs_used.Add(New ArrayList)
 
 
         'check input list for modules that may have been enable and already assigned a switch power
-        Dim exists_non_bridge = False
+        Dim sp_output_enabled = False
         For inputCount = 0 To ioPanelList.Count - 1
             Try
                 ' Any enabled panel of either switch-power kind sets this flag.
                 If ioPanelList(inputCount).Name = "HBridgeSwitchPowerOutput" Or ioPanelList(inputCount).Name = "SwitchPowerOutput" Then
                     If ioPanelList(inputCount).enable_box.Checked = True Then
-                        exists_non_bridge = True
+                        sp_output_enabled = True
                     End If
                 End If
 
                 ' Late-bound: a panel without these members throws, and the Catch skips the rest
                 ' of that panel. A flag already set above still counts.
                 If ioPanelList(inputCount).enable_sp_1.Checked = True And ioPanelList(inputCount).enable_sp_1.Enabled Then
-                    alta(0).Add(True)
+                    inputs_used(0).Add(True)
                 End If
                 If ioPanelList(inputCount).enable_sp_2.Checked = True And ioPanelList(inputCount).enable_sp_2.Enabled Then
-                    alta(1).Add(True)
+                    inputs_used(1).Add(True)
                 End If
                 If ioPanelList(inputCount).enable_sp_3.Checked = True And ioPanelList(inputCount).enable_sp_3.Enabled Then
-                    alta(2).Add(True)
+                    inputs_used(2).Add(True)
                 End If
                 If ioPanelList(inputCount).enable_sp_4.Checked = True And ioPanelList(inputCount).enable_sp_4.Enabled Then
-                    alta(3).Add(True)
+                    inputs_used(3).Add(True)
                 End If
             Catch ex As Exception
 
@@ -179,12 +179,12 @@ Public Class HBridgeSwitchPowerOutput
         ' Applied only while this panel is enabled: a switch power may serve at most one input,
         ' and none while any switch-power panel is enabled.
         If enable_box.Checked = True Then
-            For i As Integer = 0 To alta.Count - 1
-                If alta(i).Count > 1 Then
+            For i As Integer = 0 To inputs_used.Count - 1
+                If inputs_used(i).Count > 1 Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If
-                If alta(i).Count = 1 And exists_non_bridge Then
+                If inputs_used(i).Count = 1 And sp_output_enabled Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If

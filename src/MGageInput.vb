@@ -117,16 +117,16 @@ Public Class MGageInput
     ''' </summary>
     Public Function calc_voltage(ByVal Vout As Double) As UInt16
 
-        Dim io_num As Double
+        Dim voltage_code As Double
 
         If Vout >= 28.5 Then
             calc_voltage = 1
         ElseIf Vout <= 4.5 Then
             calc_voltage = 255
         Else
-            io_num = -34.68 * (Vout - 28.9388)
-            io_num = io_num / (Vout - 1.255)
-            calc_voltage = Math.Min(Math.Round(io_num), 255)
+            voltage_code = -34.68 * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            calc_voltage = Math.Min(Math.Round(voltage_code), 255)
         End If
 
 
@@ -196,17 +196,17 @@ Public Class MGageInput
     End Function
 
     Public Function parse_node() As Boolean
-        Dim final, reg_section As Integer
-        Dim digital_addr, address As Integer
+        Dim quant_reg, reg_section As Integer
+        Dim start_addr, address As Integer
         Dim digital_bytes As String
         Dim control_key As String = ""
         Dim control_index As Integer
         Dim payload_string As String = ""
         Dim progress_incrementer As Double = 0.0
         Dim count As Integer = 0
-        final = 0
+        quant_reg = 0
         address = 0
-        digital_addr = 0
+        start_addr = 0
         control_index = 0
         digital_bytes = ""
         Dim doc As Xml.XmlElement
@@ -227,19 +227,19 @@ Public Class MGageInput
             For Each n In nodes
                 control_index = Int(n("control_index").InnerText)
                 If control_index = Int(Me.Tag) Then
-                    digital_addr = Int(n("start_addr").InnerText)
+                    start_addr = Int(n("start_addr").InnerText)
                     control_key = n.ParentNode.Attributes(0).InnerText
 
                     ' The register count includes both ends: start 100 and end 107 give 8.
-                    final = (Int(n("end_addr").InnerText) - digital_addr) + 1
-                    payload_string = build_payload_string(final, control_key)
+                    quant_reg = (Int(n("end_addr").InnerText) - start_addr) + 1
+                    payload_string = build_payload_string(quant_reg, control_key)
                     If payload_string = "" Then
                         Return False
                     End If
                     write_device_params = True
                     ' On a failed write the method returns before set_success, and submit_Click_1
                     ' then calls set_error.
-                    If conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, digital_addr, final, payload_string, 1, 0) = False Then
+                    If conn.write_registers(frmMain.AddressingMode, frmMain.slave_id.Value, start_addr, quant_reg, payload_string, 1, 0) = False Then
                         write_device_params = False
                         Return False
                     End If
@@ -265,7 +265,7 @@ Public Class MGageInput
 
     Public Function build_payload_string(ByVal quant_reg As Integer, ByVal control_key As String) As String
         Dim final_string As String = ""
-        Dim return_string As String = ""
+        Dim interval_hex As String = ""
         Dim i As Integer = 0
 
         Try
@@ -280,11 +280,11 @@ Public Class MGageInput
                 ' For example, 1.00 s over a 0.04 s frame gives 25, written as "00000019". A zero
                 ' frame makes the conversion overflow, which the Catch reports before returning an
                 ' empty string.
-                Dim hex_frame As New UInt32
-                hex_frame = sample_interval.Value / g_frame
-                return_string = Hex(hex_frame).PadLeft(8, "0")
+                Dim frame_count As UInt32
+                frame_count = sample_interval.Value / g_frame
+                interval_hex = Hex(frame_count).PadLeft(8, "0")
 
-                final_string = final_string + return_string
+                final_string = final_string + interval_hex
                 ' Entries 3 to 6 of InputRegList fill registers 3 to 6 unchanged. They follow the
                 ' enable word and the two interval registers.
                 final_string = final_string & InputRegList(3) & InputRegList(4) & InputRegList(5) & InputRegList(6)
@@ -308,7 +308,7 @@ Public Class MGageInput
                     final_string += "0001"
                 End If
 
-                Dim hex_var As New UInt16
+                Dim hex_var As UInt16
                 'median tau
                 hex_var = nudMedianTau.Value
                 ' Each value is converted to UInt16 and padded to four hex digits. The designer

@@ -188,9 +188,9 @@ Public Class SDIInput
         ElseIf (Vout <=4.5) Then
             Return &HFF
         Else
-            Dim R As Double = -34.68 * (Vout - 28.9388)
-            R = R / (Vout - 1.255)
-            Return CType(Math.Min(R, 255), UInt16)
+            Dim voltage_code As Double = -34.68 * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            Return CType(Math.Min(voltage_code, 255), UInt16)
         End If
     End Function
 
@@ -208,14 +208,14 @@ Public Class SDIInput
         sp_array.Add(New ArrayList)
         sp_array.Add(New ArrayList)
         sp_array.Add(New ArrayList)
-        Dim sDI12_enabled As Boolean = False
+        Dim sp_output_enabled As Boolean = False
         ' Panels of every type are probed late-bound. A panel lacking one of these members throws,
         ' and the empty Catch skips it. Only SP boxes that are both checked and Enabled count, so
         ' a disabled panel holds no switch-power lines.
         For sPanel = 0 To ioPanelList.Count - 1
             Try
                 If ioPanelList(sPanel).Name = "HBridgeSwitchPowerOutput" Or ioPanelList(sPanel).Name = "SwitchPowerOutput" Then
-                    If (ioPanelList(sPanel).enable_box.Checked) Then sDI12_enabled = True
+                    If (ioPanelList(sPanel).enable_box.Checked) Then sp_output_enabled = True
                 End If
                 If (ioPanelList(sPanel).enable_sp_1.Checked = True And ioPanelList(sPanel).enable_sp_1.Enabled) Then
                     sp_array(0).Add(True)
@@ -246,7 +246,7 @@ Public Class SDIInput
                 If sp_array(sPanel).Count > 1 Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
-                ElseIf sp_array(sPanel).Count = 1 And sDI12_enabled Then
+                ElseIf sp_array(sPanel).Count = 1 And sp_output_enabled Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." + Environment.NewLine + "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
                 End If
@@ -283,8 +283,8 @@ Public Class SDIInput
             If check_for_multiple_switchpowers() = False Then
                 Return False
             End If
-            Dim gNode As XmlElement = Me.gNode.Item("io_parameters").Item("param_sections")
-            Dim groupNodes As XmlNodeList = gNode.GetElementsByTagName("group")
+            Dim param_section As XmlElement = Me.gNode.Item("io_parameters").Item("param_sections")
+            Dim groupNodes As XmlNodeList = param_section.GetElementsByTagName("group")
             Prog_increment = My.Forms.frmMain.ToolStripProgressBar2.Maximum / groupNodes.Count
             conn.set_sending()
             For Each node As XmlNode In groupNodes
@@ -500,7 +500,7 @@ Public Class SDIInput
 
     Private Sub sp_voltage_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sp_voltage.ValueChanged
         ' Red marks voltages that calc_voltage sends as &HFF, the same code as 0.
-        If (sp_voltage.Value > 0 And CType(sp_voltage.Value, Double) <= 4.5) Then
+        If (sp_voltage.Value > 0 And sp_voltage.Value <= 4.5) Then
             sp_voltage.ForeColor = Color.Red
         Else
             sp_voltage.ForeColor = Color.Black
@@ -536,13 +536,13 @@ Public Class SDIInput
         ' Snaps the interval up to the next multiple of 0.04 when the remainder is 0.01-0.03, e.g.
         ' 1.01 becomes 1.04. Setting Value fires this handler again, which then finds a zero
         ' remainder and stops. Only those three remainders are handled.
-        Dim Mnum As Double = Math.Round(Convert.ToDouble(sample_interval.Value) Mod g_frame, 2)
-        If (Not Mnum = 0) Then
-            If Mnum = 0.03 Then
+        Dim remainder As Double = Math.Round(Convert.ToDouble(sample_interval.Value) Mod g_frame, 2)
+        If (Not remainder = 0) Then
+            If remainder = 0.03 Then
                 sample_interval.Value += 0.01
-            ElseIf Mnum = 0.02 Then
+            ElseIf remainder = 0.02 Then
                 sample_interval.Value += 0.02
-            ElseIf Mnum = 0.01 Then
+            ElseIf remainder = 0.01 Then
                 sample_interval.Value += 0.03
             End If
         End If
@@ -550,13 +550,13 @@ Public Class SDIInput
 
     Private Sub sp_warm_up_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sp_warm_up.ValueChanged
         ' Same snapping as the sample interval, applied to warm-up.
-        Dim Mnum As Double = Math.Round(Convert.ToDouble(sp_warm_up.Value) Mod g_frame, 2)
-        If (Not Mnum = 0) Then
-            If Mnum = 0.03 Then
+        Dim remainder As Double = Math.Round(Convert.ToDouble(sp_warm_up.Value) Mod g_frame, 2)
+        If (Not remainder = 0) Then
+            If remainder = 0.03 Then
                 sp_warm_up.Value += 0.01
-            ElseIf Mnum = 0.02 Then
+            ElseIf remainder = 0.02 Then
                 sp_warm_up.Value += 0.02
-            ElseIf Mnum = 0.01 Then
+            ElseIf remainder = 0.01 Then
                 sp_warm_up.Value += 0.03
             End If
         End If

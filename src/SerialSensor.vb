@@ -134,7 +134,7 @@ Public Class SerialSensor
         sp_assoc_list.Add(New ArrayList)
         sp_assoc_list.Add(New ArrayList)
 
-        Dim fail As Boolean = False
+        Dim sp_output_enabled As Boolean = False
 
         For ind = 0 To ioPanelList.Count - 1
             ' Members are late-bound on each panel. A panel lacking one throws here, and the rest
@@ -142,7 +142,7 @@ Public Class SerialSensor
             Try
                 If ioPanelList.Item(ind).Name = "HBridgeSwitchPowerOutput" Or ioPanelList.Item(ind).Name = "SwitchPowerOutput" Then
                     If ioPanelList.Item(ind).enable_box.Checked Then
-                        fail = True
+                        sp_output_enabled = True
                     End If
                 End If
 
@@ -174,7 +174,7 @@ Public Class SerialSensor
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & _
                     "Use extended input read to use Switch Power on multiple inputs.")
                     Return False
-                ElseIf sp_assoc_list.Item(ind).Count = 1 And fail Then
+                ElseIf sp_assoc_list.Item(ind).Count = 1 And sp_output_enabled Then
                     MsgBox("Switch Power can only be associated to 1 input at a time." & Environment.NewLine & _
                     "Use extended input read to use Switch Power on multiple inputs.")
 
@@ -199,7 +199,7 @@ Public Class SerialSensor
         Dim control_index As Integer = 0
         Dim control_key As String = ""
         Dim payload As String = ""
-        Dim frac As Double = 0
+        Dim progress_step As Double = 0
 
 
         Try
@@ -213,7 +213,7 @@ Public Class SerialSensor
             Dim param_section As Xml.XmlElement = gNode.Item("io_parameters").Item("param_sections")
             Dim param_list As Xml.XmlNodeList = param_section.GetElementsByTagName("group")
 
-            frac = CInt(frmMain.ToolStripProgressBar2.Maximum) / param_list.Count
+            progress_step = frmMain.ToolStripProgressBar2.Maximum / param_list.Count
             'Loop over the paramater entries for this section
             conn.set_sending()
             For Each cur_control_data_node In param_list
@@ -249,7 +249,7 @@ Public Class SerialSensor
                 ' Progress errors are swallowed so that overshooting the bar's Maximum cannot
                 ' abort the send.
                 Try
-                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + frac
+                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + progress_step
                 Catch ex As Exception
 
                 End Try
@@ -273,7 +273,7 @@ Public Class SerialSensor
         Dim payload As String = ""
         Dim local_hex As String = ""
         Dim bytes As Integer = 0
-        Dim frac As UInteger
+        Dim frame_count As UInteger
 
         Try
 
@@ -291,9 +291,9 @@ Public Class SerialSensor
 
                     ' Calculate delay:
                     ' Use an 8 byte unsigned integer, for now.
-                    frac = Convert.ToDouble(sample_interval.Value) / g_frame
+                    frame_count = Convert.ToDouble(sample_interval.Value) / g_frame
                     ' 8 hex digits make two 16-bit registers after the one enable register.
-                    local_hex = Hex(frac).PadLeft(8, "0"c)
+                    local_hex = Hex(frame_count).PadLeft(8, "0"c)
                     payload &= local_hex
 
                 Case Else
@@ -351,21 +351,21 @@ Public Class SerialSensor
 
     Private Sub sample_interval_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sample_interval.ValueChanged
         ' Ensures that these increment by the multiple of the frame.
-        Dim frac As Double
+        Dim remainder As Double
         ' Rounds the remainder to 2 places and pushes the value up to the next multiple, assuming
         ' a frame of 0.04 s (the control's increment). Example: 0.10 Mod 0.04 = 0.02, so 0.02 is
         ' added to give 0.12. Other remainders are left alone, and with g_frame = 0 the remainder
         ' is NaN and nothing changes.
-        frac = Math.Round(CDbl(sample_interval.Value) Mod g_frame, 2)
-        If frac = 0 Then
+        remainder = Math.Round(CDbl(sample_interval.Value) Mod g_frame, 2)
+        If remainder = 0 Then
 
-        ElseIf frac = 0.03 Then
+        ElseIf remainder = 0.03 Then
             ' Setting Value raises ValueChanged again. The new value has a zero remainder, so the
             ' second pass changes nothing.
             sample_interval.Value = CDbl(sample_interval.Value) + 0.01
-        ElseIf frac = 0.02 Then
+        ElseIf remainder = 0.02 Then
             sample_interval.Value = CDbl(sample_interval.Value) + 0.02
-        ElseIf frac = 0.01 Then
+        ElseIf remainder = 0.01 Then
             sample_interval.Value = CDbl(sample_interval.Value) + 0.03
         End If
     End Sub

@@ -114,7 +114,7 @@ Public Class SwitchPowerOutput
         input_clusters.Add(New ArrayList)
         input_clusters.Add(New ArrayList)
 
-        Dim empty_switch_power As Boolean = False
+        Dim sp_output_enabled As Boolean = False
 
         For j = 0 To ioPanelList.Count - 1
             Try
@@ -124,7 +124,7 @@ Public Class SwitchPowerOutput
                     ' This check must come before the enable_sp_ reads. Switch power panels have
                     ' no enable_sp_1, and reading it throws, which skips the rest of that panel.
                     If ioPanelList(j).enable_box.Checked Then
-                        empty_switch_power = True
+                        sp_output_enabled = True
                     End If
                 End If
                 ' An input counts only when its box is both checked and enabled.
@@ -166,7 +166,7 @@ Public Class SwitchPowerOutput
                            "at a time." & Environment.NewLine() & "Use extended input " & _
                            "read to use Switch Power on multiple inputs.")
                     Return False
-                ElseIf input_clusters(j).Count = 1 And empty_switch_power Then
+                ElseIf input_clusters(j).Count = 1 And sp_output_enabled Then
                     MsgBox("Switch Power can only be associated to 1 input " & _
                            "at a time." & Environment.NewLine() & "Use extended input " & _
                            "read to use Switch Power on multiple inputs.")
@@ -186,7 +186,7 @@ Public Class SwitchPowerOutput
         Dim quant_reg As Integer = 0
         Dim control_key As String = ""
         Dim payload As String = ""
-        Dim install_flag As Integer = 0
+        Dim control_index As Integer = 0
         Dim previous_payload As String = ""
         Dim increment As Double = 0
         Try
@@ -206,10 +206,10 @@ Public Class SwitchPowerOutput
             conn.set_sending()
 
             For Each X As Xml.XmlNode In children
-                install_flag = Int(X.Item("control_index").InnerText)
+                control_index = Int(X.Item("control_index").InnerText)
                 ' Only groups whose control_index equals this panel's Tag are written. The
                 ' progress bar still advances for every group.
-                If install_flag = Int(Me.Tag) Then
+                If control_index = Int(Me.Tag) Then
                     start_addr = Int(X.Item("start_addr").InnerText)
                     quant_reg = Int(X.Item("end_addr").InnerText) - start_addr + 1
                     ' The key that selects the payload layout is the first attribute of the
@@ -426,7 +426,7 @@ Public Class SwitchPowerOutput
     Private Sub sp_voltage_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sp_voltage.ValueChanged
         ' Any nonzero setting up to 4.5 V is sent as 255, the same as 4.5 V, so it is shown in
         ' red.
-        If sp_voltage.Value > 0 And CType(sp_voltage.Value, Double) <= 4.5 Then
+        If sp_voltage.Value > 0 And sp_voltage.Value <= 4.5 Then
             sp_voltage.ForeColor() = Color.Red
         Else
             sp_voltage.ForeColor() = Color.Black

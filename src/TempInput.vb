@@ -89,15 +89,15 @@ Public Class TempInput
     ''' the curve with rounding: 12.0 gives 587.44 / 10.745 = 54.67, returned as 55.
     ''' </summary>
     Function calc_voltage(ByVal Vout As Double) As UInt16
-        Dim updated_ref As Double
+        Dim voltage_code As Double
         If Vout >= 28.5 Then
             Return 1
         ElseIf Vout <= 4.5 Then
             Return 255
         Else
-            updated_ref = -34.68 * (Vout - 28.9388)
-            updated_ref = updated_ref / (Vout - 1.255)
-            Return CUShort(Math.Min(updated_ref, 255))
+            voltage_code = -34.68 * (Vout - 28.9388)
+            voltage_code = voltage_code / (Vout - 1.255)
+            Return CUShort(Math.Min(voltage_code, 255))
         End If
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
@@ -114,7 +114,7 @@ Public Class TempInput
         Dim reg_count As Integer = 0
         Dim temp_control_index As Integer = 0
         Dim str_out As String = ""
-        Dim start_byte As Integer = 0
+        Dim start_addr As Integer = 0
         Dim group_id As String = ""
 
         Dim global_scale As Double = 0
@@ -140,10 +140,10 @@ Public Class TempInput
                 ' hold a number.
                 If temp_control_index = Int(Me.Tag) Then
 
-                    start_byte = Int(product("start_addr").InnerText)
+                    start_addr = Int(product("start_addr").InnerText)
 
                     ' Addresses are inclusive, so start 100 and end 107 give 8 registers.
-                    reg_count = Int(product("end_addr").InnerText) - start_byte + 1
+                    reg_count = Int(product("end_addr").InnerText) - start_addr + 1
 
                     ' The group type comes from the parent node's first attribute, so attribute
                     ' order in the XML matters.
@@ -157,7 +157,7 @@ Public Class TempInput
                     ' write_device_params is true only while a write is in progress, and it is
                     ' cleared on both outcomes.
                     write_device_params = True
-                    If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), start_byte, reg_count, str_out, 1, 0) Then
+                    If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), start_addr, reg_count, str_out, 1, 0) Then
                         write_device_params = False
                         Return False
                     End If
@@ -183,7 +183,7 @@ Public Class TempInput
         'control_key is a string that tells us which parameters this device uses
         Dim out_str As String = ""
         Dim halfword As Short
-        Dim addr_str As String = ""
+        Dim interval_hex As String = ""
         Dim uhalfword As UInt16
         Dim qhword As UInt32
 
@@ -204,8 +204,8 @@ Public Class TempInput
                     ' zero makes the quotient infinite, so the conversion throws and an empty
                     ' string is returned.
                     qhword = Convert.ToDouble(sample_interval.Value) / g_frame
-                    addr_str = Hex(qhword).PadLeft(8, "0")
-                    out_str = out_str & addr_str
+                    interval_hex = Hex(qhword).PadLeft(8, "0")
+                    out_str = out_str & interval_hex
                     out_str = out_str & InputRegList(3) & InputRegList(4) & InputRegList(5) & InputRegList(6)
 
                     If out_of_synch_box.Checked Then

@@ -97,10 +97,10 @@ Public Class ThermocoupleInput
             Return 255
         End If
 
-        Dim voltage As Double
-        voltage = -34.68 * (Vout - 28.9388)
-        voltage = voltage / (Vout - 1.255)
-        Return CType(Math.Min(voltage, 255), UInt16)
+        Dim voltage_code As Double
+        voltage_code = -34.68 * (Vout - 28.9388)
+        voltage_code = voltage_code / (Vout - 1.255)
+        Return CType(Math.Min(voltage_code, 255), UInt16)
 
     End Function
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
@@ -112,12 +112,12 @@ Public Class ThermocoupleInput
     End Sub
 
     Public Function parse_node() As Boolean
-        Dim last_pos As Integer = 0
+        Dim start_addr As Integer = 0
         Dim quant_reg As Integer = 0
         Dim control_key As String = ""
         Dim control_index As Integer = 0
         Dim msg As String = ""
-        Dim top_frame As Double = 0
+        Dim progress_step As Double = 0
         Try
 
             ' Only the group whose control_index equals this control's Tag is written. Tag must
@@ -125,13 +125,13 @@ Public Class ThermocoupleInput
             Dim params As XmlElement = gNode.Item("io_parameters").Item("param_sections")
             Dim groups As XmlNodeList = params.GetElementsByTagName("group")
             'calculate progress bar ticks
-            top_frame = frmMain.ToolStripProgressBar2.Maximum / groups.Count
+            progress_step = frmMain.ToolStripProgressBar2.Maximum / groups.Count
             conn.set_sending()
             For Each node As XmlNode In groups
                 control_index = Int(node("control_index").InnerText)
                 If control_index = Int(Me.Tag) Then
-                    last_pos = Int(node.Item("start_addr").InnerText)
-                    quant_reg = Int(node.Item("end_addr").InnerText) - last_pos + 1
+                    start_addr = Int(node.Item("start_addr").InnerText)
+                    quant_reg = Int(node.Item("end_addr").InnerText) - start_addr + 1
                     ' The section key comes from the first attribute of the group's parent
                     ' element.
                     control_key = node.ParentNode.Attributes.Item(0).InnerText
@@ -144,7 +144,7 @@ Public Class ThermocoupleInput
                     write_device_params = True
                     ' This flag is true only while the write is in progress, and it is cleared on
                     ' both outcomes.
-                    If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), last_pos, quant_reg, msg, 1, 0) Then
+                    If Not conn.write_registers(frmMain.AddressingMode, Convert.ToInt32(frmMain.slave_id.Value), start_addr, quant_reg, msg, 1, 0) Then
                         write_device_params = False
                         Return False
                     End If
@@ -155,7 +155,7 @@ Public Class ThermocoupleInput
                 ' A progress step past Maximum throws. The exception is swallowed so that it
                 ' cannot abort a write that already succeeded.
                 Try
-                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + top_frame
+                    frmMain.ToolStripProgressBar2.Value = frmMain.ToolStripProgressBar2.Value + progress_step
                 Catch ex As Exception
 
                 End Try
@@ -180,7 +180,7 @@ Public Class ThermocoupleInput
         Dim payload As String = ""
         Dim order_num As Integer = 0
         Dim val As Int16
-        Dim In_sample_key As String = ""
+        Dim interval_hex As String = ""
         Dim U16 As UInt16
         Dim U32 As UInt32
         Try
@@ -196,8 +196,8 @@ Public Class ThermocoupleInput
                 ' 0.08 s with a 0.04 s frame gives 2, sent as "00000002". A non-integer quotient
                 ' is rounded by the UInt32 conversion.
                 U32 = sample_interval.Value / g_frame
-                In_sample_key = Hex(U32).PadLeft(8, "0")
-                payload = payload & In_sample_key
+                interval_hex = Hex(U32).PadLeft(8, "0")
+                payload = payload & interval_hex
                 ' Registers 3 to 6 of the input section are passed through unchanged, so
                 ' InputRegList needs at least seven 4-digit hex entries.
                 payload = payload & InputRegList(3)
