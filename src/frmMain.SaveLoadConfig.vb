@@ -128,13 +128,11 @@ Partial Public Class frmMain
             Dim lElement As Xml.XmlElement = gDeviceNode("io_parameters")("param_sections")
             Dim lRegisters As XmlNodeList = lElement.GetElementsByTagName("group")
 
-            ' An empty list returns before Clear, so io_parameters_list keeps whatever an
-            ' earlier read left in it.
+            io_parameters_list.Clear()
             If lRegisters.Count = 0 Then
                 Return True
             End If
 
-            io_parameters_list.Clear()
             For Each entry As XmlNode In lRegisters
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
@@ -153,7 +151,9 @@ Partial Public Class frmMain
                 save_io_parameters = False
             Next
         Catch ex As Exception
-            Return True
+            save_io_parameters = False
+            Call set_error(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -171,11 +171,11 @@ Partial Public Class frmMain
             Dim lElement As Xml.XmlElement = gDeviceNode("device_parameters")("param_sections")
             Dim lRegisters As XmlNodeList = lElement.GetElementsByTagName("section")
 
+            device_parameters_list.Clear()
             If lRegisters.Count = 0 Then
                 Return True
             End If
 
-            device_parameters_list.Clear()
             For Each entry As XmlNode In lRegisters
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
@@ -192,7 +192,9 @@ Partial Public Class frmMain
                 save_device_parameters = False
             Next
         Catch ex As Exception
-            Return True
+            save_device_parameters = False
+            Call set_error(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -210,11 +212,11 @@ Partial Public Class frmMain
             Dim lElement As Xml.XmlElement = gDeviceNode("radio_parameters")("param_sections")
             Dim lRegisters As XmlNodeList = lElement.GetElementsByTagName("section")
 
+            radio_parameters_list.Clear()
             If lRegisters.Count = 0 Then
                 Return True
             End If
 
-            radio_parameters_list.Clear()
             For Each entry As XmlNode In lRegisters
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
@@ -231,7 +233,9 @@ Partial Public Class frmMain
                 save_radio_parameters = False
             Next
         Catch ex As Exception
-            Return True
+            save_radio_parameters = False
+            Call set_error(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -249,11 +253,11 @@ Partial Public Class frmMain
             Dim lElement As Xml.XmlElement = gDeviceNode("network_parameters")("param_sections")
             Dim lRegisters As XmlNodeList = lElement.GetElementsByTagName("section")
 
+            network_parameters_list.Clear()
             If lRegisters.Count = 0 Then
                 Return True
             End If
 
-            network_parameters_list.Clear()
             For Each entry As XmlNode In lRegisters
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
@@ -270,7 +274,9 @@ Partial Public Class frmMain
                 save_network_parameters = False
             Next
         Catch ex As Exception
-            Return True
+            save_network_parameters = False
+            Call set_error(ex.Message)
+            Return False
         End Try
         Return True
     End Function
@@ -288,11 +294,11 @@ Partial Public Class frmMain
             Dim lElement As Xml.XmlElement = gDeviceNode("application_parameters")("param_sections")
             Dim lRegisters As XmlNodeList = lElement.GetElementsByTagName("section")
 
+            application_parameters_list.Clear()
             If lRegisters.Count = 0 Then
                 Return True
             End If
 
-            application_parameters_list.Clear()
             For Each entry As XmlNode In lRegisters
                 'now get start addr
                 lStartAddr = Int((entry("start_addr").InnerText))
@@ -309,7 +315,9 @@ Partial Public Class frmMain
                 save_application_parameters = False
             Next
         Catch ex As Exception
-            Return True
+            save_application_parameters = False
+            Call set_error(ex.Message)
+            Return False
         End Try
         Return True
     End Function
