@@ -277,7 +277,8 @@ Public Class PushRegisters
         end_addr = 0
 
         conn.set_sending()
-        ' The Send button is enabled again when the sections are written or a write fails.
+        ' The Send button is enabled again when the sections are written, a write fails or the
+        ' outer Catch runs.
         disable_form()
 
         Try
@@ -330,6 +331,7 @@ Public Class PushRegisters
             enable_form()
         Catch ex As Exception
             MsgBox(ex.Message)
+            enable_form()
         End Try
 
     End Sub
