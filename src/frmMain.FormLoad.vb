@@ -101,9 +101,9 @@ Partial Public Class frmMain
 
             'initialize to default timeout value
             MODBUS_TIMEOUT = 3000
-            ' A value outside the control's Minimum..Maximum throws, and the empty Catch at
-            ' the end of this block swallows it, silently skipping every later step. Keep the
-            ' steps below in their current order.
+            ' A value outside the control's Minimum..Maximum throws, and the Catch at the end
+            ' of this block shows the message; every later step is skipped. Keep the steps
+            ' below in their current order.
             mTimeout_box.Value = MODBUS_TIMEOUT
 
             'initialize to number of default retries
@@ -558,6 +558,7 @@ Partial Public Class frmMain
             regMappValueList.Add(nudRegMapVals_16)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         'catch errors => to show error message after MCT is loaded 
