@@ -200,7 +200,7 @@ Partial Public Class frmMain
     ''' <remarks></remarks>
     Public Function appendToHexFile(ByVal iFilename As String, _
                                     ByVal str As String) As Boolean
-        Dim FileWriteControl As StreamWriter
+        Dim FileWriteControl As StreamWriter = Nothing
         Dim FileReadControl As FileStream
         Dim num_bytes_to_write As Integer = 0
         Dim num_bytes_to_compare As Integer = 0
@@ -235,15 +235,15 @@ Partial Public Class frmMain
             value_to_compare = str.Substring(14, num_bytes_to_compare * 2)
 
             'if needed add address offset to hex file
-            If Not (Hex(topadd) = H_ADDR_OFFSET) Then
-                H_ADDR_OFFSET = Hex(topadd)
+            If Not (Int("&H" & topadd) = H_ADDR_OFFSET) Then
+                H_ADDR_OFFSET = Int("&H" & topadd)
                 top_add = "02000002" & Hex(H_ADDR_OFFSET).PadLeft(1, "0") & "000"
                 top_add = top_add & hexFileChecksum(top_add, 2)
                 top_add = ":" & top_add
 
                 FileWriteControl.Write(top_add)
                 FileWriteControl.Write(System.Environment.NewLine)
-                H_ADDR_OFFSET = Hex(topadd) 'add new address offset to reflect the offset on the unit (top-add)
+                H_ADDR_OFFSET = Int("&H" & topadd) 'add new address offset to reflect the offset on the unit (top-add)
             End If
             current_start_address = current_start_address - H_ADDR_OFFSET
             ' Only whole 16-byte lines are written. A trailing part shorter than 32 hex characters
@@ -263,6 +263,7 @@ Partial Public Class frmMain
             FileWriteControl.Close()
             FileWriteControl.Dispose()
         Catch ex As Exception
+            If FileWriteControl IsNot Nothing Then FileWriteControl.Close()
             MsgBox(ex.Message)
             Return False
         End Try
