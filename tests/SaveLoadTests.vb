@@ -94,7 +94,7 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
-    Public Sub SaveAndLoadErrorsNameTheDeviceThatDidNotAnswer()
+    Public Sub SaveAndLoadReportADeviceThatDoesNotAnswerAndAFileThatCannotBeWritten()
         Dim source As String = Save(4, "unanswered.xml")
         program.UseSerial()
         Try
@@ -111,6 +111,15 @@ Public Class SaveLoadTests
                          main.ConfigSaveButton.PerformClick()
                      End Sub)
         Assert.Equal("ERROR: Modbus Slave 9 is not responding.", program.OnUI(Function() main.status_error_1.Text))
+        ' A file that cannot be written (its folder does not exist) ends in the error state, not "Ready".
+        Dim unwritable As String = Path.Combine(folder, "missing", "radio4.xml")
+        program.OnUI(Sub()
+                         GetType(frmMain).GetField("sConfigFilename", Hidden).SetValue(main, unwritable)
+                         main.sConfig_dev_addr.Value = 4
+                         main.ConfigSaveButton.PerformClick()
+                     End Sub)
+        Assert.True(CBool(program.OnUI(Function() main.status_error_1.Visible)))
+        Assert.False(CBool(program.OnUI(Function() main.status_success_1.Visible)))
     End Sub
 
     <Fact>
